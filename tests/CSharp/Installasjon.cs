@@ -1,0 +1,101 @@
+using System;
+using System.Diagnostics;
+using System.IO;
+using System.Threading;
+using Xunit;
+
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
+
+namespace AlraVio.Tests
+{
+    /// <summary>A fresh install folder (with a space in its name, as on a customer's PC) holding copies of programs from bin/.</summary>
+    sealed class Installasjon : IDisposable
+    {
+        internal static readonly string Bin = FinnBin();
+
+        internal readonly string Rot = Path.Combine(Path.GetTempPath(), "alravio-" + Guid.NewGuid().ToString("N"));
+        internal readonly string Mappe;
+
+        internal Installasjon(params string[] programmer)
+        {
+            Mappe = Path.Combine(Rot, "AlraVio Terapeut");
+            Directory.CreateDirectory(Mappe);
+            foreach (string program in programmer) { File.Copy(Path.Combine(Bin, program), Path.Combine(Mappe, program)); }
+        }
+
+        internal string Sti(string fil) { return Path.Combine(Mappe, fil); }
+
+        /// <summary>Starts a program of the folder under Mono, with its own registry (HOME and MONO_REGISTRY_PATH in the root).</summary>
+        internal Process Start(string program, params string[] args)
+        {
+            var start = new ProcessStartInfo("mono", "\"" + Sti(program) + "\" " + string.Join(" ", Array.ConvertAll(args, a => "\"" + a + "\"")))
+            {
+                UseShellExecute = false, RedirectStandardOutput = true, RedirectStandardError = true, WorkingDirectory = Rot
+            };
+            start.EnvironmentVariables["HOME"] = Path.Combine(Rot, "home");
+            start.EnvironmentVariables["MONO_REGISTRY_PATH"] = Path.Combine(Rot, "maskin");
+            return Process.Start(start);
+        }
+
+        /// <summary>Runs a program to its end and gives what it and the programs it started printed.</summary>
+        internal string Kjor(string program, params string[] args)
+        {
+            using (Process p = Start(program, args))
+            {
+                var ut = p.StandardOutput.ReadToEndAsync();
+                var feil = p.StandardError.ReadToEndAsync();
+                if (!ut.Wait(60000)) { p.Kill(); }
+                Assert.True(p.WaitForExit(1000), program + " did not end");
+                return ut.Result + feil.Result;
+            }
+        }
+
+        public void Dispose()
+        {
+            try { Directory.Delete(Rot, true); } catch (IOException) { }
+        }
+
+        private static string FinnBin()
+        {
+            string mappe = AppDomain.CurrentDomain.BaseDirectory;
+            while (!File.Exists(Path.Combine(mappe, "AlraVio.sln"))) { mappe = Path.GetDirectoryName(mappe.TrimEnd('/')); }
+            return Path.Combine(mappe, "bin");
+        }
+    }
+
+    /// <summary>A person at the X display (xdotool): finds a window, clicks and types.</summary>
+    static class Skjerm
+    {
+        internal static string FinnVindu(string tittel)
+        {
+            for (int i = 0; i < 300; i++)
+            {
+                string id = Xdotool("search --name \"" + tittel + "\"").Trim();
+                if (id.Length > 0)
+                {
+                    Thread.Sleep(500);
+                    Xdotool("windowfocus " + id.Split('\n')[0]);
+                    return id.Split('\n')[0];
+                }
+                Thread.Sleep(100);
+            }
+            throw new Exception("No window " + tittel);
+        }
+
+        internal static void Klikk(string vindu, int x, int y) { Xdotool("mousemove --window " + vindu + " " + x + " " + y + " click 1"); Thread.Sleep(300); }
+
+        internal static void Skriv(string tekst) { Xdotool("type --delay 10 \"" + tekst + "\""); }
+
+        internal static void Tast(string tast) { Xdotool("key " + tast); }
+
+        private static string Xdotool(string args)
+        {
+            using (Process p = Process.Start(new ProcessStartInfo("xdotool", args) { UseShellExecute = false, RedirectStandardOutput = true }))
+            {
+                string ut = p.StandardOutput.ReadToEnd();
+                p.WaitForExit();
+                return ut;
+            }
+        }
+    }
+}
