@@ -22,6 +22,10 @@ namespace EldaLix
             this.buttonStart = new System.Windows.Forms.Button();
             this.buttonAvbryt = new System.Windows.Forms.Button();
             this.openFileDialogAccess = new System.Windows.Forms.OpenFileDialog();
+            this.labelDataFil = new System.Windows.Forms.Label();
+            this.textBoxDataFil = new System.Windows.Forms.TextBox();
+            this.buttonBlaDataFil = new System.Windows.Forms.Button();
+            this.openFileDialogDataFil = new System.Windows.Forms.OpenFileDialog();
             this.SuspendLayout();
             // 
             // labelAccess
@@ -52,9 +56,34 @@ namespace EldaLix
             this.buttonBla.Text = "Bla gjennom...";
             this.buttonBla.Click += new System.EventHandler(this.buttonBla_Click);
             // 
+            // labelDataFil
+            // 
+            this.labelDataFil.AutoSize = true;
+            this.labelDataFil.Location = new System.Drawing.Point(12, 156);
+            this.labelDataFil.Name = "labelDataFil";
+            this.labelDataFil.Text = "Datafil:";
+            // 
+            // textBoxDataFil
+            // 
+            this.textBoxDataFil.Location = new System.Drawing.Point(12, 176);
+            this.textBoxDataFil.Name = "textBoxDataFil";
+            this.textBoxDataFil.Size = new System.Drawing.Size(354, 20);
+            // 
+            // buttonBlaDataFil
+            // 
+            this.buttonBlaDataFil.Location = new System.Drawing.Point(372, 174);
+            this.buttonBlaDataFil.Name = "buttonBlaDataFil";
+            this.buttonBlaDataFil.Size = new System.Drawing.Size(100, 23);
+            this.buttonBlaDataFil.Text = "Bla gjennom...";
+            this.buttonBlaDataFil.Click += new System.EventHandler(this.buttonBlaDataFil_Click);
+            // 
+            // openFileDialogDataFil
+            // 
+            this.openFileDialogDataFil.Filter = "Access-databaser (*.mdb)|*.mdb";
+            // 
             // buttonStart
             // 
-            this.buttonStart.Location = new System.Drawing.Point(266, 160);
+            this.buttonStart.Location = new System.Drawing.Point(266, 212);
             this.buttonStart.Name = "buttonStart";
             this.buttonStart.Size = new System.Drawing.Size(100, 23);
             this.buttonStart.Text = "Lagre og start";
@@ -62,7 +91,7 @@ namespace EldaLix
             // 
             // buttonAvbryt
             // 
-            this.buttonAvbryt.Location = new System.Drawing.Point(372, 160);
+            this.buttonAvbryt.Location = new System.Drawing.Point(372, 212);
             this.buttonAvbryt.Name = "buttonAvbryt";
             this.buttonAvbryt.Size = new System.Drawing.Size(100, 23);
             this.buttonAvbryt.Text = "Avbryt";
@@ -77,11 +106,14 @@ namespace EldaLix
             // 
             this.AcceptButton = this.buttonStart;
             this.CancelButton = this.buttonAvbryt;
-            this.ClientSize = new System.Drawing.Size(484, 195);
+            this.ClientSize = new System.Drawing.Size(484, 247);
             this.Controls.Add(this.labelAccess);
             this.Controls.Add(this.listBoxAccess);
             this.Controls.Add(this.textBoxAccess);
             this.Controls.Add(this.buttonBla);
+            this.Controls.Add(this.labelDataFil);
+            this.Controls.Add(this.textBoxDataFil);
+            this.Controls.Add(this.buttonBlaDataFil);
             this.Controls.Add(this.buttonStart);
             this.Controls.Add(this.buttonAvbryt);
             this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
@@ -101,5 +133,9 @@ namespace EldaLix
         private System.Windows.Forms.Button buttonStart;
         private System.Windows.Forms.Button buttonAvbryt;
         private System.Windows.Forms.OpenFileDialog openFileDialogAccess;
+        private System.Windows.Forms.Label labelDataFil;
+        private System.Windows.Forms.TextBox textBoxDataFil;
+        private System.Windows.Forms.Button buttonBlaDataFil;
+        private System.Windows.Forms.OpenFileDialog openFileDialogDataFil;
     }
 }

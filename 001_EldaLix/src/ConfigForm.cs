@@ -7,6 +7,9 @@ namespace EldaLix
 {
     public partial class ConfigForm : Form
     {
+        private const string InstillingerFil = "AlraVio Terapeut_Instillinger.mdb";
+        private const string InstillingerMal = "AlraVio Terapeut_Instillinger_Mal.mdb";
+
         public ConfigForm()
         {
             InitializeComponent();
@@ -16,6 +19,15 @@ namespace EldaLix
         {
             listBoxAccess.Items.AddRange(RegClass.HentAccessListe().ToArray());
             textBoxAccess.Text = InstillingerClass.Hent("EldaLix.ini", "access");
+            if (AlraVioInstClass.EksistererFil(InstillingerFil, InstillingerMal))
+            {
+                textBoxDataFil.Text = AlraVioInstClass.HentDataFil(InstillingerFil);
+            }
+            else
+            {
+                textBoxDataFil.Enabled = false;
+                buttonBlaDataFil.Enabled = false;
+            }
         }
 
         private void listBoxAccess_SelectedIndexChanged(object sender, EventArgs e)
@@ -35,6 +47,14 @@ namespace EldaLix
             }
         }
 
+        private void buttonBlaDataFil_Click(object sender, EventArgs e)
+        {
+            if (openFileDialogDataFil.ShowDialog(this) == DialogResult.OK)
+            {
+                textBoxDataFil.Text = openFileDialogDataFil.FileName;
+            }
+        }
+
         private void buttonStart_Click(object sender, EventArgs e)
         {
             string accessSti = textBoxAccess.Text.Trim();
@@ -45,6 +65,10 @@ namespace EldaLix
                 return;
             }
             InstillingerClass.Lagre("EldaLix.ini", "access", accessSti);
+            if (textBoxDataFil.Enabled)
+            {
+                AlraVioInstClass.LagreDataFil(InstillingerFil, textBoxDataFil.Text.Trim());
+            }
             Hide();
             Program.StartAlraVio();
             Close();

@@ -2,7 +2,7 @@ using System;
 using System.Reflection;
 using System.Runtime.InteropServices;
 using System.Threading;
-using AlraVio.Utilities.Application;
+using QuaneRen.Utilities.Application;
 
 namespace AlraVio.Oppgj
 {

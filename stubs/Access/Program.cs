@@ -200,7 +200,7 @@ namespace Access
                     ventet[navn] = sett + 1;
                     return;
                 }
-                Application.DoEvents();
+                if (Application.OpenForms.Count > 0) { Application.DoEvents(); }
                 Thread.Sleep(10);
             }
             Console.WriteLine("Tidsavbrudd: ventet på " + navn);

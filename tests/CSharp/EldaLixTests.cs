@@ -10,7 +10,7 @@ namespace AlraVio.Tests
     {
         private static Installasjon NyInstallasjon()
         {
-            var inst = new Installasjon("EldaLix.exe", "MSACCESS.exe");
+            var inst = new Installasjon("EldaLix.exe", "MSACCESS.exe", "Jet.dll");
             File.WriteAllText(inst.Sti("EldaLix.mde"), "' front end\nPrint \"AlraVio startet\"\n");
             File.WriteAllText(inst.Sti("grp.bak"), "");
             return inst;
@@ -79,6 +79,27 @@ namespace AlraVio.Tests
                 AssertStartet(inst, p.StandardOutput.ReadToEnd());
                 Assert.True(p.WaitForExit(20000));
                 Assert.Equal("access=" + inst.Sti("MSACCESS.exe"), File.ReadAllText(inst.Sti("EldaLix.ini")).Trim());
+            }
+        }
+
+        [Fact]
+        public void ConfigShowsAndSavesTheDataFile()
+        {
+            using (var inst = NyInstallasjon())
+            {
+                string instillinger = inst.NyDatabase("AlraVio Terapeut_Instillinger.mdb", "Instillinger.sql");
+                Installasjon.Sql(instillinger, "INSERT INTO tbl_DataBaseFil VALUES ('/data/gammel.mdb');");
+                File.WriteAllText(inst.Sti("EldaLix.ini"), "access=" + inst.Sti("MSACCESS.exe"));
+                using (var p = inst.Start("EldaLix.exe", "/config"))
+                {
+                    string vindu = Skjerm.FinnVindu("AlraVio Terapeut - innstillinger");
+                    Skjerm.Klikk(vindu, 100, 186);
+                    Skjerm.Tast("ctrl+a");
+                    Skjerm.Skriv("/data/ny fil.mdb");
+                    Skjerm.Tast("Return");
+                    AssertStartet(inst, p.StandardOutput.ReadToEnd());
+                }
+                Assert.Equal("/data/ny fil.mdb", Installasjon.Sql(instillinger, "SELECT DataFilSti FROM tbl_DataBaseFil;"));
             }
         }
 

@@ -12,6 +12,7 @@ namespace AlraVio.Tests
     sealed class Installasjon : IDisposable
     {
         internal static readonly string Bin = FinnBin();
+        internal static readonly string Db = Path.Combine(Path.GetDirectoryName(Bin), "db");
 
         internal readonly string Rot = Path.Combine(Path.GetTempPath(), "alravio-" + Guid.NewGuid().ToString("N"));
         internal readonly string Mappe;
@@ -47,6 +48,29 @@ namespace AlraVio.Tests
                 if (!ut.Wait(60000)) { p.Kill(); }
                 Assert.True(p.WaitForExit(1000), program + " did not end");
                 return ut.Result + feil.Result;
+            }
+        }
+
+        /// <summary>A database file made from db/*.sql, as the README makes it.</summary>
+        internal string NyDatabase(string fil, string skjema)
+        {
+            string sti = Sti(fil);
+            Directory.CreateDirectory(Path.GetDirectoryName(sti));
+            Sql(sti, File.ReadAllText(Path.Combine(Db, skjema)));
+            return sti;
+        }
+
+        /// <summary>Runs SQL on a database file with sqlite3 and gives the rows, one a line, columns split by '|'.</summary>
+        internal static string Sql(string fil, string sql)
+        {
+            var start = new ProcessStartInfo("sqlite3", "\"" + fil + "\"") { UseShellExecute = false, RedirectStandardInput = true, RedirectStandardOutput = true };
+            using (Process p = Process.Start(start))
+            {
+                p.StandardInput.Write(sql);
+                p.StandardInput.Close();
+                string ut = p.StandardOutput.ReadToEnd();
+                p.WaitForExit();
+                return ut.Trim();
             }
         }
 

@@ -3,8 +3,8 @@ using System.Collections.Generic;
 using System.Linq;
 using System.Data.OleDb;
 using System.Data;
-using AlraVio.Utilities.Application;
-using AlraVio.Utilities.Extensions;
+using QuaneRen.Utilities.Application;
+using QuaneRen.Extensions;
 
 namespace AlraVio.Oppgj.Data
 {

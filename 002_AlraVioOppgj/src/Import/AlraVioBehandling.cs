@@ -27,7 +27,7 @@ namespace AlraVio.Oppgj.Import
         }
         internal Takster[] TakstKoder = new Takster[16];
 
-        internal bool IsEqual(AlraVio.Objects.Meldinger.Enkeltregning behandling)
+        internal bool IsEqual(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Enkeltregning behandling)
         {
             AlraVioBehandling EnkeltRegning = new AlraVioBehandling(behandling);
             if (EnkeltRegning.BehandlingsDato == this.BehandlingsDato
@@ -38,7 +38,7 @@ namespace AlraVio.Oppgj.Import
             }
             return false;
         }
-        internal AlraVioBehandling(AlraVio.Objects.Meldinger.Enkeltregning enkeltregning)
+        internal AlraVioBehandling(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Enkeltregning enkeltregning)
         {
             this.GUID = enkeltregning.Guid;
             this.BehandlingNr = enkeltregning.Behandling.BehandlingsNr;
@@ -60,7 +60,7 @@ namespace AlraVio.Oppgj.Import
 
             if (enkeltregning.Behandling.KodeEgenandel != null)
             {
-                if (enkeltregning.Behandling.KodeEgenandel.GetType() == typeof(AlraVio.Objects.Meldinger.CS)) {
+                if (enkeltregning.Behandling.KodeEgenandel.GetType() == typeof(QuaneRen.Common.Xsd.Messages.Behandlerkrav.CS)) {
                     if (enkeltregning.Behandling.KodeEgenandel.V == "F")
                         FriKort = true;
                     if (enkeltregning.Behandling.KodeEgenandel.V == "Y")
@@ -73,9 +73,9 @@ namespace AlraVio.Oppgj.Import
             int i1 = 0;
             if (enkeltregning.Behandling.Takst != null)
             {
-                foreach (AlraVio.Objects.Meldinger.Takst takst in enkeltregning.Behandling.Takst)
+                foreach (QuaneRen.Common.Xsd.Messages.Behandlerkrav.Takst takst in enkeltregning.Behandling.Takst)
                 {
-                    if (takst.GetType() == typeof(AlraVio.Objects.Meldinger.Takst))
+                    if (takst.GetType() == typeof(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Takst))
                     {
                         if (takst.Kode == "G")
                         {

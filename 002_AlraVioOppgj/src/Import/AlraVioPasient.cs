@@ -1,4 +1,4 @@
-using AlraVio.Utilities.Extensions;
+using QuaneRen.Extensions;
 using System;
 using System.Collections.Generic;
 
@@ -30,7 +30,7 @@ namespace AlraVio.Oppgj.Import
             serier.Clear();
         }
 
-        internal bool IsEqual(AlraVio.Objects.Meldinger.Patient patient)
+        internal bool IsEqual(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Patient patient)
         {
             AlraVioPasient Pasient = new AlraVioPasient(patient);
             if (Pasient.PasFornavn == this.PasFornavn
@@ -47,7 +47,7 @@ namespace AlraVio.Oppgj.Import
         }
         internal HashSet<AlraVioSerie> serier = new HashSet<AlraVioSerie>();
 
-        internal AlraVioPasient(AlraVio.Objects.Meldinger.Patient patient)
+        internal AlraVioPasient(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Patient patient)
         {
             string fornavn = patient.GivenName.Nz("");
             string mellomnavn = patient.MiddleName.Nz("");
@@ -69,24 +69,24 @@ namespace AlraVio.Oppgj.Import
                 DateTime.TryParse(patient.Item.ToString(), out FoDato);
                 this.Fødselsdato = FoDato;
             }
-            else if (patient.Item.GetType() == typeof(AlraVio.Objects.Meldinger.Ident))
+            else if (patient.Item.GetType() == typeof(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Ident))
             {
-                AlraVio.Objects.Meldinger.Ident Identifkator = (AlraVio.Objects.Meldinger.Ident)patient.Item;
+                QuaneRen.Common.Xsd.Messages.Behandlerkrav.Ident Identifkator = (QuaneRen.Common.Xsd.Messages.Behandlerkrav.Ident)patient.Item;
                 this.Identifikator = Identifkator.Id;
                 this.IdentifikatorType = Identifkator.TypeId.V;
-                if (AlraVio.Utilities.Validation.FNR.Validate(this.Identifikator, this.IdentifikatorType))
+                if (QuaneRen.Utilities.Validation.FNR.Validate(this.Identifikator, this.IdentifikatorType))
                 {
-                    this.Fødselsdato = AlraVio.Utilities.Validation.FNR.FDato;
+                    this.Fødselsdato = QuaneRen.Utilities.Validation.FNR.FDato;
                     this.Personnr = this.Identifikator.Right(5);
-                    if (AlraVio.Utilities.Validation.FNR.ErMann) { this.Kjønn = "M"; }
-                    else if (AlraVio.Utilities.Validation.FNR.ErKvinne) { this.Kjønn = "K"; }
+                    if (QuaneRen.Utilities.Validation.FNR.ErMann) { this.Kjønn = "M"; }
+                    else if (QuaneRen.Utilities.Validation.FNR.ErKvinne) { this.Kjønn = "K"; }
                     else { this.Kjønn = ""; }
                 }
             }
 
             if (this.Kjønn.IsNotSet() && patient.Sex != null)
             {
-                if (patient.Sex.GetType() == typeof(AlraVio.Objects.Meldinger.CS))
+                if (patient.Sex.GetType() == typeof(QuaneRen.Common.Xsd.Messages.Behandlerkrav.CS))
                 {
                     if (patient.Sex.V == "1") { this.Kjønn = "M"; }
                     else if (patient.Sex.V == "2") { this.Kjønn = "K"; }
@@ -97,7 +97,7 @@ namespace AlraVio.Oppgj.Import
             this.LandsKode = "NO";
             if (patient.Nationality != null)
             {
-                if (patient.Nationality.GetType() == typeof(AlraVio.Objects.Meldinger.CS))
+                if (patient.Nationality.GetType() == typeof(QuaneRen.Common.Xsd.Messages.Behandlerkrav.CS))
                 {
                     this.LandsKode= patient.Nationality.V;
                 }
@@ -106,7 +106,7 @@ namespace AlraVio.Oppgj.Import
             this.ArbeidsTakerINorge = "J";
             if (patient.ArbeidstagerNorge != null)
             {
-                if (patient.ArbeidstagerNorge.GetType() == typeof(AlraVio.Objects.Meldinger.CS))
+                if (patient.ArbeidstagerNorge.GetType() == typeof(QuaneRen.Common.Xsd.Messages.Behandlerkrav.CS))
                 {
                     this.ArbeidsTakerINorge = patient.ArbeidstagerNorge.V;
                 }
@@ -116,13 +116,13 @@ namespace AlraVio.Oppgj.Import
             this.GUIDnr = Guid.NewGuid().ToString();
         }
 
-        internal void AddEnkeltregning(AlraVio.Objects.Meldinger.Enkeltregning regning)
+        internal void AddEnkeltregning(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Enkeltregning regning)
         {
             AlraVioSerie Serie = this.FindSerie(regning);
             Serie.AddBehandling(regning);
         }
 
-        private AlraVioSerie FindSerie(AlraVio.Objects.Meldinger.Enkeltregning regning)
+        private AlraVioSerie FindSerie(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Enkeltregning regning)
         {
             foreach (AlraVioSerie serie in this.serier)
                 if (serie.IsEqual(regning))

@@ -1,6 +1,6 @@
 using System;
 using System.Collections.Generic;
-using AlraVio.Utilities.Extensions;
+using QuaneRen.Extensions;
 
 
 namespace AlraVio.Oppgj.Import
@@ -39,6 +39,8 @@ namespace AlraVio.Oppgj.Import
             LBehNr = 100;
             HBehNr = 0;
             BehNrbrukt = "";
+            this.Frikort = true;
+            this.Yrkesskade = true;
             foreach (AlraVioBehandling behandling in behandlinger)
             {
                 this.Frikort &= behandling.FriKort;
@@ -65,7 +67,7 @@ namespace AlraVio.Oppgj.Import
         }
 
 
-        internal bool IsEqual(AlraVio.Objects.Meldinger.Enkeltregning regning)
+        internal bool IsEqual(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Enkeltregning regning)
         {
             AlraVioSerie serie = new AlraVioSerie(regning);
             if (serie.HenvisningsDato == this.HenvisningsDato
@@ -85,11 +87,11 @@ namespace AlraVio.Oppgj.Import
         }
 
         internal HashSet<AlraVioBehandling> behandlinger = new HashSet<AlraVioBehandling>();
-        internal AlraVioSerie(AlraVio.Objects.Meldinger.Enkeltregning enkeltregning)
+        internal AlraVioSerie(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Enkeltregning enkeltregning)
         {
             this.tilsagnFraTrygdekontor = false;
             if (enkeltregning.Behandling.TilsagnTK != null)
-                if (enkeltregning.Behandling.TilsagnTK.GetType() == typeof(AlraVio.Objects.Meldinger.CS))
+                if (enkeltregning.Behandling.TilsagnTK.GetType() == typeof(QuaneRen.Common.Xsd.Messages.Behandlerkrav.CS))
                     if (enkeltregning.Behandling.TilsagnTK.V == "J")
                         this.tilsagnFraTrygdekontor = true;
 
@@ -101,7 +103,7 @@ namespace AlraVio.Oppgj.Import
             if (enkeltregning.Behandling.Diagnose != null)
             {
                 int i = 0;
-                foreach (AlraVio.Objects.Meldinger.CV ICD in enkeltregning.Behandling.Diagnose)
+                foreach (QuaneRen.Common.Xsd.Messages.Behandlerkrav.CV ICD in enkeltregning.Behandling.Diagnose)
                 {
                     i++;
                     switch (i)
@@ -122,7 +124,7 @@ namespace AlraVio.Oppgj.Import
             if (enkeltregning.Behandling.HenvisningsDiagnose != null)
             {
                 int i = 0;
-                foreach (AlraVio.Objects.Meldinger.CV ICD in enkeltregning.Behandling.HenvisningsDiagnose)
+                foreach (QuaneRen.Common.Xsd.Messages.Behandlerkrav.CV ICD in enkeltregning.Behandling.HenvisningsDiagnose)
                 {
                     i++;
                     switch (i)
@@ -140,12 +142,12 @@ namespace AlraVio.Oppgj.Import
 
         }
 
-        internal void AddBehandling(AlraVio.Objects.Meldinger.Enkeltregning regning)
+        internal void AddBehandling(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Enkeltregning regning)
         {
             this.FinnBehandling(regning);
         }
 
-        internal AlraVioBehandling FinnBehandling(AlraVio.Objects.Meldinger.Enkeltregning regning)
+        internal AlraVioBehandling FinnBehandling(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Enkeltregning regning)
         {
             foreach (AlraVioBehandling behandling in this.behandlinger)
                 if (behandling.IsEqual(regning))

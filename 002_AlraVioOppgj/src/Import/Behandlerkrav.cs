@@ -1,5 +1,5 @@
-using AlraVio.Objects.Convert;
-using AlraVio.Utilities.Extensions;
+using QuaneRen.Common.Convert;
+using QuaneRen.Extensions;
 using System;
 using System.Collections.Generic;
 
@@ -66,7 +66,7 @@ namespace AlraVio.Oppgj.Import {
 
         internal void Execute(string filNavn)      // fila som skal leses her og no
         {
-            AlraVio.Objects.Meldinger.BehandlerKrav BehandlerKravObj = AlraVio.Objects.Convert.BehandlerKrav.GetBehandlerKravObject(filNavn);
+            QuaneRen.Common.Xsd.Messages.Behandlerkrav.BehandlerKrav BehandlerKravObj = QuaneRen.Common.Convert.BehandlerKrav.GetBehandlerKravObject(filNavn);
             if (BehandlerKravObj == null)
             {
                 FireFeil("Behandlerkrav ikke funnet i fil.");
@@ -75,7 +75,7 @@ namespace AlraVio.Oppgj.Import {
             }
 
             RegningClass.Clear();
-            foreach (AlraVio.Objects.Meldinger.Enkeltregning regning in BehandlerKravObj.Enkeltregning)
+            foreach (QuaneRen.Common.Xsd.Messages.Behandlerkrav.Enkeltregning regning in BehandlerKravObj.Enkeltregning)
             {
                 RegningClass.AddEnkeltregning(regning);
             }
@@ -102,7 +102,7 @@ namespace AlraVio.Oppgj.Import {
                 pasienter.Clear();
             }
 
-            private static AlraVioPasient FindPasient(AlraVio.Objects.Meldinger.Patient pasient)
+            private static AlraVioPasient FindPasient(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Patient pasient)
             {
                 foreach (AlraVioPasient eksisterende in pasienter)
                     if (eksisterende.IsEqual(pasient))
@@ -112,7 +112,7 @@ namespace AlraVio.Oppgj.Import {
                 return Pasient;
             }
 
-            internal static void AddEnkeltregning(AlraVio.Objects.Meldinger.Enkeltregning regning)
+            internal static void AddEnkeltregning(QuaneRen.Common.Xsd.Messages.Behandlerkrav.Enkeltregning regning)
             {
                 AlraVioPasient Pasient = FindPasient(regning.Patient);
                 Pasient.AddEnkeltregning(regning);

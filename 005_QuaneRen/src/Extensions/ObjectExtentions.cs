@@ -3,7 +3,7 @@ using System.Runtime.Serialization;
 
 namespace QuaneRen.Extensions
 {
-    internal static class ObjectExtentions
+    public static class ObjectExtentions
     {
         public static T Clone<T>(this T source)
         {

@@ -5,7 +5,7 @@ using System.Text.RegularExpressions;
 
 namespace QuaneRen.Extensions
 {
-    internal static class StringExtensions
+    public static class StringExtensions
     {
         public static byte[] ToByteArray(this string hex)
         {

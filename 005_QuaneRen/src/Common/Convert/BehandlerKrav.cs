@@ -4,7 +4,7 @@ using System.Xml.Serialization;
 
 namespace QuaneRen.Common.Convert
 {
-    class BehandlerKrav
+    public class BehandlerKrav
     {
         // henter alt mellom <BehandlerKrav></BehandlerKrav> og returnerer som string
         public static string GetBehandlerKravString(string fil)

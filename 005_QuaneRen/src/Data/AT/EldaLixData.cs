@@ -360,8 +360,14 @@ namespace QuaneRen.Data.AT
             }
             finally
             {
-                builderPasient.Dispose();
-                builderSerie.Dispose();
+                if (builderPasient != null)
+                {
+                    builderPasient.Dispose();
+                }
+                if (builderSerie != null)
+                {
+                    builderSerie.Dispose();
+                }
             }
         }
 

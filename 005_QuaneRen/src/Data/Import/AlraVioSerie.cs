@@ -39,6 +39,8 @@ namespace QuaneRen.Data.Import
             LBehNr     = 100;
             HBehNr     = 0;
             BehNrbrukt = "";
+            Frikort    = true;
+            Yrkesskade = true;
             foreach( AlraVioBehandling behandling in behandlinger ) {
                 Frikort   &= behandling.FriKort;
                 Yrkesskade &= behandling.Yrkesskade;

@@ -4,7 +4,7 @@ using System.Runtime.InteropServices;
 
 namespace QuaneRen.Utilities.Application
 {
-    internal class Focus
+    public class Focus
     {
         /// <summary>
         /// Bruker Windows API for å flytte applikasjonen øverst i applikasjons bildet.

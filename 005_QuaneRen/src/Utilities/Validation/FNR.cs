@@ -2,7 +2,7 @@ using System;
 
 namespace QuaneRen.Utilities.Validation
 {
-    internal class FNR
+    public class FNR
     {
         #region Public Properties
 

@@ -10,7 +10,7 @@ namespace QuaneRen.Common.Xsd.Messages.Behandlerkrav {
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(AnonymousType=true, Namespace="http://www.kith.no/xmlstds/bkm/2006-12-20")]
     [System.Xml.Serialization.XmlRootAttribute(Namespace="http://www.kith.no/xmlstds/bkm/2006-12-20", IsNullable=false)]
-    internal class EEA {
+    public class EEA {
         
         private CS eOSDokField;
         
@@ -131,7 +131,7 @@ namespace QuaneRen.Common.Xsd.Messages.Behandlerkrav {
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(AnonymousType=true, Namespace="http://www.kith.no/xmlstds/bkm/2006-12-20")]
     [System.Xml.Serialization.XmlRootAttribute(Namespace="http://www.kith.no/xmlstds/bkm/2006-12-20", IsNullable=false)]
-    internal class Behandling {
+    public class Behandling {
         
         private CS kodeEgenandelField;
 
@@ -398,7 +398,7 @@ namespace QuaneRen.Common.Xsd.Messages.Behandlerkrav {
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(AnonymousType=true, Namespace="http://www.kith.no/xmlstds/bkm/2006-12-20")]
     [System.Xml.Serialization.XmlRootAttribute(Namespace="http://www.kith.no/xmlstds/bkm/2006-12-20", IsNullable=false)]
-    internal class Takst {
+    public class Takst {
         
         private MO verdiField;
         
@@ -443,7 +443,7 @@ namespace QuaneRen.Common.Xsd.Messages.Behandlerkrav {
     [System.Diagnostics.DebuggerStepThroughAttribute()]
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(AnonymousType=true, Namespace="http://www.kith.no/xmlstds/bkm/2006-12-20")]
-    internal class BehandlingSumKrav {
+    public class BehandlingSumKrav {
         
         private MO egenandelHonorarField;
         
@@ -477,7 +477,7 @@ namespace QuaneRen.Common.Xsd.Messages.Behandlerkrav {
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(AnonymousType=true, Namespace="http://www.kith.no/xmlstds/bkm/2006-12-20")]
     [System.Xml.Serialization.XmlRootAttribute(Namespace="http://www.kith.no/xmlstds/bkm/2006-12-20", IsNullable=false)]
-    internal class Krav {
+    public class Krav {
         
         private int antallRegningerField;
         
@@ -511,7 +511,7 @@ namespace QuaneRen.Common.Xsd.Messages.Behandlerkrav {
     [System.ComponentModel.DesignerCategoryAttribute("code")]
     [System.Xml.Serialization.XmlTypeAttribute(AnonymousType=true, Namespace="http://www.kith.no/xmlstds/bkm/2006-12-20")]
     [System.Xml.Serialization.XmlRootAttribute(Namespace="http://www.kith.no/xmlstds/bkm/2006-12-20", IsNullable=false)]
-    internal class Norakokode {
+    public class Norakokode {
         
         private MO verdiField;
         
