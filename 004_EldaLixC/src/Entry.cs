@@ -1,4 +1,4 @@
-using AlraVio.Utilities;
+using QuaneRen.Utilities;
 using EldaLixC.API;
 using EldaLixC.Models;
 using System;
@@ -383,7 +383,7 @@ namespace EldaLixC
 
             public string GiveSpecifiedAppTheFocus(int processID)
             {
-                return AlraVio.Utilities.Application.Focus.GiveSpecifiedAppTheFocus(processID);
+                return QuaneRen.Utilities.Application.Focus.GiveSpecifiedAppTheFocus(processID);
             }
         }
     }

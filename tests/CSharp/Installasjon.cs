@@ -51,6 +51,13 @@ namespace AlraVio.Tests
             }
         }
 
+        /// <summary>Runs statements in the Access stand-in of the folder, as the front end's VBA would.</summary>
+        internal string Access(params string[] setninger)
+        {
+            File.WriteAllText(Sti("EldaLix.mde"), string.Join("\n", setninger) + "\n");
+            return Kjor("MSACCESS.exe", Sti("EldaLix.mde"));
+        }
+
         /// <summary>A database file made from db/*.sql, as the README makes it.</summary>
         internal string NyDatabase(string fil, string skjema)
         {
@@ -84,6 +91,39 @@ namespace AlraVio.Tests
             string mappe = AppDomain.CurrentDomain.BaseDirectory;
             while (!File.Exists(Path.Combine(mappe, "AlraVio.sln"))) { mappe = Path.GetDirectoryName(mappe.TrimEnd('/')); }
             return Path.Combine(mappe, "bin");
+        }
+    }
+
+    /// <summary>A stand-in server from bin/ on a free port of 127.0.0.1, ended by its process id; it keeps what the server printed.</summary>
+    sealed class Tjener : IDisposable
+    {
+        internal readonly int Port;
+        private readonly Process prosess;
+        private readonly System.Text.StringBuilder utskrift = new System.Text.StringBuilder();
+
+        internal Tjener(string program, params string[] args)
+        {
+            var ledig = new System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0);
+            ledig.Start();
+            Port = ((System.Net.IPEndPoint)ledig.LocalEndpoint).Port;
+            ledig.Stop();
+            prosess = Process.Start(new ProcessStartInfo("mono", "\"" + Path.Combine(Installasjon.Bin, program) + "\" " + Port + " " + string.Join(" ", args))
+            {
+                UseShellExecute = false, RedirectStandardOutput = true
+            });
+            prosess.OutputDataReceived += (s, e) => { lock (utskrift) { utskrift.AppendLine(e.Data); } };
+            prosess.BeginOutputReadLine();
+            for (int i = 0; i < 100 && !Utskrift.Contains("lytter"); i++) { Thread.Sleep(100); }
+        }
+
+        internal string Adresse { get { return "http://127.0.0.1:" + Port; } }
+
+        internal string Utskrift { get { lock (utskrift) { return utskrift.ToString(); } } }
+
+        public void Dispose()
+        {
+            Process.GetProcessById(prosess.Id).Kill();
+            prosess.WaitForExit();
         }
     }
 

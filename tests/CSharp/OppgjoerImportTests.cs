@@ -57,13 +57,12 @@ namespace AlraVio.Tests
 
         private static string Importer(Installasjon inst, string klasse, string dataFil)
         {
-            File.WriteAllText(inst.Sti("EldaLix.mde"),
-              "Set imp = CreateObject(\"" + klasse + "\")\n" +
-              "imp.DataFile \"" + dataFil + "\"\n" +
-              "imp.SystemFile \"" + inst.Sti("grp.bak") + "\"\n" +
-              "imp.ImportBehandlerKrav 7, \"" + inst.Sti("krav.xml") + "\"\n" +
-              "Wait imp.OnFerdig 30\n");
-            return inst.Kjor("MSACCESS.exe", inst.Sti("EldaLix.mde"));
+            return inst.Access(
+              "Set imp = CreateObject(\"" + klasse + "\")",
+              "imp.DataFile \"" + dataFil + "\"",
+              "imp.SystemFile \"" + inst.Sti("grp.bak") + "\"",
+              "imp.ImportBehandlerKrav 7, \"" + inst.Sti("krav.xml") + "\"",
+              "Wait imp.OnFerdig 30");
         }
 
         [Theory]

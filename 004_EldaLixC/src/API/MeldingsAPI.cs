@@ -28,7 +28,7 @@ namespace EldaLixC.API
                     client.Headers[HttpRequestHeader.ContentType] = "application/json";
                     client.Headers[HttpRequestHeader.ContentEncoding] = "utf-8";
                     client.Encoding = Encoding.UTF8;
-                    AlraVio.Utilities.Json.Encode<EldaLixC.Models.Melding> en = new AlraVio.Utilities.Json.Encode<EldaLixC.Models.Melding>();
+                    QuaneRen.Utilities.Json.Encode<EldaLixC.Models.Melding> en = new QuaneRen.Utilities.Json.Encode<EldaLixC.Models.Melding>();
                     string jsonValue = en.ObjectToJson (melding);
                     json = client.UploadString(apiserver, jsonValue);
 

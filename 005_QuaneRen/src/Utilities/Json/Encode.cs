@@ -4,7 +4,7 @@ using System.Text;
 
 namespace QuaneRen.Utilities.Json
 {
-    internal class Encode<T>
+    public class Encode<T>
     {
         public string ObjectToJson(T obj)
         {
