@@ -405,12 +405,12 @@ namespace DrariMex
 
             public string GiveAppTheFocus(string processName)
             {
-                return AlraVio.Utilities.Application.Focus.GiveAppTheFocus(processName);
+                return QuaneRen.Utilities.Application.Focus.GiveAppTheFocus(processName);
             }
 
             public string GiveSpecifiedAppTheFocus(int processID)
             {
-                return AlraVio.Utilities.Application.Focus.GiveSpecifiedAppTheFocus(processID);
+                return QuaneRen.Utilities.Application.Focus.GiveSpecifiedAppTheFocus(processID);
             }
 
             #endregion

@@ -107,7 +107,7 @@ namespace AlraVio.Tests
             ledig.Start();
             Port = ((System.Net.IPEndPoint)ledig.LocalEndpoint).Port;
             ledig.Stop();
-            prosess = Process.Start(new ProcessStartInfo("mono", "\"" + Path.Combine(Installasjon.Bin, program) + "\" " + Port + " " + string.Join(" ", args))
+            prosess = Process.Start(new ProcessStartInfo("mono", "\"" + Path.Combine(Installasjon.Bin, program) + "\" " + Port + " " + string.Join(" ", Array.ConvertAll(args, a => "\"" + a + "\"")))
             {
                 UseShellExecute = false, RedirectStandardOutput = true
             });
