@@ -25,4 +25,11 @@ namespace QuaneRen
 
         string GetInvoice(string ID, string PayableAmount, string LineExtensionAmount);
     }
+
+    [Guid("60BB1B6F-4084-4B67-B8D2-4DE94BDEF9F1")]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    [ComVisible(true)]
+    public interface IEHFEvents
+    {
+    }
 }
