@@ -9,6 +9,9 @@
 //   Wait o.EventName [seconds]               waits until the object has raised that event (60 seconds at most)
 //   Shell "program args"                     starts a program, relative to the opened file's folder
 //   ' comment
+// Values are VBA literals ("text", numbers, True, False, Nothing), o.Property, o.Function(arg, ...), and
+// hWndAccessApp, the handle of the Access window (a window of this program) that the front end hands the parts
+// as the owner of their windows.
 // Every event of a created object is printed with its arguments.
 using System;
 using System.Collections;
@@ -73,6 +76,7 @@ namespace Access
         private readonly Dictionary<string, int> hendelser = new Dictionary<string, int>(StringComparer.OrdinalIgnoreCase);
         private readonly Dictionary<string, int> ventet = new Dictionary<string, int>(StringComparer.OrdinalIgnoreCase);
         private List<Assembly> assemblies;
+        private Form accessVindu;
 
         internal Vba(string mappe)
         {
@@ -228,8 +232,7 @@ namespace Access
             foreach (MemberInfo medlem in Medlemmer(o.GetType()).Where(x => Lik(x.Name, navn)))
             {
                 PropertyInfo p = medlem as PropertyInfo;
-                if (p != null && argumenter.Length == 0) { return (p.GetValue(o, null)); }
-                MethodInfo metode = medlem as MethodInfo;
+                MethodInfo metode = p != null ? p.GetGetMethod() : medlem as MethodInfo;
                 if (metode == null) { continue; }
                 ParameterInfo[] parametere = metode.GetParameters();
                 if (parametere.Length < argumenter.Length || parametere.Skip(argumenter.Length).Any(x => !x.IsOptional)) { continue; }
@@ -262,6 +265,11 @@ namespace Access
             if (Lik(uttrykk, "True")) { return (true); }
             if (Lik(uttrykk, "False")) { return (false); }
             if (Lik(uttrykk, "Nothing")) { return (null); }
+            if (Lik(uttrykk, "hWndAccessApp"))
+            {
+                if (accessVindu == null) { accessVindu = new Form { Text = "AlraVio Terapeut" }; }
+                return (accessVindu.Handle.ToInt32());
+            }
             if (long.TryParse(uttrykk, NumberStyles.Integer, CultureInfo.InvariantCulture, out heltall))
             {
                 return (heltall >= int.MinValue && heltall <= int.MaxValue ? (object)(int)heltall : heltall);

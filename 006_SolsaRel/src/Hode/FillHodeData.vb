@@ -31,6 +31,8 @@ Friend Class FillHodeData
             xml = writer.ToString()
         End Using
 
+        ' Mono writes xmlns:xsd before xmlns:xsi; this puts them in the order the Replace below looks for.
+        xml = xml.Replace("xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance""", "xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema""")
         '!PROBLEMET - Fjerne prefix. Dette er en bug i Microsoft .net
         xml = xml.Replace(
             "<MsgHead xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" xmlns=""http://www.kith.no/xmlstds/msghead/2006-05-24"">",

@@ -136,7 +136,8 @@ Namespace BehKrav.Signatur
 
             Dim store As Security.Cryptography.X509Certificates.X509Store = New Security.Cryptography.X509Certificates.X509Store(Security.Cryptography.X509Certificates.StoreName.My, Security.Cryptography.X509Certificates.StoreLocation.CurrentUser)
             store.Open(Security.Cryptography.X509Certificates.OpenFlags.OpenExistingOnly)
-            Dim certificates As Security.Cryptography.X509Certificates.X509Certificate2Collection = store.Certificates
+            ' A copy, since Mono's Close empties the collection Certificates handed out.
+            Dim certificates As New Security.Cryptography.X509Certificates.X509Certificate2Collection(store.Certificates)
             store.Close()
 
             ' The filters narrow in sequence, so when several are set a certificate must match all
