@@ -4,6 +4,8 @@ using System.IO;
 using Microsoft.CSharp;
 using Xunit;
 
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
+
 namespace AlraVio.Tests
 {
     public class EldaLixTests

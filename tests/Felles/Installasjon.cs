@@ -4,30 +4,34 @@ using System.IO;
 using System.Threading;
 using Xunit;
 
-[assembly: CollectionBehavior(DisableTestParallelization = true)]
-
 namespace AlraVio.Tests
 {
     /// <summary>A fresh install folder (with a space in its name, as on a customer's PC) holding copies of programs from bin/.</summary>
-    sealed class Installasjon : IDisposable
+    public sealed class Installasjon : IDisposable
     {
-        internal static readonly string Bin = FinnBin();
-        internal static readonly string Db = Path.Combine(Path.GetDirectoryName(Bin), "db");
+        public static readonly string Bin = FinnBin();
+        public static readonly string Db = Path.Combine(Path.GetDirectoryName(Bin), "db");
 
-        internal readonly string Rot = Path.Combine(Path.GetTempPath(), "alravio-" + Guid.NewGuid().ToString("N"));
-        internal readonly string Mappe;
+        public readonly string Rot = Path.Combine(Path.GetTempPath(), "alravio-" + Guid.NewGuid().ToString("N"));
+        public readonly string Mappe;
 
-        internal Installasjon(params string[] programmer)
+        /// <summary>With no programs named, the folder gets every assembly of bin/.</summary>
+        public Installasjon(params string[] programmer)
         {
             Mappe = Path.Combine(Rot, "AlraVio Terapeut");
             Directory.CreateDirectory(Mappe);
+            if (programmer.Length == 0)
+            {
+                programmer = Array.ConvertAll(Directory.GetFiles(Bin, "*.*"), Path.GetFileName);
+                programmer = Array.FindAll(programmer, p => p.EndsWith(".dll") || p.EndsWith(".exe"));
+            }
             foreach (string program in programmer) { File.Copy(Path.Combine(Bin, program), Path.Combine(Mappe, program)); }
         }
 
-        internal string Sti(string fil) { return Path.Combine(Mappe, fil); }
+        public string Sti(string fil) { return Path.Combine(Mappe, fil); }
 
         /// <summary>Starts a program of the folder under Mono, with its own registry (HOME and MONO_REGISTRY_PATH in the root).</summary>
-        internal Process Start(string program, params string[] args)
+        public Process Start(string program, params string[] args)
         {
             var start = new ProcessStartInfo("mono", "\"" + Sti(program) + "\" " + string.Join(" ", Array.ConvertAll(args, a => "\"" + a + "\"")))
             {
@@ -35,11 +39,12 @@ namespace AlraVio.Tests
             };
             start.EnvironmentVariables["HOME"] = Path.Combine(Rot, "home");
             start.EnvironmentVariables["MONO_REGISTRY_PATH"] = Path.Combine(Rot, "maskin");
+            start.EnvironmentVariables["PATH"] = Path.Combine(Path.GetDirectoryName(Bin), "stubs", "Windows") + ":" + Environment.GetEnvironmentVariable("PATH");
             return Process.Start(start);
         }
 
         /// <summary>Runs a program to its end and gives what it and the programs it started printed.</summary>
-        internal string Kjor(string program, params string[] args)
+        public string Kjor(string program, params string[] args)
         {
             using (Process p = Start(program, args))
             {
@@ -52,14 +57,14 @@ namespace AlraVio.Tests
         }
 
         /// <summary>Runs statements in the Access stand-in of the folder, as the front end's VBA would.</summary>
-        internal string Access(params string[] setninger)
+        public string Access(params string[] setninger)
         {
             File.WriteAllText(Sti("EldaLix.mde"), string.Join("\n", setninger) + "\n");
             return Kjor("MSACCESS.exe", Sti("EldaLix.mde"));
         }
 
         /// <summary>A database file made from db/*.sql, as the README makes it.</summary>
-        internal string NyDatabase(string fil, string skjema)
+        public string NyDatabase(string fil, string skjema)
         {
             string sti = Sti(fil);
             Directory.CreateDirectory(Path.GetDirectoryName(sti));
@@ -67,8 +72,21 @@ namespace AlraVio.Tests
             return sti;
         }
 
+        /// <summary>Runs a program of this machine with the folder's HOME and gives what it printed.</summary>
+        public string Verktoy(string program, string args)
+        {
+            var start = new ProcessStartInfo(program, args) { UseShellExecute = false, RedirectStandardOutput = true, RedirectStandardError = true, WorkingDirectory = Rot };
+            start.EnvironmentVariables["HOME"] = Path.Combine(Rot, "home");
+            using (Process p = Process.Start(start))
+            {
+                string ut = p.StandardOutput.ReadToEnd() + p.StandardError.ReadToEnd();
+                p.WaitForExit();
+                return ut;
+            }
+        }
+
         /// <summary>Runs SQL on a database file with sqlite3 and gives the rows, one a line, columns split by '|'.</summary>
-        internal static string Sql(string fil, string sql)
+        public static string Sql(string fil, string sql)
         {
             var start = new ProcessStartInfo("sqlite3", "\"" + fil + "\"") { UseShellExecute = false, RedirectStandardInput = true, RedirectStandardOutput = true };
             using (Process p = Process.Start(start))
@@ -95,13 +113,13 @@ namespace AlraVio.Tests
     }
 
     /// <summary>A stand-in server from bin/ on a free port of 127.0.0.1, ended by its process id; it keeps what the server printed.</summary>
-    sealed class Tjener : IDisposable
+    public sealed class Tjener : IDisposable
     {
-        internal readonly int Port;
+        public readonly int Port;
         private readonly Process prosess;
         private readonly System.Text.StringBuilder utskrift = new System.Text.StringBuilder();
 
-        internal Tjener(string program, params string[] args)
+        public Tjener(string program, params string[] args)
         {
             var ledig = new System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0);
             ledig.Start();
@@ -116,9 +134,9 @@ namespace AlraVio.Tests
             for (int i = 0; i < 100 && !Utskrift.Contains("lytter"); i++) { Thread.Sleep(100); }
         }
 
-        internal string Adresse { get { return "http://127.0.0.1:" + Port; } }
+        public string Adresse { get { return "http://127.0.0.1:" + Port; } }
 
-        internal string Utskrift { get { lock (utskrift) { return utskrift.ToString(); } } }
+        public string Utskrift { get { lock (utskrift) { return utskrift.ToString(); } } }
 
         public void Dispose()
         {
@@ -128,9 +146,9 @@ namespace AlraVio.Tests
     }
 
     /// <summary>A person at the X display (xdotool): finds a window, clicks and types.</summary>
-    static class Skjerm
+    public static class Skjerm
     {
-        internal static string FinnVindu(string tittel)
+        public static string FinnVindu(string tittel)
         {
             for (int i = 0; i < 300; i++)
             {
@@ -146,11 +164,11 @@ namespace AlraVio.Tests
             throw new Exception("No window " + tittel);
         }
 
-        internal static void Klikk(string vindu, int x, int y) { Xdotool("mousemove --window " + vindu + " " + x + " " + y + " click 1"); Thread.Sleep(300); }
+        public static void Klikk(string vindu, int x, int y) { Xdotool("mousemove --window " + vindu + " " + x + " " + y + " click 1"); Thread.Sleep(300); }
 
-        internal static void Skriv(string tekst) { Xdotool("type --delay 10 \"" + tekst + "\""); }
+        public static void Skriv(string tekst) { Xdotool("type --delay 10 \"" + tekst + "\""); }
 
-        internal static void Tast(string tast) { Xdotool("key " + tast); }
+        public static void Tast(string tast) { Xdotool("key " + tast); }
 
         private static string Xdotool(string args)
         {
