@@ -46,7 +46,24 @@ CREATE TABLE tbl_BehandlingsSerie (
   HDiagnoseKode3 TEXT,
   HDiagnoseBeskrivelse1 TEXT,
   HDiagnoseBeskrivelse2 TEXT,
-  HDiagnoseBeskrivelse3 TEXT
+  HDiagnoseBeskrivelse3 TEXT,
+  HenvistInstitusjonID INT,
+  HenvistFraID1 INT,
+  HenvistFraID2 INT,
+  SluttDato DATETIME,
+  [Sykemeldt før behandling] BYTE,
+  SykemeldtUnderBehandling INT,
+  SykemeldtEtterBehandling BYTE,
+  [Legens diagnose] TEXT,
+  DiagnoseGruppe1 TEXT,
+  DiagnoseGruppe2 TEXT,
+  DiagnoseGruppe3 TEXT,
+  SisteEpikriseDato DATETIME,
+  TidsbegrensetDato DATETIME,
+  ViktigeFunn TEXT,
+  SykemeldtFra DATETIME,
+  SykemeldtTil DATETIME,
+  Manuellterapi YESNO DEFAULT 0
 );
 
 CREATE TABLE tbl_Behandling (
@@ -191,7 +208,15 @@ CREATE TABLE tbl_Terapeuter (
   OrgNr TEXT,
   Skattekommune TEXT,
   FirmeSkattekommune TEXT,
-  hnr TEXT
+  hnr TEXT,
+  Bruker TEXT,
+  TrKontID INT,
+  FirmaTrKontID INT,
+  NAVID INT,
+  FirmaNAVID INT,
+  BehandlerBegrep TEXT,
+  NyNAVID TEXT,
+  NyFirmaNAVID TEXT
 );
 
 CREATE TABLE tbl_Pasienter_EOS (
@@ -203,4 +228,69 @@ CREATE TABLE tbl_Pasienter_EOS (
   EEAgyldighetFra DATETIME,
   EEAgyldighetTil DATETIME,
   EOSDok TEXT
+);
+
+CREATE TABLE tbl_Epikrise (
+  SerieID INT PRIMARY KEY,
+  AnamneseID INT,
+  SykehistorieID INT,
+  TerapeutID INT,
+  MsgId TEXT,
+  Status TEXT,
+  Status_presens TEXT,
+  Målsetting TEXT,
+  Behandlingsrapport TEXT,
+  StatusEtterBehandling TEXT,
+  Måloppfylling TEXT,
+  Merknad TEXT,
+  Anamnese TEXT,
+  Sykehistorie TEXT
+);
+
+CREATE TABLE [tbl_Epikrise Tiltaksplan] (
+  SerieID INT,
+  Tiltakskode TEXT
+);
+
+CREATE TABLE tbl_Pasienter_AnamneseJournal (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Dato DATETIME,
+  Notater TEXT
+);
+
+CREATE TABLE tbl_Pasienter_SykehistorieJournal (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Dato DATETIME,
+  Notater TEXT
+);
+
+CREATE TABLE tbl_Instillinger (
+  TerapeutID INT,
+  Nøkkel TEXT,
+  Verdi TEXT,
+  Verdi2 TEXT
+);
+
+CREATE TABLE tbl_Tiltak (
+  Kode TEXT PRIMARY KEY,
+  Tekst TEXT
+);
+
+CREATE TABLE tbl_Leger (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Navn TEXT,
+  her TEXT,
+  Hnr TEXT
+);
+
+CREATE TABLE tbl_Hurtigrapport (
+  SerieID INT PRIMARY KEY,
+  PasientID INT,
+  TerapeutID INT,
+  Fritekst TEXT,
+  Måloppfylling TEXT,
+  SistAjourført DATETIME,
+  MsgId TEXT,
+  Status TEXT,
+  MsgDescr TEXT
 );

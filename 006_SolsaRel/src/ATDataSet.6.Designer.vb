@@ -90,7 +90,7 @@ Partial Friend Class ATDataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class tbl_TerapeuterDataTable
+    Partial Class tbl_TerapeuterDataTable
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -474,7 +474,7 @@ Partial Friend Class ATDataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class tbl_BehandlingsSerieDataTable
+    Partial Class tbl_BehandlingsSerieDataTable
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
             Get
@@ -1135,7 +1135,7 @@ Partial Friend Class ATDataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    Partial Public Class tbl_BehandlingDataTable
+    Partial Class tbl_BehandlingDataTable
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -1974,7 +1974,7 @@ Partial Friend Class ATDataSet
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class tbl_BehandlingRow
+    Partial Class tbl_BehandlingRow
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)

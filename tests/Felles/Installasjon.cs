@@ -85,6 +85,18 @@ namespace AlraVio.Tests
             }
         }
 
+        /// <summary>A self-made certificate with its key in the user's "My" store of the folder's HOME, as Mono keeps it; gives the .cer file.</summary>
+        public string LagSertifikat()
+        {
+            string nokkel = Path.Combine(Rot, "nokkel");
+            Verktoy("openssl", "req -x509 -newkey rsa:2048 -nodes -days 30 -subj /CN=Terapeut -keyout " + nokkel + ".pem -out " + nokkel + ".crt");
+            Verktoy("openssl", "pkcs12 -export -in " + nokkel + ".crt -inkey " + nokkel + ".pem -out " + nokkel + ".pfx -passout pass:p -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1");
+            Verktoy("openssl", "x509 -in " + nokkel + ".crt -outform der -out " + nokkel + ".cer");
+            Verktoy("certmgr", "-importKey -c -p p My " + nokkel + ".pfx");
+            Verktoy("certmgr", "-add -c My " + nokkel + ".cer");
+            return nokkel + ".cer";
+        }
+
         /// <summary>Runs SQL on a database file with sqlite3 and gives the rows, one a line, columns split by '|'.</summary>
         public static string Sql(string fil, string sql)
         {

@@ -11,7 +11,7 @@ Public Class SolsaRelTests
 
     ''' <summary>One therapist, Kari (national ID) with two treatments in one series, Hans (birth date, German, EEA card)
     ''' with one, the three claim rows and a credit note.</summary>
-    Private Const Data As String = "
+    Friend Const Data As String = "
 INSERT INTO tbl_Terapeuter (ID, Navn, BankKontoNr, FirmaBankKontoNr, Oppgjørsvalg, PraksisType, PersonNummer) VALUES (1, 'Ola Terapeut', '1234.56.78901', '9999.88.77777', -1, 1, '15038012026');
 INSERT INTO tbl_Pasienter (ID, PasFornavn, PasEtternavn, Fødselsdato, Kjønn, LandsKode, IdentifikatorType, Identifikator) VALUES (1, 'Kari', 'Nordmann', '1980-03-15 00:00:00', 'K', 'NO', 'FNR', '15038012026');
 INSERT INTO tbl_Pasienter (ID, PasFornavn, PasEtternavn, Fødselsdato, Kjønn, LandsKode, ArbeidsTakerINorge) VALUES (2, 'Hans', 'Müller', '1970-05-01 00:00:00', 'M', 'DE', 'N');
@@ -47,13 +47,13 @@ INSERT INTO tbl_Behandling (ID, BehandlingsSerieID, PasientID, TerapeutID, Behan
                 "Print x.GetLastGUID"}
     End Function
 
-    Private Shared Function Melding(ut As String) As XmlDocument
+    Friend Shared Function Melding(ut As String) As XmlDocument
         Dim doc As New XmlDocument With {.PreserveWhitespace = True}
         doc.LoadXml(ut.Substring(ut.IndexOf("<MsgHead"), ut.IndexOf("</MsgHead>") + 10 - ut.IndexOf("<MsgHead")))
         Return doc
     End Function
 
-    Private Shared Function Navnerom(doc As XmlDocument) As XmlNamespaceManager
+    Friend Shared Function Navnerom(doc As XmlDocument) As XmlNamespaceManager
         Dim ns As New XmlNamespaceManager(doc.NameTable)
         ns.AddNamespace("m", "http://www.kith.no/xmlstds/msghead/2006-05-24")
         ns.AddNamespace("b", "http://www.kith.no/xmlstds/bkm/2006-12-20")
@@ -113,22 +113,20 @@ INSERT INTO tbl_Behandling (ID, BehandlingsSerieID, PasientID, TerapeutID, Behan
     <Fact>
     Public Sub TheSignedClaimVerifiesWithTheCertificate()
         Using inst = NyInstallasjon()
-            Dim nokkel = Path.Combine(inst.Rot, "nokkel")
-            inst.Verktoy("openssl", "req -x509 -newkey rsa:2048 -nodes -days 30 -subj /CN=Ola -keyout " & nokkel & ".pem -out " & nokkel & ".crt")
-            inst.Verktoy("openssl", "pkcs12 -export -in " & nokkel & ".crt -inkey " & nokkel & ".pem -out " & nokkel & ".pfx -passout pass:p -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1")
-            inst.Verktoy("openssl", "x509 -in " & nokkel & ".crt -outform der -out " & nokkel & ".cer")
-            inst.Verktoy("certmgr", "-importKey -c -p p My " & nokkel & ".pfx")
-            inst.Verktoy("certmgr", "-add -c My " & nokkel & ".cer")
+            Dim sertifikat = inst.LagSertifikat()
 
             Dim doc = Melding(inst.Access(Krav(inst, "x.GetSignedMessage("""", False, False, False)")))
             Dim ns = Navnerom(doc)
             Assert.Equal("FOM", doc.SelectSingleNode("//m:MsgInfo/m:Type/@V", ns).Value)
-            Dim signatur As New SignedXml(doc)
-            signatur.LoadXml(CType(doc.GetElementsByTagName("Signature", SignedXml.XmlDsigNamespaceUrl)(0), XmlElement))
-            Dim sertifikat As New System.Security.Cryptography.X509Certificates.X509Certificate2(nokkel & ".cer")
-            Assert.True(signatur.CheckSignature(sertifikat, True))
+            Assert.True(Signert(doc, sertifikat))
         End Using
     End Sub
+
+    Friend Shared Function Signert(doc As XmlDocument, sertifikat As String) As Boolean
+        Dim signatur As New SignedXml(doc)
+        signatur.LoadXml(CType(doc.GetElementsByTagName("Signature", SignedXml.XmlDsigNamespaceUrl)(0), XmlElement))
+        Return signatur.CheckSignature(New System.Security.Cryptography.X509Certificates.X509Certificate2(sertifikat), True)
+    End Function
 
     <Fact>
     Public Sub WithoutACertificateTheCodeSaysSoAndGivesNothing()

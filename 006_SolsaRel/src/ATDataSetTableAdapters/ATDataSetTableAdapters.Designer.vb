@@ -103,7 +103,7 @@ Namespace ATDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT * FROM tbl_Terapeuter WHERE (ID = ?)"
+            Me._commandCollection(0).CommandText = "SELECT ID, Navn, BankKontoNr, FirmaBankKontoNr, Oppgjørsvalg, PraksisType, Initialer, Adresse, Adresse2, Postnr, TelefonNummer, PersonNummer, Firmanavn, FirmaAdresse1, FirmaAdresse2, FirmaPostnr, FirmaTelefon, FirmaEmail, Tittel, FirmaFax, FirmaWWW, OrgNr, Skattekommune, FirmeSkattekommune, hnr FROM tbl_Terapeuter WHERE (ID = ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
@@ -223,7 +223,7 @@ Namespace ATDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT * FROM tbl_Pasienter WHERE (ID = ?)"
+            Me._commandCollection(0).CommandText = "SELECT ID, Fødselsdato, PasFornavn, PasEtternavn, Kjønn, LandsKode, ArbeidsTakerINorge, IdentifikatorType, Identifikator FROM tbl_Pasienter WHERE (ID = ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
@@ -343,7 +343,7 @@ Namespace ATDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT * FROM tbl_Pasienter_EOS WHERE (PasientID = ?)"
+            Me._commandCollection(0).CommandText = "SELECT PasientID, EEACardID, EEATrygdekontorNavn, EEATrygdekontorNr, EEAId, EEAgyldighetFra, EEAgyldighetTil, EOSDok FROM tbl_Pasienter_EOS WHERE (PasientID = ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("PasientID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "PasientID", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
@@ -463,7 +463,7 @@ Namespace ATDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT * FROM tbl_BehandlingsSerie WHERE (ID = ?)"
+            Me._commandCollection(0).CommandText = "SELECT ID, PasientRegisterID, HenvisningsDato, Yrkesskade, Fribehandling, DiagnoseKode1, DiagnoseKode2, DiagnoseKode3, Sykdomspungt, DatoFørsteOppgjør, FrikortDato, tilsagnFraTrygdekontor, SykdomsPKT, SykdomsBeskrivelse, frikortBoo, DiagnoseBeskrivelse1, DiagnoseBeskrivelse2, DiagnoseBeskrivelse3, RelatertBehandler, HDiagnoseKode1, HDiagnoseKode2, HDiagnoseKode3, HDiagnoseBeskrivelse1, HDiagnoseBeskrivelse2, HDiagnoseBeskrivelse3, Operasjonsdato FROM tbl_BehandlingsSerie WHERE (ID = ?)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub

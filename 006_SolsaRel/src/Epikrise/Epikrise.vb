@@ -13,8 +13,7 @@ Namespace Epikrise
 ''' These three GUIDs must stay identical to the constants below. Changing either set breaks COM
 ''' clients registered against the old identifiers.
 ''' </summary>
-<Guid("3BD1352A-0024-417C-94C5-ADDC6813A12D"), _
-    ComClass("3BD1352A-0024-417C-94C5-ADDC6813A12D", "C7BD32E0-6956-4952-BE75-AE55227ECE45", _
+<ComClass("3BD1352A-0024-417C-94C5-ADDC6813A12D", "C7BD32E0-6956-4952-BE75-AE55227ECE45", _
     "BE97F1B2-316E-41D2-BD3B-0B4FEECE6334")> _
 Public Class Epikrise
 
@@ -545,6 +544,8 @@ Public Class Epikrise
         Dim _writer As New StringWriter()
         _serializer.Serialize(_writer, _message)
         Dim _s As String = _writer.ToString
+        ' Mono writes xmlns:xsd before xmlns:xsi; this puts them in the order the Replace below looks for.
+        _s = _s.Replace("xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance""", "xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema""")
         'Må fjerne unødvendige namespace-navn
         _s = _s.Replace("<MsgHead xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" xmlns=""http://www.kith.no/xmlstds/msghead/2006-05-24"">", "<MsgHead xmlns=""http://www.kith.no/xmlstds/msghead/2006-05-24"" xmlns:kith=""http://www.kith.no/xmlstds"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema.xsd"" xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xsi:schemaLocation=""http://www.kith.no/xmlstds/msghead/2006-05-24 MsgHead-v1_2.xsd"">").Replace("UTF-16", "iso-8859-1").Replace("utf-16", "iso-8859-1")
         Return _s
@@ -565,7 +566,7 @@ Public Class Epikrise
     ''' </summary>
     Public WriteOnly Property SetDataFile() As String
         Set(ByVal Value As String)
-            SolsaRel.Felles.DataBaseFil = Value
+            Felles.DataBaseFil = Value
         End Set
     End Property
 

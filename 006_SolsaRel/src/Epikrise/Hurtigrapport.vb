@@ -96,10 +96,9 @@ Public Class Hurtigrapport
         Dim s As New XmlSerializer(_message.GetType())
         Dim writer As New StringWriter()
         s.Serialize(writer, _message)
-        ' The replacement matches only if the serializer writes the root attributes in exactly
-        ' this order and spelling. If it does not match, the default namespace declarations stay
-        ' and no schemaLocation is added.
-        SerializeHodeMelding = writer.ToString.Replace("<MsgHead xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" xmlns=""http://www.kith.no/xmlstds/msghead/2006-05-24"">", "<MsgHead xmlns=""http://www.kith.no/xmlstds/msghead/2006-05-24"" xmlns:kith=""http://www.kith.no/xmlstds"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema.xsd"" xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xsi:schemaLocation=""http://www.kith.no/xmlstds/msghead/2006-05-24 MsgHead-v1_2.xsd"">").Replace("UTF-16", "iso-8859-1").Replace("utf-16", "iso-8859-1")
+        ' The replacement matches only if the root attributes come in exactly this order and
+        ' spelling; Mono writes xmlns:xsd before xmlns:xsi, so the first Replace swaps them.
+        SerializeHodeMelding = writer.ToString.Replace("xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance""", "xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema""").Replace("<MsgHead xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" xmlns=""http://www.kith.no/xmlstds/msghead/2006-05-24"">", "<MsgHead xmlns=""http://www.kith.no/xmlstds/msghead/2006-05-24"" xmlns:kith=""http://www.kith.no/xmlstds"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema.xsd"" xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xsi:schemaLocation=""http://www.kith.no/xmlstds/msghead/2006-05-24 MsgHead-v1_2.xsd"">").Replace("UTF-16", "iso-8859-1").Replace("utf-16", "iso-8859-1")
     End Function
 
     ''' <summary>
