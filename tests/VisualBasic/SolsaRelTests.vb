@@ -69,7 +69,7 @@ INSERT INTO tbl_Behandling (ID, BehandlingsSerieID, PasientID, TerapeutID, Behan
             Assert.StartsWith("<MsgHead xmlns=""http://www.kith.no/xmlstds/msghead/2006-05-24"" xmlns:kith=""http://www.kith.no/xmlstds""", ut.Substring(ut.IndexOf("<MsgHead")))
             Assert.Equal("DFOM", doc.SelectSingleNode("//m:MsgInfo/m:Type/@V", ns).Value)
             Assert.Equal("HELFO", doc.SelectSingleNode("//m:Receiver/m:Organisation/m:OrganisationName", ns).InnerText)
-            Assert.Equal(doc.SelectSingleNode("//m:MsgId", ns).InnerText, ut.TrimEnd().Split(ChrW(10)).Last())
+            Assert.Contains("</MsgHead>" & ChrW(10) & doc.SelectSingleNode("//m:MsgId", ns).InnerText & ChrW(10), ut)
             Dim regninger = doc.SelectNodes("//b:BehandlerKrav/b:Enkeltregning", ns)
             Assert.Equal(4, regninger.Count)
             Assert.Equal("{aaaaaaaa-0000-0000-0000-000000000001}|2024-03-04T10:30:00|Nordmann|15038012026|L03,L86|A2a,F1,G",
