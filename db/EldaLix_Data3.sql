@@ -12,7 +12,14 @@ CREATE TABLE tbl_Pasienter (
   GUIDnr TEXT,
   Personnr TEXT,
   LandsKode TEXT DEFAULT 'NO',
-  ArbeidsTakerINorge TEXT DEFAULT 'J'
+  ArbeidsTakerINorge TEXT DEFAULT 'J',
+  Adresse TEXT,
+  Adresse2 TEXT,
+  PostnrID TEXT,
+  TlfJobb TEXT,
+  Telefon TEXT,
+  Mobil TEXT,
+  email TEXT
 );
 
 CREATE TABLE tbl_BehandlingsSerie (
@@ -293,4 +300,12 @@ CREATE TABLE tbl_Hurtigrapport (
   MsgId TEXT,
   Status TEXT,
   MsgDescr TEXT
+);
+
+CREATE TABLE tbl_ExorPrograms (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  PasientID INT,
+  ExorID TEXT,
+  ProgramName TEXT,
+  RegDate TEXT
 );

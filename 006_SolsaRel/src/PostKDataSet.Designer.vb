@@ -14,6 +14,8 @@ Partial Friend Class PostKDataSet
     
     Private tabletbl_Landskoder As tbl_LandskoderDataTable
     
+    Private tabletbl_Poststeder As tbl_PoststederDataTable
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
         MyBase.New
@@ -30,6 +32,13 @@ Partial Friend Class PostKDataSet
     End Property
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property tbl_Poststeder() As tbl_PoststederDataTable
+        Get
+            Return Me.tabletbl_Poststeder
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitClass()
         Me.DataSetName = "PostKDataSet"
         Me.Prefix = ""
@@ -37,6 +46,8 @@ Partial Friend Class PostKDataSet
         Me.EnforceConstraints = true
         Me.tabletbl_Landskoder = New tbl_LandskoderDataTable()
         MyBase.Tables.Add(Me.tabletbl_Landskoder)
+        Me.tabletbl_Poststeder = New tbl_PoststederDataTable()
+        MyBase.Tables.Add(Me.tabletbl_Poststeder)
     End Sub
     
     '''<summary>
@@ -255,5 +266,213 @@ Partial Friend Class PostKDataSet
         End Property
     End Class
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable()>  _
+    Partial Public Class tbl_PoststederDataTable
+        Inherits Global.System.Data.TypedTableBase(Of tbl_PoststederRow)
+        
+        Private columnPostnr As Global.System.Data.DataColumn
+        
+        Private columnPoststed As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tbl_Poststeder"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PostnrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPostnr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PoststedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPoststed
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As tbl_PoststederRow
+            Get
+                Return CType(Me.Rows(index),tbl_PoststederRow)
+            End Get
+        End Property
+        
+        Public Event tbl_PoststederRowChanging As tbl_PoststederRowChangeEventHandler
+        
+        Public Event tbl_PoststederRowChanged As tbl_PoststederRowChangeEventHandler
+        
+        Public Event tbl_PoststederRowDeleting As tbl_PoststederRowChangeEventHandler
+        
+        Public Event tbl_PoststederRowDeleted As tbl_PoststederRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub Addtbl_PoststederRow(ByVal row As tbl_PoststederRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindByPostnr(ByVal Postnr As String) As tbl_PoststederRow
+            Return CType(Me.Rows.Find(New Object() {Postnr}),tbl_PoststederRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As tbl_PoststederDataTable = CType(MyBase.Clone,tbl_PoststederDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New tbl_PoststederDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnPostnr = MyBase.Columns("Postnr")
+            Me.columnPoststed = MyBase.Columns("Poststed")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnPostnr = New Global.System.Data.DataColumn("Postnr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPostnr)
+            Me.columnPoststed = New Global.System.Data.DataColumn("Poststed", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPoststed)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPostnr}, true))
+            Me.columnPostnr.AllowDBNull = false
+            Me.columnPostnr.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Newtbl_PoststederRow() As tbl_PoststederRow
+            Return CType(Me.NewRow,tbl_PoststederRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tbl_PoststederRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tbl_PoststederRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent tbl_PoststederRowChanged(Me, New tbl_PoststederRowChangeEvent(CType(e.Row,tbl_PoststederRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent tbl_PoststederRowChanging(Me, New tbl_PoststederRowChangeEvent(CType(e.Row,tbl_PoststederRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent tbl_PoststederRowDeleted(Me, New tbl_PoststederRowChangeEvent(CType(e.Row,tbl_PoststederRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent tbl_PoststederRowDeleting(Me, New tbl_PoststederRowChangeEvent(CType(e.Row,tbl_PoststederRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Removetbl_PoststederRow(ByVal row As tbl_PoststederRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class tbl_PoststederRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tabletbl_Poststeder As tbl_PoststederDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletbl_Poststeder = CType(Me.Table,tbl_PoststederDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Poststed() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tabletbl_Poststeder.PoststedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Poststed' in table 'tbl_Poststeder' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tabletbl_Poststeder.PoststedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPoststedNull() As Boolean
+            Return Me.IsNull(Me.tabletbl_Poststeder.PoststedColumn)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    Public Class tbl_PoststederRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As tbl_PoststederRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As tbl_PoststederRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As tbl_PoststederRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
     Public Delegate Sub tbl_LandskoderRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_LandskoderRowChangeEvent)
+    
+    Public Delegate Sub tbl_PoststederRowChangeEventHandler(ByVal sender As Object, ByVal e As tbl_PoststederRowChangeEvent)
 End Class

@@ -30,6 +30,9 @@ namespace AlraVio.Tests
 
         public string Sti(string fil) { return Path.Combine(Mappe, fil); }
 
+        /// <summary>A folder put first on the PATH of the programs the folder starts.</summary>
+        public string Programsti { get; set; }
+
         /// <summary>Starts a program of the folder under Mono, with its own registry (HOME and MONO_REGISTRY_PATH in the root).</summary>
         public Process Start(string program, params string[] args)
         {
@@ -39,7 +42,7 @@ namespace AlraVio.Tests
             };
             start.EnvironmentVariables["HOME"] = Path.Combine(Rot, "home");
             start.EnvironmentVariables["MONO_REGISTRY_PATH"] = Path.Combine(Rot, "maskin");
-            start.EnvironmentVariables["PATH"] = Path.Combine(Path.GetDirectoryName(Bin), "stubs", "Windows") + ":" + Environment.GetEnvironmentVariable("PATH");
+            start.EnvironmentVariables["PATH"] = (Programsti == null ? "" : Programsti + ":") + Path.Combine(Path.GetDirectoryName(Bin), "stubs", "Windows") + ":" + Environment.GetEnvironmentVariable("PATH");
             return Process.Start(start);
         }
 
@@ -177,6 +180,14 @@ namespace AlraVio.Tests
         }
 
         public static void Klikk(string vindu, int x, int y) { Xdotool("mousemove --window " + vindu + " " + x + " " + y + " click 1"); Thread.Sleep(300); }
+
+        /// <summary>Clicks a point given in the form's designed size; the window may be scaled to its font.</summary>
+        public static void Klikk(string vindu, int x, int y, int designBredde)
+        {
+            string bredde = System.Text.RegularExpressions.Regex.Match(Xdotool("getwindowgeometry " + vindu), @"Geometry: (\d+)x").Groups[1].Value;
+            double skala = double.Parse(bredde) / designBredde;
+            Klikk(vindu, (int)(x * skala), (int)(y * skala));
+        }
 
         public static void Skriv(string tekst) { Xdotool("type --delay 10 \"" + tekst + "\""); }
 

@@ -124,7 +124,6 @@ Partial Class Customers
         '
         Me.TblPasienterBindingSource.DataMember = "tbl_Pasienter"
         Me.TblPasienterBindingSource.DataSource = Me.AlraVioDataSet
-        Me.TblPasienterBindingSource.Sort = "Navn"
         '
         'AlraVioDataSet
         '
@@ -208,9 +207,6 @@ Partial Class Customers
         '
         'TblPasientertblExorProgramsBindingSource
         '
-        Me.TblPasientertblExorProgramsBindingSource.DataMember = "tbl_Pasienter_tbl_ExorPrograms"
-        Me.TblPasientertblExorProgramsBindingSource.DataSource = Me.TblPasienterBindingSource
-        Me.TblPasientertblExorProgramsBindingSource.Sort = "RegDate DESC"
         '
         'StatusStrip1
         '
@@ -266,6 +262,12 @@ Partial Class Customers
         CType(Me.AlraVioDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ProgramsDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TblPasientertblExorProgramsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' The patients' sort order and the programs' binding to the selected patient come after EndInit: Mono's
+        ' BindingSource refuses a sort before its list is bound, and binds a relation of another BindingSource only
+        ' outside EndInit. The programs' sort order is set in Customers_Load, once a patient is there.
+        Me.TblPasienterBindingSource.Sort = "Navn"
+        Me.TblPasientertblExorProgramsBindingSource.DataMember = "tbl_Pasienter_tbl_ExorPrograms"
+        Me.TblPasientertblExorProgramsBindingSource.DataSource = Me.TblPasienterBindingSource
         Me.StatusStrip1.ResumeLayout(False)
         Me.StatusStrip1.PerformLayout()
         CType(Me.FileSystemWatcher1, System.ComponentModel.ISupportInitialize).EndInit()

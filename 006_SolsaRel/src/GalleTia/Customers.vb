@@ -215,12 +215,12 @@ Partial Friend Class Customers
     Private Function GetPostplace(ByVal _postNumber As String) As String
         Dim _ret As String = ""
         Try
-            Dim _ta As New PostkontorDataSetTableAdapters.tbl_PoststederTableAdapter
+            Dim _ta As New PostKDataSetTableAdapters.tbl_PoststederTableAdapter
             _ta.Connection.ConnectionString = _postConnString
-            Dim _pnr As PostkontorDataSet.tbl_PoststederDataTable
+            Dim _pnr As PostKDataSet.tbl_PoststederDataTable
             _pnr = _ta.GetDataByPostnr(_postNumber)
             If Not _pnr Is Nothing Then
-                For Each r As PostkontorDataSet.tbl_PoststederRow In _pnr
+                For Each r As PostKDataSet.tbl_PoststederRow In _pnr
                     If Not r.IsPoststedNull Then
                         _ret = r.Poststed
                     End If
@@ -375,6 +375,8 @@ Partial Friend Class Customers
     Private Sub Customers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.lblFramework.Text = "Framework: " & Environment.Version.ToString
         Me.lblVersjon.Text = "Versjon: " & My.Application.Info.Version.ToString
+        ' Mono's BindingSource has the related programs to sort only when a patient is selected.
+        If Me.TblPasienterBindingSource.Count > 0 Then Me.TblPasientertblExorProgramsBindingSource.Sort = "RegDate DESC"
     End Sub
 End Class
 End Namespace

@@ -29,6 +29,15 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
+        Friend ReadOnly Property Computer() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Computer"), System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
         Friend ReadOnly Property status_anim() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("status_anim"), System.Drawing.Bitmap)
