@@ -309,3 +309,34 @@ CREATE TABLE tbl_ExorPrograms (
   ProgramName TEXT,
   RegDate TEXT
 );
+
+CREATE TABLE [tbl_BehandlingsSerie Takstregister] (
+  Takstkode TEXT,
+  [Takst beskrivelse] TEXT,
+  HonorarTakst CURRENCY DEFAULT 0,
+  ReffusjonsTakst CURRENCY DEFAULT 0,
+  Tillegg CURRENCY DEFAULT 0,
+  Minutter SMALLINT DEFAULT 0,
+  Refusjon1 CURRENCY DEFAULT 0,
+  TakstHarEgenandel YESNO DEFAULT 0,
+  FraDato DATETIME,
+  IndBehFormGruppe INT DEFAULT 0,
+  Brukertype INT,
+  Ugyldig TEXT,
+  Gyldig TEXT,
+  Merknad TEXT,
+  Repitisjon SMALLINT DEFAULT 0,
+  SerieRepitisjon YESNO DEFAULT 0,
+  Krever TEXT,
+  FullBeskrivelse MEMO,
+  IkkeHelfo YESNO DEFAULT 0,
+  PRIMARY KEY (Takstkode, FraDato, Brukertype)
+);
+
+CREATE TABLE tbl_BehandlingsSerie_Takstregister_M (
+  Datogruppe DATETIME,
+  Brukergruppe INT,
+  MType TEXT,
+  Beskrivelse TEXT,
+  PRIMARY KEY (Datogruppe, Brukergruppe, MType)
+);

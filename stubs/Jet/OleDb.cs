@@ -8,7 +8,7 @@ namespace System.Data.OleDb
 {
     public enum OleDbType
     {
-        SmallInt = 2, Integer = 3, Date = 7, Boolean = 11, DBDate = 133, DBTimeStamp = 135, VarWChar = 202
+        SmallInt = 2, Integer = 3, Currency = 6, Date = 7, Boolean = 11, DBDate = 133, DBTimeStamp = 135, VarWChar = 202
     }
 
     public sealed class OleDbConnection : Jet.JetConnection

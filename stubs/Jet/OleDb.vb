@@ -8,6 +8,7 @@ Namespace Global.System.Data.OleDb
     Public Enum OleDbType
         SmallInt = 2
         [Integer] = 3
+        Currency = 6
         [Date] = 7
         [Boolean] = 11
         DBDate = 133
