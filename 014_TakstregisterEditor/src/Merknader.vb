@@ -120,7 +120,8 @@ Public Class Merknader
     End Sub
 
     ' Laster inn alle mulige merknadsgrupper i listen
-    Private Sub ToolStripContainer1_ContentPanel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripContainer1.ContentPanel.Load
+    ' On the form's Load: Mono never raises ToolStripContentPanel.Load.
+    Private Sub ToolStripContainer1_ContentPanel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fyller tabellen med data
         Dim IntBrufgruppedataID As Integer
         Dim DatedLaberDiagAndreDatoTom As Date
