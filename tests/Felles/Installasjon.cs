@@ -43,8 +43,13 @@ namespace AlraVio.Tests
             start.EnvironmentVariables["HOME"] = Path.Combine(Rot, "home");
             start.EnvironmentVariables["MONO_REGISTRY_PATH"] = Path.Combine(Rot, "maskin");
             start.EnvironmentVariables["PATH"] = (Programsti == null ? "" : Programsti + ":") + Path.Combine(Path.GetDirectoryName(Bin), "stubs", "Windows") + ":" + Environment.GetEnvironmentVariable("PATH");
-            return Process.Start(start);
+            Process prosess = Process.Start(start);
+            startet.Add(prosess.Id);
+            return prosess;
         }
+
+        /// <summary>The programs started from the folder; those still running are ended with it.</summary>
+        private readonly System.Collections.Generic.List<int> startet = new System.Collections.Generic.List<int>();
 
         /// <summary>Runs a program to its end and gives what it and the programs it started printed.</summary>
         public string Kjor(string program, params string[] args)
@@ -116,6 +121,10 @@ namespace AlraVio.Tests
 
         public void Dispose()
         {
+            foreach (int id in startet)
+            {
+                try { Process prosess = Process.GetProcessById(id); prosess.Kill(); prosess.WaitForExit(); } catch (ArgumentException) { } catch (InvalidOperationException) { }
+            }
             try { Directory.Delete(Rot, true); } catch (IOException) { }
         }
 

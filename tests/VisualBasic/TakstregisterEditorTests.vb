@@ -30,6 +30,43 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
         Threading.Thread.Sleep(1500)
     End Sub
 
+    ''' <summary>Picks entry nr (from 0) of the drop-down list whose arrow is at (x, 12) in the main window.</summary>
+    Private Shared Sub Velg(vindu As String, x As Integer, nr As Integer)
+        Skjerm.Klikk(vindu, x, 12)
+        Skjerm.Klikk(vindu, x - 69, 36 + 20 * nr)
+        Vent()
+    End Sub
+
+    ''' <summary>Types a new fee into the first row, in the column at x, and saves it with "Lagre endringer".</summary>
+    Private Shared Sub EndreHonorar(vindu As String, x As Integer, honorar As String)
+        ' Two clicks, apart so that they make no double-click: the first may only bring the focus back to the grid.
+        Skjerm.Klikk(vindu, x, 60)
+        Threading.Thread.Sleep(700)
+        Skjerm.Klikk(vindu, x, 60)
+        Skjerm.Skriv(honorar)
+        Skjerm.Tast("alt+l")
+        Vent()
+    End Sub
+
+    <Fact>
+    Public Sub TheCodesOfADateAndUserGroupShowAndAnEditIsSaved()
+        Dim data = ""
+        Using inst = NyInstallasjon(data), p = inst.Start("TakstregisterEditor.exe", "brukertype=1")
+            Dim vindu = Skjerm.FinnVindu("^Takstregister$")
+            Vent()
+            ' The latest date of group 1 shows first.
+            EndreHonorar(vindu, 420, "365")
+            Velg(vindu, 587, 1)
+            EndreHonorar(vindu, 420, "355")
+            Velg(vindu, 587, 0)
+            ' The user group list lies past the window's designed width.
+            Diagnostics.Process.Start("xdotool", "windowsize " & vindu & " 1000 403").WaitForExit()
+            Velg(vindu, 816, 1)
+            EndreHonorar(vindu, 560, "105")
+            Assert.Equal("A2a 2024-01-01 1 355 " & vbLf & "A2a 2024-07-01 1 365 " & vbLf & "B1 2024-07-01 2 105", Installasjon.Sql(data, Honorarer))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ANewCodeIsCheckedAndSavedForTheShownDate()
         Dim data = ""
@@ -53,7 +90,6 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
             Skjerm.Klikk(lagre, 5, 5)
             Vent()
             Assert.Equal("A3|Ny behandling|2024-07-01 00:00:00|1|0", Installasjon.Sql(data, "SELECT Takstkode, [Takst beskrivelse], FraDato, Brukertype, HonorarTakst FROM [tbl_BehandlingsSerie Takstregister] WHERE Takstkode = 'A3';"))
-            p.Kill()
         End Using
     End Sub
 
@@ -94,8 +130,57 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
             Skjerm.Klikk(Skjerm.FinnVindu("^Yes$"), 5, 5)
             Vent()
             Assert.Contains("A2a 2024-07-01 1 360 M1,M2", Installasjon.Sql(data, Honorarer))
-            p.Kill()
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub UnsavedChangesAreAskedForAndWithoutAUserGroupTheProgramEnds()
+        Dim data = ""
+        Using inst = NyInstallasjon(data)
+            Using p = inst.Start("TakstregisterEditor.exe", "brukertype=1")
+                Dim vindu = Skjerm.FinnVindu("^Takstregister$")
+                Vent()
+                Skjerm.Tast("Tab Tab")
+                Skjerm.Skriv("999")
+                Velg(vindu, 587, 1)
+                Skjerm.FinnVindu("^Lagre endringer\?$")
+                Skjerm.Tast("Return")
+                Vent()
+                Assert.Contains("A2a 2024-07-01 1 999", Installasjon.Sql(data, Honorarer))
+                End Using
+            ' Kjor fails when the program does not end by itself.
+            inst.Kjor("TakstregisterEditor.exe")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OnlyAChangedTableHasChangesToSave()
+        Dim tabell As New DataTable()
+        tabell.Columns.Add("Takst beskrivelse")
+        tabell.Rows.Add("Behandling")
+        tabell.AcceptChanges()
+        Assert.False(TakstregisterEditor.My.AlraVio.Data.HarDataTableEndringer(tabell))
+        tabell.Rows(0)("Takst beskrivelse") = "Lang behandling"
+        Assert.True(TakstregisterEditor.My.AlraVio.Data.HarDataTableEndringer(tabell))
+    End Sub
+
+    ''' <summary>The form keeps a code to 7 characters and a description to 50; a longer one that comes in is still refused.</summary>
+    <Fact>
+    Public Sub ACodeOrDescriptionTooLongIsRefusedBeforeAnythingIsWritten()
+        Dim flagg = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        For Each felt In {New With {.Kode = "A123456X", .Beskrivelse = "Behandling"}, New With {.Kode = "A3", .Beskrivelse = New String("b"c, 51)}}
+            Using skjema As New TakstregisterEditor.NyTakstkode()
+                CType(GetType(TakstregisterEditor.NyTakstkode).GetProperty("txtTakstkode", flagg).GetValue(skjema), System.Windows.Forms.Control).Text = felt.Kode
+                CType(GetType(TakstregisterEditor.NyTakstkode).GetProperty("txtBeskrivelse", flagg).GetValue(skjema), System.Windows.Forms.Control).Text = felt.Beskrivelse
+                Dim svar = Threading.Tasks.Task.Run(Sub()
+                                                       Skjerm.FinnVindu("^Feil i data$")
+                                                       Skjerm.Tast("Return")
+                                                   End Sub)
+                ' No data file exists here, so reaching the database would throw.
+                Assert.False(CBool(GetType(TakstregisterEditor.NyTakstkode).GetMethod("LagreEndringer", flagg).Invoke(skjema, Nothing)))
+                svar.Wait()
+            End Using
+        Next
     End Sub
 
 End Class
