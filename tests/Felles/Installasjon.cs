@@ -202,6 +202,26 @@ namespace AlraVio.Tests
 
         public static void Tast(string tast) { Xdotool("key " + tast); }
 
+        /// <summary>Asks a window to close, as a window manager's close button does (WM_DELETE_WINDOW); Xvfb runs none.</summary>
+        public static void Lukk(string vindu)
+        {
+            IntPtr skjerm = XOpenDisplay(null);
+            long[] hendelse = new long[24];
+            hendelse[0] = 33; // ClientMessage
+            hendelse[4] = long.Parse(vindu);
+            hendelse[5] = (long)XInternAtom(skjerm, "WM_PROTOCOLS", false);
+            hendelse[6] = 32;
+            hendelse[7] = (long)XInternAtom(skjerm, "WM_DELETE_WINDOW", false);
+            XSendEvent(skjerm, (IntPtr)long.Parse(vindu), false, IntPtr.Zero, hendelse);
+            XCloseDisplay(skjerm);
+            Thread.Sleep(500);
+        }
+
+        [System.Runtime.InteropServices.DllImport("libX11.so.6")] private static extern IntPtr XOpenDisplay(string navn);
+        [System.Runtime.InteropServices.DllImport("libX11.so.6")] private static extern IntPtr XInternAtom(IntPtr skjerm, string navn, bool bareOmFinnes);
+        [System.Runtime.InteropServices.DllImport("libX11.so.6")] private static extern int XSendEvent(IntPtr skjerm, IntPtr vindu, bool spre, IntPtr maske, long[] hendelse);
+        [System.Runtime.InteropServices.DllImport("libX11.so.6")] private static extern int XCloseDisplay(IntPtr skjerm);
+
         private static string Xdotool(string args)
         {
             using (Process p = Process.Start(new ProcessStartInfo("xdotool", args) { UseShellExecute = false, RedirectStandardOutput = true }))

@@ -37,13 +37,18 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
         Vent()
     End Sub
 
-    ''' <summary>Types a new fee into the first row, in the column at x, and saves it with "Lagre endringer".</summary>
-    Private Shared Sub EndreHonorar(vindu As String, x As Integer, honorar As String)
+    ''' <summary>Types a new fee into the first row, in the column at x.</summary>
+    Private Shared Sub SkrivHonorar(vindu As String, x As Integer, honorar As String)
         ' Two clicks, apart so that they make no double-click: the first may only bring the focus back to the grid.
         Skjerm.Klikk(vindu, x, 60)
         Threading.Thread.Sleep(700)
         Skjerm.Klikk(vindu, x, 60)
         Skjerm.Skriv(honorar)
+    End Sub
+
+    ''' <summary>Types a new fee into the first row and saves it with "Lagre endringer".</summary>
+    Private Shared Sub EndreHonorar(vindu As String, x As Integer, honorar As String)
+        SkrivHonorar(vindu, x, honorar)
         Skjerm.Tast("alt+l")
         Vent()
     End Sub
@@ -147,6 +152,13 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
                 Skjerm.Tast("Return")
                 Vent()
                 Assert.Contains("A2a 2024-07-01 1 999", Installasjon.Sql(data, Honorarer))
+                ' Closing asks too; "No" closes without saving.
+                SkrivHonorar(vindu, 420, "998")
+                Skjerm.Lukk(vindu)
+                Skjerm.FinnVindu("^Lagre endringer\?$")
+                Skjerm.Tast("Tab Return")
+                Assert.True(p.WaitForExit(10000))
+                Assert.DoesNotContain("998", Installasjon.Sql(data, Honorarer))
                 End Using
             ' Kjor fails when the program does not end by itself.
             inst.Kjor("TakstregisterEditor.exe")
