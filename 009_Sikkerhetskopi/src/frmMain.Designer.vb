@@ -585,7 +585,6 @@ Partial Class frmMain
         Me.BindingSource1.AllowNew = False
         Me.BindingSource1.DataMember = "PinneHistorikk"
         Me.BindingSource1.DataSource = Me.InstillingerDS1
-        Me.BindingSource1.Sort = "Dato DESC"
         '
         'InstillingerDS1
         '
@@ -631,6 +630,8 @@ Partial Class frmMain
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.InstillingerDS1, System.ComponentModel.ISupportInitialize).EndInit()
+        ' The history's sort order comes after EndInit: Mono's BindingSource refuses a sort before its list is bound.
+        Me.BindingSource1.Sort = "Dato DESC"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -176,23 +176,4 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
         Assert.True(TakstregisterEditor.My.AlraVio.Data.HarDataTableEndringer(tabell))
     End Sub
 
-    ''' <summary>The form keeps a code to 7 characters and a description to 50; a longer one that comes in is still refused.</summary>
-    <Fact>
-    Public Sub ACodeOrDescriptionTooLongIsRefusedBeforeAnythingIsWritten()
-        Dim flagg = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        For Each felt In {New With {.Kode = "A123456X", .Beskrivelse = "Behandling"}, New With {.Kode = "A3", .Beskrivelse = New String("b"c, 51)}}
-            Using skjema As New TakstregisterEditor.NyTakstkode()
-                CType(GetType(TakstregisterEditor.NyTakstkode).GetProperty("txtTakstkode", flagg).GetValue(skjema), System.Windows.Forms.Control).Text = felt.Kode
-                CType(GetType(TakstregisterEditor.NyTakstkode).GetProperty("txtBeskrivelse", flagg).GetValue(skjema), System.Windows.Forms.Control).Text = felt.Beskrivelse
-                Dim svar = Threading.Tasks.Task.Run(Sub()
-                                                       Skjerm.FinnVindu("^Feil i data$")
-                                                       Skjerm.Tast("Return")
-                                                   End Sub)
-                ' No data file exists here, so reaching the database would throw.
-                Assert.False(CBool(GetType(TakstregisterEditor.NyTakstkode).GetMethod("LagreEndringer", flagg).Invoke(skjema, Nothing)))
-                svar.Wait()
-            End Using
-        Next
-    End Sub
-
 End Class

@@ -1,0 +1,92 @@
+Imports System.IO
+Imports System.IO.Compression
+Imports AlraVio.Tests
+Imports Xunit
+
+Public Class SikkerhetskopiTests
+
+    ''' <summary>The backup program beside the settings file, which names a main data file with three more data files beside it.</summary>
+    Private Shared Function NyInstallasjon(ByRef data As String) As Installasjon
+        Dim inst As New Installasjon()
+        File.Copy(Path.Combine(Installasjon.Bin, "Sikkerhetskopi.exe.config"), inst.Sti("Sikkerhetskopi.exe.config"))
+        data = inst.NyDatabase("Data/EldaLix_Data3.mdb", "EldaLix_Data3.sql")
+        Dim instillinger = inst.NyDatabase("AlraVio Terapeut_Instillinger.mdb", "Instillinger.sql")
+        Installasjon.Sql(instillinger, "INSERT INTO tbl_DataBaseFil VALUES ('" & data & "');")
+        For Each fil In {"log.mde", "brev.mdb", "kasse.mdb"}
+            File.WriteAllText(inst.Sti("Data/" & fil), fil)
+        Next
+        Return inst
+    End Function
+
+    ''' <summary>Waits until the main window is up and the splash screen gone.</summary>
+    Private Shared Sub VentPaaVindu()
+        Skjerm.FinnVindu("^Sikkerhetskopiering og Gjenoppretting av data i AlraVio$")
+        Threading.Thread.Sleep(3000)
+    End Sub
+
+    ''' <summary>Clicks a button of the program and answers the message that follows with the button named.</summary>
+    Private Shared Sub Trykk(knapp As String, melding As String, svar As String)
+        Skjerm.Klikk(Skjerm.FinnVindu("^" & knapp & "$"), 5, 5)
+        Skjerm.FinnVindu("^" & melding & "$")
+        Skjerm.Klikk(Skjerm.FinnVindu("^" & svar & "$"), 5, 5)
+    End Sub
+
+    <Fact>
+    Public Sub BackupsGoIntoADateAndThenATimeFolderAndTheLastIsRestored()
+        Dim data = ""
+        Using inst = NyInstallasjon(data)
+            Dim dag = inst.Sti("Backup/" & DateTime.Now.ToString("ddMMyyyy"))
+            Using p = inst.Start("Sikkerhetskopi.exe")
+                VentPaaVindu()
+                Trykk("&Lag sikkerhetskopi", "Ferdig", "OK")
+                Assert.True(File.Exists(Path.Combine(dag, "atback.sik")))
+                Using arkiv = ZipFile.OpenRead(Path.Combine(dag, "atback.sik"))
+                    Assert.Equal({"EldaLix_Data3.mdb", "brev.mdb", "kasse.mdb", "log.mde"}, arkiv.Entries.Select(Function(e) e.FullName).OrderBy(Function(n) n, StringComparer.Ordinal))
+                End Using
+                ' The second backup of the day goes into a folder named by the time.
+                Trykk("&Lag sikkerhetskopi", "Ferdig", "OK")
+                Assert.Single(Directory.GetDirectories(dag), Function(d) File.Exists(Path.Combine(d, "atback.sik")))
+            End Using
+
+            File.WriteAllText(inst.Sti("Data/log.mde"), "endret")
+            Using p = inst.Start("Sikkerhetskopi.exe", "/gjenopprett")
+                VentPaaVindu()
+                Trykk("&Gjenopprett data", "Gjenopprette\?", "Yes")
+                Skjerm.FinnVindu("^Ferdig$")
+                Skjerm.Klikk(Skjerm.FinnVindu("^OK$"), 5, 5)
+            End Using
+            Assert.Equal("log.mde", File.ReadAllText(inst.Sti("Data/log.mde")))
+            Assert.Empty(Directory.GetFiles(inst.Sti("Data"), "*.bak"))
+            Dim ns As XNamespace = "http://tempuri.org/InstillingerDS.xsd"
+            Dim historikk = XDocument.Load(inst.Sti("Sikkerhetskopi.xml")).Root.Elements(ns + "PinneHistorikk").Select(Function(r) r.Element(ns + "Handling").Value)
+            Assert.Equal({"Sikkerhetskopiert", "Sikkerhetskopiert", "Gjenopprettet"}, historikk)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnArchiveWithAnUnexpectedFileIsRefusedAndTheDataStays()
+        Dim data = ""
+        Using inst = NyInstallasjon(data)
+            ' With no Backup.ini the restore path is Backup in the program's folder.
+            Directory.CreateDirectory(inst.Sti("Backup"))
+            Using arkiv = ZipFile.Open(inst.Sti("Backup/atback.sik"), ZipArchiveMode.Create)
+                Using skriver As New StreamWriter(arkiv.CreateEntry("log.mde").Open())
+                    skriver.Write("fra arkivet")
+                End Using
+                Using skriver As New StreamWriter(arkiv.CreateEntry("ukjent.exe").Open())
+                    skriver.Write("ukjent")
+                End Using
+            End Using
+            Using p = inst.Start("Sikkerhetskopi.exe", "/gjenopprett")
+                VentPaaVindu()
+                Trykk("&Gjenopprett data", "Gjenopprette\?", "Yes")
+                Skjerm.FinnVindu("^Avbrytes$")
+                Skjerm.Klikk(Skjerm.FinnVindu("^OK$"), 5, 5)
+                Skjerm.FinnVindu("^Ikke gjenopprettet$")
+            End Using
+            Assert.Equal("log.mde", File.ReadAllText(inst.Sti("Data/log.mde")))
+            Assert.Empty(Directory.GetFiles(inst.Sti("Data"), "*.bak"))
+        End Using
+    End Sub
+
+End Class
