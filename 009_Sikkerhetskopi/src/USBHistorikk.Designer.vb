@@ -66,7 +66,6 @@ Partial Class USBHistorikk
         Me.BindingSource1.AllowNew = False
         Me.BindingSource1.DataMember = "PinneHistorikk"
         Me.BindingSource1.DataSource = Me.InstillingerDS1
-        Me.BindingSource1.Sort = "Dato DESC"
         '
         'DataGridView1
         '
@@ -140,7 +139,6 @@ Partial Class USBHistorikk
         Me.InstillingBindingSource.AllowNew = False
         Me.InstillingBindingSource.DataMember = "PinneInstillinger"
         Me.InstillingBindingSource.DataSource = Me.InstillingerDS1
-        Me.InstillingBindingSource.Sort = "Beskrivelse"
         '
         'Label1
         '
@@ -318,6 +316,9 @@ Partial Class USBHistorikk
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.InstillingBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' The sort orders come after EndInit: Mono's BindingSource refuses a sort before its list is bound.
+        Me.BindingSource1.Sort = "Dato DESC"
+        Me.InstillingBindingSource.Sort = "Beskrivelse"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

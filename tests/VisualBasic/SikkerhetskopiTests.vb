@@ -89,4 +89,51 @@ Public Class SikkerhetskopiTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheSettingsAreSavedAndTheModeAndAboutBoxOpen()
+        Dim data = ""
+        Using inst = NyInstallasjon(data), p = inst.Start("Sikkerhetskopi.exe")
+            VentPaaVindu()
+            Dim vindu = Skjerm.FinnVindu("^Sikkerhetskopiering og Gjenoppretting av data i AlraVio$")
+            ' The toolbar: "Avansert", "Instillinger", "Om".
+            Skjerm.Klikk(vindu, 169, 13)
+            Dim instillinger = Skjerm.FinnVindu("^Instillinger$")
+            Skjerm.Klikk(instillinger, 134, 54, 498)
+            Skjerm.Skriv("Tirsdag")
+            Skjerm.Klikk(Skjerm.FinnVindu("^OK$"), 5, 5)
+            Threading.Thread.Sleep(1000)
+            Skjerm.Klikk(vindu, 239, 13)
+            Skjerm.Klikk(Skjerm.FinnVindu("^Om "), 5, 5)
+            Skjerm.Klikk(Skjerm.FinnVindu("^OK$"), 5, 5)
+            Skjerm.Klikk(vindu, 63, 13)
+            Threading.Thread.Sleep(1000)
+            Dim brukerInstillinger = File.ReadAllText(Directory.GetFiles(Path.Combine(inst.Rot, "home"), "user.config", SearchOption.AllDirectories).Single())
+            Assert.Contains("<value>Tirsdag</value>", brukerInstillinger)
+            Assert.Matches("ErAvansertModus""[^<]*>\s*<value>True", brukerInstillinger)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AStickWithBackupSettingsIsOfferedFirst()
+        Dim data = ""
+        Using inst = NyInstallasjon(data)
+            Dim pinne = Path.Combine(inst.Rot, "pinne")
+            Directory.CreateDirectory(Path.Combine(pinne, "AlraVio"))
+            File.WriteAllText(Path.Combine(pinne, "AlraVio", "Sikkerhetskopi.xml"), "<InstillingerDS xmlns=""http://tempuri.org/InstillingerDS.xsd""><PinneInstillinger><Maskinnavn>" &
+                              Environment.MachineName & "</Maskinnavn><Beskrivelse>Mandag</Beskrivelse><Backuplokasjon>AlraVio Backup</Backuplokasjon><Datobane>true</Datobane></PinneInstillinger></InstillingerDS>")
+            Environment.SetEnvironmentVariable("ALRAVIO_MINNEPINNER", pinne)
+            Try
+                Using p = inst.Start("Sikkerhetskopi.exe")
+                    Skjerm.FinnVindu("^Sikkerhetskopiering og gjenopprettings historikk for denne stasjonen$")
+                    ' The stick's backup folder, joined with a backslash.
+                    Skjerm.FinnVindu("^" & Text.RegularExpressions.Regex.Escape(pinne) & ".AlraVio Backup$")
+                    Skjerm.Klikk(Skjerm.FinnVindu("^Avbryt$"), 5, 5)
+                    VentPaaVindu()
+                End Using
+            Finally
+                Environment.SetEnvironmentVariable("ALRAVIO_MINNEPINNER", Nothing)
+            End Try
+        End Using
+    End Sub
+
 End Class
