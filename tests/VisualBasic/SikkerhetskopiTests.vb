@@ -90,6 +90,37 @@ Public Class SikkerhetskopiTests
     End Sub
 
     <Fact>
+    Public Sub AFailedExtractionPutsTheOldFilesBack()
+        Dim data = ""
+        Using inst = NyInstallasjon(data)
+            Directory.CreateDirectory(inst.Sti("Backup"))
+            Using arkiv = ZipFile.Open(inst.Sti("Backup/atback.sik"), ZipArchiveMode.Create)
+                For Each fil In {"brev.mdb", "log.mde"}
+                    Using skriver As New StreamWriter(arkiv.CreateEntry(fil).Open())
+                        skriver.Write("innhold fra arkivet: " & fil)
+                    End Using
+                Next
+            End Using
+            ' The second file's packed bytes are spoilt just after its name in the entry's header, so it can't be extracted.
+            Dim bytes = File.ReadAllBytes(inst.Sti("Backup/atback.sik"))
+            Dim start = Text.Encoding.ASCII.GetString(bytes).IndexOf("log.mde") + 7
+            For i = start + 2 To start + 6
+                bytes(i) = bytes(i) Xor CByte(&HFF)
+            Next
+            File.WriteAllBytes(inst.Sti("Backup/atback.sik"), bytes)
+            Using p = inst.Start("Sikkerhetskopi.exe", "/gjenopprett")
+                VentPaaVindu()
+                Trykk("&Gjenopprett data", "Gjenopprette\?", "Yes")
+                Skjerm.Klikk(Skjerm.FinnVindu("^OK$"), 5, 5)
+                Skjerm.FinnVindu("^Ikke gjenopprettet$")
+            End Using
+            Assert.Equal("brev.mdb", File.ReadAllText(inst.Sti("Data/brev.mdb")))
+            Assert.Equal("log.mde", File.ReadAllText(inst.Sti("Data/log.mde")))
+            Assert.Empty(Directory.GetFiles(inst.Sti("Data"), "*.bak"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheSettingsAreSavedAndTheModeAndAboutBoxOpen()
         Dim data = ""
         Using inst = NyInstallasjon(data), p = inst.Start("Sikkerhetskopi.exe")
