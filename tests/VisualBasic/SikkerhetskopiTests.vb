@@ -31,6 +31,33 @@ Public Class SikkerhetskopiTests
         Skjerm.Klikk(Skjerm.FinnVindu("^" & svar & "$"), 5, 5)
     End Sub
 
+    ''' <summary>An archive in the restore folder (Backup in the program's folder, with no Backup.ini) holding the files named.</summary>
+    Private Shared Sub LagArkiv(inst As Installasjon, ParamArray filer As String())
+        Directory.CreateDirectory(inst.Sti("Backup"))
+        Using arkiv = ZipFile.Open(inst.Sti("Backup/atback.sik"), ZipArchiveMode.Create)
+            For Each fil In filer
+                Using skriver As New StreamWriter(arkiv.CreateEntry(fil).Open())
+                    skriver.Write("innhold fra arkivet: " & fil)
+                End Using
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>A restore that stops with the message given (after its own OK) leaves the data files as they were.</summary>
+    Private Shared Sub GjenopprettingFeiler(inst As Installasjon, melding As String)
+        Using p = inst.Start("Sikkerhetskopi.exe", "/gjenopprett")
+            VentPaaVindu()
+            Trykk("&Gjenopprett data", "Gjenopprette\?", "Yes")
+            Skjerm.FinnVindu(melding)
+            Skjerm.Klikk(Skjerm.FinnVindu("^OK$"), 5, 5)
+            Skjerm.FinnVindu("^Ikke gjenopprettet$")
+        End Using
+        For Each fil In {"brev.mdb", "log.mde"}
+            Assert.Equal(fil, File.ReadAllText(inst.Sti("Data/" & fil)))
+        Next
+        Assert.Empty(Directory.GetFiles(inst.Sti("Data"), "*.bak"))
+    End Sub
+
     <Fact>
     Public Sub BackupsGoIntoADateAndThenATimeFolderAndTheLastIsRestored()
         Dim data = ""
@@ -64,28 +91,30 @@ Public Class SikkerhetskopiTests
     End Sub
 
     <Fact>
+    Public Sub WithoutNewFoldersASecondBackupOfTheDayAsksToOverwrite()
+        Dim data = ""
+        Using inst = NyInstallasjon(data), p = inst.Start("Sikkerhetskopi.exe")
+            Dim dag = inst.Sti("Backup/" & DateTime.Now.ToString("ddMMyyyy"))
+            VentPaaVindu()
+            Skjerm.Klikk(Skjerm.FinnVindu("^Sikkerhetskopiering og Gjenoppretting av data i AlraVio$"), 169, 13)
+            Skjerm.FinnVindu("^Instillinger$")
+            Skjerm.Klikk(Skjerm.FinnVindu("^Ved sikkerhetskopiering og det eksisterer"), 5, 5)
+            Skjerm.Klikk(Skjerm.FinnVindu("^OK$"), 5, 5)
+            Threading.Thread.Sleep(1000)
+            Trykk("&Lag sikkerhetskopi", "Ferdig", "OK")
+            Trykk("&Lag sikkerhetskopi", "Erstatte sikkerhetskopi\?", "Yes")
+            Skjerm.FinnVindu("^Ferdig$")
+            Assert.True(File.Exists(Path.Combine(dag, "atback.sik")))
+            Assert.Empty(Directory.GetDirectories(dag))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AnArchiveWithAnUnexpectedFileIsRefusedAndTheDataStays()
         Dim data = ""
         Using inst = NyInstallasjon(data)
-            ' With no Backup.ini the restore path is Backup in the program's folder.
-            Directory.CreateDirectory(inst.Sti("Backup"))
-            Using arkiv = ZipFile.Open(inst.Sti("Backup/atback.sik"), ZipArchiveMode.Create)
-                Using skriver As New StreamWriter(arkiv.CreateEntry("log.mde").Open())
-                    skriver.Write("fra arkivet")
-                End Using
-                Using skriver As New StreamWriter(arkiv.CreateEntry("ukjent.exe").Open())
-                    skriver.Write("ukjent")
-                End Using
-            End Using
-            Using p = inst.Start("Sikkerhetskopi.exe", "/gjenopprett")
-                VentPaaVindu()
-                Trykk("&Gjenopprett data", "Gjenopprette\?", "Yes")
-                Skjerm.FinnVindu("^Avbrytes$")
-                Skjerm.Klikk(Skjerm.FinnVindu("^OK$"), 5, 5)
-                Skjerm.FinnVindu("^Ikke gjenopprettet$")
-            End Using
-            Assert.Equal("log.mde", File.ReadAllText(inst.Sti("Data/log.mde")))
-            Assert.Empty(Directory.GetFiles(inst.Sti("Data"), "*.bak"))
+            LagArkiv(inst, "log.mde", "ukjent.exe")
+            GjenopprettingFeiler(inst, "^Avbrytes$")
         End Using
     End Sub
 
@@ -93,14 +122,7 @@ Public Class SikkerhetskopiTests
     Public Sub AFailedExtractionPutsTheOldFilesBack()
         Dim data = ""
         Using inst = NyInstallasjon(data)
-            Directory.CreateDirectory(inst.Sti("Backup"))
-            Using arkiv = ZipFile.Open(inst.Sti("Backup/atback.sik"), ZipArchiveMode.Create)
-                For Each fil In {"brev.mdb", "log.mde"}
-                    Using skriver As New StreamWriter(arkiv.CreateEntry(fil).Open())
-                        skriver.Write("innhold fra arkivet: " & fil)
-                    End Using
-                Next
-            End Using
+            LagArkiv(inst, "brev.mdb", "log.mde")
             ' The second file's packed bytes are spoilt just after its name in the entry's header, so it can't be extracted.
             Dim bytes = File.ReadAllBytes(inst.Sti("Backup/atback.sik"))
             Dim start = Text.Encoding.ASCII.GetString(bytes).IndexOf("log.mde") + 7
@@ -108,15 +130,8 @@ Public Class SikkerhetskopiTests
                 bytes(i) = bytes(i) Xor CByte(&HFF)
             Next
             File.WriteAllBytes(inst.Sti("Backup/atback.sik"), bytes)
-            Using p = inst.Start("Sikkerhetskopi.exe", "/gjenopprett")
-                VentPaaVindu()
-                Trykk("&Gjenopprett data", "Gjenopprette\?", "Yes")
-                Skjerm.Klikk(Skjerm.FinnVindu("^OK$"), 5, 5)
-                Skjerm.FinnVindu("^Ikke gjenopprettet$")
-            End Using
-            Assert.Equal("brev.mdb", File.ReadAllText(inst.Sti("Data/brev.mdb")))
-            Assert.Equal("log.mde", File.ReadAllText(inst.Sti("Data/log.mde")))
-            Assert.Empty(Directory.GetFiles(inst.Sti("Data"), "*.bak"))
+            ' DotNetZip's own message comes first.
+            GjenopprettingFeiler(inst, "^Sikkerhetskopi$")
         End Using
     End Sub
 
@@ -144,25 +159,42 @@ Public Class SikkerhetskopiTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A stick: a folder mounted so that Mono reports it as a drive (this needs root, as CI runs), named in
+    ''' ALRAVIO_MINNEPINNER, with backup settings for this machine.
+    ''' </summary>
     <Fact>
-    Public Sub AStickWithBackupSettingsIsOfferedFirst()
+    Public Sub AStickIsOfferedFirstAndABackupFromTheDriveListGoesOntoIt()
         Dim data = ""
         Using inst = NyInstallasjon(data)
             Dim pinne = Path.Combine(inst.Rot, "pinne")
-            Directory.CreateDirectory(Path.Combine(pinne, "AlraVio"))
-            File.WriteAllText(Path.Combine(pinne, "AlraVio", "Sikkerhetskopi.xml"), "<InstillingerDS xmlns=""http://tempuri.org/InstillingerDS.xsd""><PinneInstillinger><Maskinnavn>" &
-                              Environment.MachineName & "</Maskinnavn><Beskrivelse>Mandag</Beskrivelse><Backuplokasjon>AlraVio Backup</Backuplokasjon><Datobane>true</Datobane></PinneInstillinger></InstillingerDS>")
+            Directory.CreateDirectory(pinne)
+            inst.Verktoy("mount", "-t tmpfs /dev/alravio-pinne " & pinne)
             Environment.SetEnvironmentVariable("ALRAVIO_MINNEPINNER", pinne)
             Try
+                Directory.CreateDirectory(Path.Combine(pinne, "AlraVio"))
+                File.WriteAllText(Path.Combine(pinne, "AlraVio", "Sikkerhetskopi.xml"), "<InstillingerDS xmlns=""http://tempuri.org/InstillingerDS.xsd""><PinneInstillinger><Maskinnavn>" &
+                                  Environment.MachineName & "</Maskinnavn><Beskrivelse>Mandag</Beskrivelse><Backuplokasjon>AlraVio Backup</Backuplokasjon><Datobane>true</Datobane></PinneInstillinger></InstillingerDS>")
                 Using p = inst.Start("Sikkerhetskopi.exe")
                     Skjerm.FinnVindu("^Sikkerhetskopiering og gjenopprettings historikk for denne stasjonen$")
                     ' The stick's backup folder, joined with a backslash.
                     Skjerm.FinnVindu("^" & Text.RegularExpressions.Regex.Escape(pinne) & ".AlraVio Backup$")
                     Skjerm.Klikk(Skjerm.FinnVindu("^Avbryt$"), 5, 5)
                     VentPaaVindu()
+                    ' "Avansert" shows the drives: "Forrige instilling", "/" and the stick, third.
+                    Dim vindu = Skjerm.FinnVindu("^Sikkerhetskopiering og Gjenoppretting av data i AlraVio$")
+                    Skjerm.Klikk(vindu, 63, 13)
+                    Threading.Thread.Sleep(1000)
+                    Skjerm.Klikk(vindu, 27, 180)
+                    Threading.Thread.Sleep(1000)
+                    Trykk("&Lag sikkerhetskopi", "Ferdig", "OK")
+                    Threading.Thread.Sleep(1000)
                 End Using
+                Assert.True(File.Exists(Path.Combine(pinne, "AlraVio", "Backup", DateTime.Now.ToString("ddMMyyyy"), "atback.sik")))
+                Assert.Contains("<Handling>Sikkerhetskopiert</Handling>", File.ReadAllText(Path.Combine(pinne, "AlraVio", "Sikkerhetskopi.xml")))
             Finally
                 Environment.SetEnvironmentVariable("ALRAVIO_MINNEPINNER", Nothing)
+                inst.Verktoy("umount", pinne)
             End Try
         End Using
     End Sub
