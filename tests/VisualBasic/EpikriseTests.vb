@@ -102,7 +102,8 @@ INSERT INTO tbl_Hurtigrapport (SerieID, PasientID, TerapeutID, Fritekst, Målopp
     Public Sub AnIdWithNoPatientGivesNothing()
         Using inst = NyInstallasjon()
             Dim ut = Kjor(inst, "Epikrise", "Print e.HentEpikriseXML(99)")
-            Assert.EndsWith(".mde" & vbLf & vbLf, ut)
+            ' The printed value is an empty line right after the file line; Mono may add its own X warning after it.
+            Assert.Contains(".mde" & vbLf & vbLf, ut)
         End Using
     End Sub
 End Class
