@@ -91,10 +91,10 @@ Namespace Variabler
         ''' True when the drive holds settings; they are then the ones loaded and saved.
         ''' </summary>
         Public Shared Function EksistererInstillingsFil(ByVal _rot As String) As Boolean
-            Dim _katalog As String = SlaaSammedBaneOgFil(SlaaSammedBaneOgFil(_rot, "AlraVio"), "")
-            If Not File.Exists(_katalog & InstillingerFil) Then Return False
-            ArbeidsStasjon = SlaaSammedBaneOgFil(_rot, "")
-            ArbeidsKatalog = _katalog
+            Dim _stasjon As String = SlaaSammedBaneOgFil(_rot, "")
+            If Not File.Exists(_stasjon & "AlraVio\" & InstillingerFil) Then Return False
+            ArbeidsStasjon = _stasjon
+            ArbeidsKatalog = _stasjon & "AlraVio\"
             Return True
         End Function
 
