@@ -260,7 +260,7 @@ Public Class PasientRapport
 		'PasientRapport
 		'
 		Me.DataSource = Me.ObjectDataSource2
-		Me.Filters.AddRange(New Telerik.Reporting.Data.Filter() {New Telerik.Reporting.Data.Filter("Fields.B", Telerik.Reporting.Data.FilterOperator.Equal, "3"), New Telerik.Reporting.Data.Filter("Fields.B", Telerik.Reporting.Data.FilterOperator.Equal, "2"), New Telerik.Reporting.Data.Filter("Fields.B", Telerik.Reporting.Data.FilterOperator.Equal, "1")})
+		Me.Filters.AddRange(New Telerik.Reporting.Data.Filter() {New Telerik.Reporting.Data.Filter("Fields.B", Telerik.Reporting.Data.FilterOperator.GreaterOrEqual, "1"), New Telerik.Reporting.Data.Filter("Fields.B", Telerik.Reporting.Data.FilterOperator.LessOrEqual, "3")})
 		Me.Groups.AddRange(New Telerik.Reporting.Group() {Me.labelsGroup})
 		Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.labelsGroupHeader, Me.labelsGroupFooter, Me.pageHeader, Me.pageFooter, Me.reportHeader, Me.reportFooter, Me.detail})
 		Me.PageSettings.Landscape = False

@@ -1,6 +1,7 @@
 // Stand-in for Telerik WinControls, which no registry here serves: the controls and members the forms use, each on the
 // WinForms control it resembles, in Telerik's namespaces. RadGridView is a DataGridView that shows and edits the data
-// source of its MasterTemplate through the template's columns.
+// source of its MasterTemplate through the template's columns. RadSplitContainer lays its SplitPanels side by side (or
+// stacked) at their sizes, the last filling the rest; RadTreeView is a TreeView.
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
@@ -15,6 +16,8 @@ namespace Telerik.WinControls
     public class RootRadElement
     {
         public RadAutoSizeMode AutoSizeMode { get; set; }
+        public Size MinSize { get; set; }
+        public Color ForeColor { get; set; }
     }
 }
 
@@ -236,5 +239,84 @@ namespace Telerik.WinControls.UI
             AutoSizeColumnsMode = MasterTemplate.AutoSizeColumnsMode == GridViewAutoSizeColumnsMode.Fill ? DataGridViewAutoSizeColumnsMode.Fill : DataGridViewAutoSizeColumnsMode.None;
             DataSource = MasterTemplate.DataSource;
         }
+    }
+
+    public class SplitPanelSizeInfo
+    {
+        public SizeF AutoSizeScale { get; set; }
+        public Size SplitterCorrection { get; set; }
+    }
+
+    public class SplitPanel : Panel, ISupportInitialize
+    {
+        private readonly RootRadElement rootElement = new RootRadElement();
+        private readonly SplitPanelSizeInfo sizeInfo = new SplitPanelSizeInfo();
+
+        public RootRadElement RootElement { get { return rootElement; } }
+        public SplitPanelSizeInfo SizeInfo { get { return sizeInfo; } }
+
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
+    }
+
+    public class RadSplitContainer : Panel, ISupportInitialize
+    {
+        private const int Splitter = 3;
+        private readonly RootRadElement rootElement = new RootRadElement();
+
+        public RadSplitContainer() { Orientation = Orientation.Vertical; }
+
+        public RootRadElement RootElement { get { return rootElement; } }
+        public Orientation Orientation { get; set; }
+
+        protected override void OnLayout(LayoutEventArgs levent)
+        {
+            int fra = 0;
+            for (int i = 0; i < Controls.Count; i++)
+            {
+                Control panel = Controls[i];
+                bool sist = i == Controls.Count - 1;
+                if (Orientation == Orientation.Vertical) { panel.SetBounds(fra, 0, sist ? Math.Max(0, Width - fra) : panel.Width, Height); fra += panel.Width + Splitter; }
+                else { panel.SetBounds(0, fra, Width, sist ? Math.Max(0, Height - fra) : panel.Height); fra += panel.Height + Splitter; }
+            }
+            base.OnLayout(levent);
+        }
+
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { PerformLayout(); }
+    }
+
+    /// <summary>A tree node whose Expanded, set before it joins a tree, takes effect when the tree's EndInit runs.</summary>
+    public class RadTreeNode : TreeNode
+    {
+        private bool expanded;
+
+        public bool Expanded
+        {
+            get { return TreeView == null ? expanded : IsExpanded; }
+            set { expanded = value; if (TreeView != null) { if (value) { Expand(); } else { Collapse(); } } }
+        }
+
+        internal void UtvidSomSatt()
+        {
+            Expanded = expanded;
+            foreach (TreeNode barn in Nodes) { (barn as RadTreeNode)?.UtvidSomSatt(); }
+        }
+    }
+
+    public class RadTreeView : TreeView, ISupportInitialize
+    {
+        private readonly RootRadElement rootElement = new RootRadElement();
+
+        public RootRadElement RootElement { get { return rootElement; } }
+
+        public int TreeIndent
+        {
+            get { return Indent; }
+            set { Indent = value; }
+        }
+
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { foreach (TreeNode node in Nodes) { (node as RadTreeNode)?.UtvidSomSatt(); } }
     }
 }
