@@ -16,6 +16,7 @@ CREATE TABLE tbl_Pasienter (
   Adresse TEXT,
   Adresse2 TEXT,
   PostnrID TEXT,
+  KommuneNr TEXT,
   TlfJobb TEXT,
   Telefon TEXT,
   Mobil TEXT,
@@ -55,6 +56,7 @@ CREATE TABLE tbl_BehandlingsSerie (
   HDiagnoseBeskrivelse2 TEXT,
   HDiagnoseBeskrivelse3 TEXT,
   HenvistInstitusjonID INT,
+  avregnSTKvis YESNO DEFAULT 0,
   HenvistFraID1 INT,
   HenvistFraID2 INT,
   SluttDato DATETIME,
@@ -73,6 +75,12 @@ CREATE TABLE tbl_BehandlingsSerie (
   Manuellterapi YESNO DEFAULT 0
 );
 
+CREATE TABLE [tbl_BehandlingsSerie HenvisendeInstitusjon] (
+  ID INTEGER PRIMARY KEY AUTOINCREMENT,
+  Linje1 YESNO DEFAULT 0,
+  Linje2 YESNO DEFAULT 0
+);
+
 CREATE TABLE tbl_Behandling (
   ID INTEGER PRIMARY KEY AUTOINCREMENT,
   BehandlingsSerieID INT,
@@ -82,6 +90,7 @@ CREATE TABLE tbl_Behandling (
   BehandlingsDato DATETIME,
   BehandlingsKlokke DATETIME,
   Sted YESNO DEFAULT 0,
+  taDenneMed YESNO DEFAULT 0,
   TerapeutID INT,
   Kilometer SMALLINT,
   Reisetid SMALLINT,

@@ -12,10 +12,11 @@
 // Values are VBA literals ("text", numbers, True, False, Nothing), o.Property, o.Function(arg, ...), and
 // hWndAccessApp, the handle of the Access window (a window of this program) that the front end hands the parts
 // as the owner of their windows.
-// Every event of a created object is printed with its arguments.
+// Every event of a created object is printed with its arguments; a table is printed row by row.
 using System;
 using System.Collections;
 using System.Collections.Generic;
+using System.Data;
 using System.Diagnostics;
 using System.Globalization;
 using System.IO;
@@ -315,6 +316,7 @@ namespace Access
             if (verdi == null) { return ("Nothing"); }
             if (verdi is string) { return (siter ? "\"" + verdi + "\"" : (string)verdi); }
             if (verdi is bool) { return ((bool)verdi ? "True" : "False"); }
+            if (verdi is DataTable) { return (string.Join(Environment.NewLine, ((DataTable)verdi).Rows.Cast<DataRow>().Select(r => Tekst(r.ItemArray, siter)))); }
             if (verdi is IEnumerable) { return (string.Join(", ", ((IEnumerable)verdi).Cast<object>().Select(v => Tekst(v, siter)))); }
             return (verdi.ToString());
         }
