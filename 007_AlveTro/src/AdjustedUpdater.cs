@@ -13,7 +13,7 @@ namespace AlveTro
     static class Versjon
     {
 	   
-       const string getVersjonAPIAdress = "http://meldinger.example/api/versjon";
+       static string getVersjonAPIAdress { get { return AlveTro.Properties.Settings.Default.VersjonAdresse; } }
        
        internal static bool NyVersjonTilgjengelig()
         {

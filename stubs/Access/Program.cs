@@ -13,6 +13,8 @@
 // hWndAccessApp, the handle of the Access window (a window of this program) that the front end hands the parts
 // as the owner of their windows.
 // Every event of a created object is printed with its arguments; a table is printed row by row.
+// Under Mono a managed program shows to other programs as the runtime (mono-sgen); where its build has put a copy of
+// the runtime named MSACCESS beside it, the stand-in goes on in that copy, so that it shows under Access' process name.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -36,6 +38,7 @@ namespace Access
         [STAThread]
         static int Main(string[] args)
         {
+            KjorSomMsaccess(args);
             string fil = null;
             for (int i = 0; i < args.Length; i++)
             {
@@ -67,6 +70,19 @@ namespace Access
             }
             Environment.Exit(vba.Feil ? 1 : 0);
             return 0;
+        }
+
+        [DllImport("libc")] private static extern int execv(string sti, string[] argv);
+        [DllImport("libc")] private static extern IntPtr readlink(string sti, byte[] buffer, IntPtr storrelse);
+
+        private static void KjorSomMsaccess(string[] args)
+        {
+            string runtime = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MSACCESS");
+            if (Environment.OSVersion.Platform != PlatformID.Unix || !File.Exists(runtime)) { return; }
+            byte[] sti = new byte[4096];
+            int lengde = (int)readlink("/proc/self/exe", sti, (IntPtr)sti.Length);
+            if (lengde > 0 && Path.GetFileName(Encoding.UTF8.GetString(sti, 0, lengde)) == "MSACCESS") { return; }
+            execv(runtime, new[] { runtime, Assembly.GetExecutingAssembly().Location }.Concat(args).Concat(new string[] { null }).ToArray());
         }
     }
 

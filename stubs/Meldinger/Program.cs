@@ -4,6 +4,7 @@
 // Routes:
 //   POST /api/meldings/post   the message API: answers with the message it got
 //   GET  /api/versjon         the newest version of the program (the version given on the command line, as JSON)
+//   GET  /api/versjon/installasjon   that version's installer (a stand-in file naming the version)
 //   GET  /sms.php?id=&password=&to=&message=&schedule=   the older SMS gateway: plain text, "Auth failed" on wrong id/password
 //   POST /send/sms            the newer SMS gateway: JSON {username, password, to, message, schedule} in,
 //                             JSON {message-id, status, error-text} out, with an error text on wrong credentials
@@ -69,6 +70,11 @@ namespace Meldinger
             else if (foresporsel.HttpMethod == "GET" && sti == "/api/versjon")
             {
                 svar = "\"" + versjon + "\"";
+            }
+            else if (foresporsel.HttpMethod == "GET" && sti == "/api/versjon/installasjon")
+            {
+                type = "application/octet-stream";
+                svar = "AlraVio Terapeut " + versjon + ": installasjonsprogram (stand-in)";
             }
             else if (foresporsel.HttpMethod == "GET" && sti == "/sms.php")
             {

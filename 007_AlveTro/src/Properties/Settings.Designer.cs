@@ -48,5 +48,14 @@ namespace AlveTro.Properties {
                 this["Sjekk"] = value;
             }
         }
+        
+        [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
+        [global::System.Configuration.ApplicationScopedSettingAttribute()]
+        [global::System.Configuration.DefaultSettingValueAttribute("http://meldinger.example/api/versjon")]
+        public string VersjonAdresse {
+            get {
+                return ((string)(this["VersjonAdresse"]));
+            }
+        }
     }
 }
