@@ -123,7 +123,7 @@ namespace AlraVio.Tests
         {
             foreach (int id in startet)
             {
-                try { Process prosess = Process.GetProcessById(id); prosess.Kill(); prosess.WaitForExit(); } catch (ArgumentException) { } catch (InvalidOperationException) { }
+                try { Process prosess = Process.GetProcessById(id); prosess.Kill(); prosess.WaitForExit(); } catch (ArgumentException) { } catch (InvalidOperationException) { } catch (System.ComponentModel.Win32Exception) { }
             }
             try { Directory.Delete(Rot, true); } catch (IOException) { }
         }
