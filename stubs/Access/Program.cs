@@ -15,6 +15,8 @@
 // Every event of a created object is printed with its arguments; a table is printed row by row.
 // Under Mono a managed program shows to other programs as the runtime (mono-sgen); where its build has put a copy of
 // the runtime named MSACCESS beside it, the stand-in goes on in that copy, so that it shows under Access' process name.
+// Windows' COM runtime (ole32), which Mono asks for when a class is created by its CLSID, is loaded at the start from
+// the stand-in beside it (libole32.so, stubs/CdBurn), as Windows has it loaded in every program.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -39,6 +41,8 @@ namespace Access
         static int Main(string[] args)
         {
             KjorSomMsaccess(args);
+            string ole32 = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "libole32.so");
+            if (File.Exists(ole32)) { dlopen(ole32, 0x102); }
             string fil = null;
             for (int i = 0; i < args.Length; i++)
             {
@@ -72,6 +76,7 @@ namespace Access
             return 0;
         }
 
+        [DllImport("libdl.so.2")] private static extern IntPtr dlopen(string fil, int flagg);
         [DllImport("libc")] private static extern int execv(string sti, string[] argv);
         [DllImport("libc")] private static extern IntPtr readlink(string sti, byte[] buffer, IntPtr storrelse);
 

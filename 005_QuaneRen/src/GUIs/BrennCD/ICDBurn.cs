@@ -4,13 +4,15 @@ using System.Runtime.InteropServices;
 
 namespace QuaneRen.GUIs.BrennCD
 {
+    // The shell's ICDBurn (IID_ICDBurn), in its vtable order: GetRecorderDriveLetter, Burn, HasRecordableDrive.
+    [ComImport, Guid("3d73a659-e5d0-4d42-afc0-5121ba425c8d"), InterfaceType(ComInterfaceType.InterfaceIsIUnknown)]
     interface ICDBurn
     {
-        uint GetRecorderDriveLetter([MarshalAs(UnmanagedType.LPWStr)] string pszDrive, uint cch);
+        [PreserveSig] uint GetRecorderDriveLetter([MarshalAs(UnmanagedType.LPWStr)] string pszDrive, uint cch);
 
-        int SBBurn(IntPtr hWnd);
+        [PreserveSig] int SBBurn(IntPtr hWnd);
 
-        int SBRecordableDrivePresent(int iHasRecorder);
+        [PreserveSig] int SBRecordableDrivePresent(ref int iHasRecorder);
     }
 
     internal enum ImapiErrorValues : uint

@@ -20,7 +20,7 @@ namespace QuaneRen.GUIs.BrennCD {
         int nFolder, 
         int nToken, 
         int dwFlags, 
-        [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPTStr)] string lpszPath);
+        [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPWStr)] string lpszPath);
 
         public SBBurn() {
             if (!this.CreateInterface()) {
@@ -84,7 +84,7 @@ namespace QuaneRen.GUIs.BrennCD {
             int recavailable = 0;
             int result;
 
-            this.SBICDBurn.SBRecordableDrivePresent(recavailable);
+            this.SBICDBurn.SBRecordableDrivePresent(ref recavailable);
 
             result = Convert.ToInt32(recavailable);
 
@@ -93,7 +93,7 @@ namespace QuaneRen.GUIs.BrennCD {
 
         private string SBGetDriveLetter() {
             string retval;
-            retval = " ";
+            retval = "    ";
             uint result;
 
             if (!this.SBHasRecordableDrive) {
@@ -118,7 +118,7 @@ namespace QuaneRen.GUIs.BrennCD {
             if (osInfo.Platform != PlatformID.Win32NT & osInfo.Version.Major < 5 & osInfo.Version.Minor < 1) {
                 throw new System.Exception("Unsupported Operating System");
             } else {
-                if (SBBurn.SHGetFolderPath(0, SBTypes.CSIDL_CDBURN_AREA, 0, SBTypes.SHGFP_TYPE_CURRENT, retval)) {
+                if (!SBBurn.SHGetFolderPath(0, SBTypes.CSIDL_CDBURN_AREA, 0, SBTypes.SHGFP_TYPE_CURRENT, retval)) {
                     retval = retval.Trim();
                     retval = retval.Substring(0, retval.Length - 1);
                     this.SBStageFolder = retval + @"\";
@@ -126,5 +126,10 @@ namespace QuaneRen.GUIs.BrennCD {
             }
             return this.SBStageFolder;
         }
+    }
+
+    internal static class SBTypes {
+        internal const int CSIDL_CDBURN_AREA = 0x3B;
+        internal const int SHGFP_TYPE_CURRENT = 0;
     }
 }

@@ -121,7 +121,7 @@ Class SBBurn
             Throw New Exception("ICDBurn is nothing!")
         End If
 
-        Dim DriveLetter As String = " "
+        Dim DriveLetter As String = Space(4)
         Dim Status As UInteger = SBICDBurn.GetRecorderDriveLetter(DriveLetter, 4)
         If Status <> 0 Then
 
@@ -139,7 +139,7 @@ Class SBBurn
     <DllImport("shell32.dll", EntryPoint:="SHGetFolderPathW", CallingConvention:=CallingConvention.StdCall)> _
     Private Shared Function SHGetFolderPath(ByVal hWnd As Integer, ByVal nFolder As Integer, _
          ByVal nToken As Integer, ByVal dwFlags As Integer, _
-         <MarshalAs(UnmanagedType.LPTStr)> ByVal lpszPath As String) As Boolean
+         <MarshalAs(UnmanagedType.LPWStr)> ByVal lpszPath As String) As Boolean
     End Function
 
 
