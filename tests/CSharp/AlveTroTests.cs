@@ -39,7 +39,7 @@ namespace AlraVio.Tests
             /// <summary>Picks an item of the icon's menu: 0 Innstillinger, 1 Last ned siste versjon, 2 Fjernhjelp, 3 Steng MSACCESS, 4 Avslutt.</summary>
             public void Meny(int valg)
             {
-                using (Process klikk = Process.Start("xdotool", "mousemove 13 12 click 3")) { klikk.WaitForExit(); }
+                Skjerm.Xdotool("mousemove 13 12 click 3");
                 Thread.Sleep(1000);
                 Skjerm.Klikk(Skjerm.FinnVindu("^Menu PopUp$"), 40, new[] { 13, 32, 50, 76, 100 }[valg]);
                 Thread.Sleep(1000);

@@ -198,6 +198,9 @@ namespace AlraVio.Tests
             Klikk(vindu, (int)(x * skala), (int)(y * skala));
         }
 
+        /// <summary>Double-clicks a point of a window.</summary>
+        public static void DobbeltKlikk(string vindu, int x, int y) { Xdotool("mousemove --window " + vindu + " " + x + " " + y + " click --repeat 2 --delay 80 1"); }
+
         public static void Skriv(string tekst) { Xdotool("type --delay 10 \"" + tekst + "\""); }
 
         public static void Tast(string tast) { Xdotool("key " + tast); }
@@ -222,7 +225,8 @@ namespace AlraVio.Tests
         [System.Runtime.InteropServices.DllImport("libX11.so.6")] private static extern int XSendEvent(IntPtr skjerm, IntPtr vindu, bool spre, IntPtr maske, long[] hendelse);
         [System.Runtime.InteropServices.DllImport("libX11.so.6")] private static extern int XCloseDisplay(IntPtr skjerm);
 
-        private static string Xdotool(string args)
+        /// <summary>Runs xdotool with these arguments and gives what it printed.</summary>
+        public static string Xdotool(string args)
         {
             using (Process p = Process.Start(new ProcessStartInfo("xdotool", args) { UseShellExecute = false, RedirectStandardOutput = true }))
             {

@@ -26,17 +26,9 @@ Public Class LogEngineTests
         Return inst
     End Function
 
-    Private Shared Function Xdotool(args As String) As String
-        Using p = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim ut = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return ut
-        End Using
-    End Function
-
     ''' <summary>How many labels of the shown report read this (the viewer shows each text box as a window).</summary>
     Private Shared Function Antall(tekst As String) As Integer
-        Return Xdotool("search --name """ & tekst & """").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+        Return Skjerm.Xdotool("search --name """ & tekst & """").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
     End Function
 
     ''' <summary>Starts the viewer as the front end does and double-clicks the tree's row nr (from 0, the nodes expanded).</summary>
@@ -48,7 +40,7 @@ Public Class LogEngineTests
             Skjerm.Klikk(Skjerm.FinnVindu("^Pasient nr$"), 110, 6)
             Skjerm.Skriv(pasient)
         End If
-        Xdotool("mousemove --window " & tre & " 60 " & (10 + 16 * nr) & " click --repeat 2 --delay 80 1")
+        Skjerm.DobbeltKlikk(tre, 60, 10 + 16 * nr)
         Skjerm.FinnVindu("^Tidpunkt$")
     End Sub
 

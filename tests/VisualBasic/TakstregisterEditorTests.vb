@@ -65,7 +65,7 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
             EndreHonorar(vindu, 420, "355")
             Velg(vindu, 587, 0)
             ' The user group list lies past the window's designed width.
-            Diagnostics.Process.Start("xdotool", "windowsize " & vindu & " 1000 403").WaitForExit()
+            Skjerm.Xdotool("windowsize " & vindu & " 1000 403")
             Velg(vindu, 816, 1)
             EndreHonorar(vindu, 560, "105")
             Assert.Equal("A2a 2024-01-01 1 355 " & vbLf & "A2a 2024-07-01 1 365 " & vbLf & "B1 2024-07-01 2 105", Installasjon.Sql(data, Honorarer))
@@ -103,7 +103,7 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
         Dim data = ""
         Using inst = NyInstallasjon(data), p = inst.Start("TakstregisterEditor.exe", "brukertype=1")
             Dim vindu = Skjerm.FinnVindu("^Takstregister$")
-            Diagnostics.Process.Start("xdotool", "mousemove --window " & vindu & " 20 60 click --repeat 2 --delay 80 1").WaitForExit()
+            Skjerm.DobbeltKlikk(vindu, 20, 60)
             Skjerm.FinnVindu("^Rediger takstkode$")
             ' Tick both remark groups and describe them.
             Skjerm.Klikk(Skjerm.FinnVindu("^Vis\.\.\.$"), 5, 5)
