@@ -267,7 +267,6 @@ namespace Telerik.Reporting
                 data = metode.Invoke(metode.IsStatic ? null : Activator.CreateInstance(type), args);
             }
             if (data is IListSource) { data = ((IListSource)data).GetList(); }
-            if (data is DataTable) { data = ((DataTable)data).Rows; }
             foreach (object rad in (IEnumerable)data)
             {
                 if (Filters.All(f => f.Holds(Evaluer(f.Expression.StartsWith("=") ? f.Expression : "=" + f.Expression, rad)))) { rader.Add(rad); }
