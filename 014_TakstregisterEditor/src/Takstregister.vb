@@ -62,6 +62,9 @@ Public Class Takstregister
         ' Setting DataSource, DisplayMember, ValueMember or SelectedValue can each raise
         ' SelectedIndexChanged, and the handler clears the flag after one skip, so it is set again
         ' before each step. Load clears it afterwards in case no event came.
+        ' Mono: the hosted ComboBox has no BindingContext yet during Load, so it would bind only when
+        ' shown and lose SelectedValue; it takes the form's now, as on Windows.
+        ToolStripComboBoxBrukergruppe.ComboBox.BindingContext = Me.BindingContext
         _skippComboBrukerTypeEvent = True
         ToolStripComboBoxBrukergruppe.ComboBox.DataSource = GruppeDS.BrukerGrupperDT
         _skippComboBrukerTypeEvent = True
@@ -245,7 +248,7 @@ Public Class Takstregister
         _tidligereBrukerTypeIndex = ToolStripComboBoxBrukergruppe.SelectedIndex
         ' Updated before the fill because FillByFraDato filters on this setting.
         My.Settings.Brukertype = ToolStripComboBoxBrukergruppe.ComboBox.SelectedValue
-        HentInnTakstkoder()
+        HentInnDatoer()
     End Sub
 
     Private Sub RadGridView1_DoubleClick(sender As Object, e As EventArgs) Handles RadGridView1.DoubleClick

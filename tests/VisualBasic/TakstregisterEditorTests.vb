@@ -4,12 +4,14 @@ Imports Xunit
 
 Public Class TakstregisterEditorTests
 
-    ''' <summary>Codes for two dates of user group 1 and one of group 2, and two remark groups of the later date.</summary>
+    ''' <summary>Codes for two dates of user group 1 (two codes on the later) and two of group 2, and two remark groups of group 1's later date.</summary>
     Private Const Register As String = "
 INSERT INTO [tbl_BehandlingsSerie Takstregister] (Takstkode, [Takst beskrivelse], HonorarTakst, ReffusjonsTakst, Tillegg, Minutter, FraDato, IndBehFormGruppe, Brukertype, Ugyldig, Gyldig, Merknad, Repitisjon, SerieRepitisjon, Krever, FullBeskrivelse) VALUES
  ('A2a', 'Behandling', 350.5, 200.25, 0, 30, '2024-01-01 00:00:00', 1, 1, '', '', '', 0, -1, '', ''),
  ('A2a', 'Behandling', 360, 210, 0, 30, '2024-07-01 00:00:00', 1, 1, '', '', '', 0, -1, '', ''),
- ('B1', 'Gruppe to', 100, 50, 0, 30, '2024-07-01 00:00:00', 1, 2, '', '', '', 0, 0, '', '');
+ ('A2b', 'Lang behandling', 460, 310, 0, 45, '2024-07-01 00:00:00', 1, 1, '', '', '', 0, -1, '', ''),
+ ('B1', 'Gruppe to', 90, 40, 0, 30, '2024-01-01 00:00:00', 1, 2, '', '', '', 0, 0, '', ''),
+ ('B1', 'Gruppe to', 100, 50, 0, 30, '2024-04-01 00:00:00', 1, 2, '', '', '', 0, 0, '', '');
 INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 1, 'M1', 'Gjelder barn'), ('2024-07-01 00:00:00', 1, 'M2', 'Krever henvisning');"
 
     Private Const Honorarer As String = "SELECT Takstkode || ' ' || substr(FraDato, 1, 10) || ' ' || Brukertype || ' ' || HonorarTakst || ' ' || Merknad FROM [tbl_BehandlingsSerie Takstregister] ORDER BY Brukertype, FraDato, Takstkode;"
@@ -56,26 +58,28 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
     <Fact>
     Public Sub TheCodesOfADateAndUserGroupShowAndAnEditIsSaved()
         Dim data = ""
-        Using inst = NyInstallasjon(data), p = inst.Start("TakstregisterEditor.exe", "brukertype=1")
+        Using inst = NyInstallasjon(data), p = inst.Start("TakstregisterEditor.exe", "brukertype=2")
             Dim vindu = Skjerm.FinnVindu("^Takstregister$")
             Vent()
-            ' The latest date of group 1 shows first.
-            EndreHonorar(vindu, 420, "365")
-            Velg(vindu, 587, 1)
-            EndreHonorar(vindu, 420, "355")
-            Velg(vindu, 587, 0)
-            ' The user group list lies past the window's designed width.
+            ' The latest date of the group it starts with shows first.
+            EndreHonorar(vindu, 420, "105")
+            ' The user group list lies past the window's designed width. Each group lists its own dates, latest first.
             Skjerm.Xdotool("windowsize " & vindu & " 1000 403")
+            Velg(vindu, 816, 0)
+            EndreHonorar(vindu, 560, "365")
+            Velg(vindu, 587, 1)
+            EndreHonorar(vindu, 560, "355")
             Velg(vindu, 816, 1)
-            EndreHonorar(vindu, 560, "105")
-            Assert.Equal("A2a 2024-01-01 1 355 " & vbLf & "A2a 2024-07-01 1 365 " & vbLf & "B1 2024-07-01 2 105", Installasjon.Sql(data, Honorarer))
+            Velg(vindu, 587, 1)
+            EndreHonorar(vindu, 560, "95")
+            Assert.Equal("A2a 2024-01-01 1 355 " & vbLf & "A2a 2024-07-01 1 365 " & vbLf & "A2b 2024-07-01 1 460 " & vbLf & "B1 2024-01-01 2 95 " & vbLf & "B1 2024-04-01 2 105", Installasjon.Sql(data, Honorarer))
         End Using
     End Sub
 
     <Fact>
     Public Sub ANewCodeIsCheckedAndSavedForTheShownDate()
         Dim data = ""
-        Using inst = NyInstallasjon(data), p = inst.Start("TakstregisterEditor.exe", "brukertype=1")
+        Using inst = NyInstallasjon(data), p = inst.Start("TakstregisterEditor.exe", "brukertype=2")
             Skjerm.FinnVindu("^Takstregister$")
             Skjerm.Tast("alt+n")
             Skjerm.FinnVindu("^Registrer ny takstkode$")
@@ -94,7 +98,7 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
             Skjerm.Skriv("Ny behandling")
             Skjerm.Klikk(lagre, 5, 5)
             Vent()
-            Assert.Equal("A3|Ny behandling|2024-07-01 00:00:00|1|0", Installasjon.Sql(data, "SELECT Takstkode, [Takst beskrivelse], FraDato, Brukertype, HonorarTakst FROM [tbl_BehandlingsSerie Takstregister] WHERE Takstkode = 'A3';"))
+            Assert.Equal("A3|Ny behandling|2024-04-01 00:00:00|2|0", Installasjon.Sql(data, "SELECT Takstkode, [Takst beskrivelse], FraDato, Brukertype, HonorarTakst FROM [tbl_BehandlingsSerie Takstregister] WHERE Takstkode = 'A3';"))
         End Using
     End Sub
 
@@ -103,7 +107,8 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
         Dim data = ""
         Using inst = NyInstallasjon(data), p = inst.Start("TakstregisterEditor.exe", "brukertype=1")
             Dim vindu = Skjerm.FinnVindu("^Takstregister$")
-            Skjerm.DobbeltKlikk(vindu, 20, 60)
+            ' The row header of the second row, which is not the current one.
+            Skjerm.DobbeltKlikk(vindu, 20, 82)
             Skjerm.FinnVindu("^Rediger takstkode$")
             ' Tick both remark groups and describe them.
             Skjerm.Klikk(Skjerm.FinnVindu("^Vis\.\.\.$"), 5, 5)
@@ -122,7 +127,7 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
             Skjerm.FinnVindu("^Overskrive data\?$")
             Skjerm.Klikk(Skjerm.FinnVindu("^Yes$"), 5, 5)
             Vent()
-            Assert.Contains("A2a 2024-07-01 1 360 M1,M2", Installasjon.Sql(data, Honorarer))
+            Assert.Contains("A2b 2024-07-01 1 460 M1,M2", Installasjon.Sql(data, Honorarer))
             Assert.Equal("M1|Bare barn" & vbLf & "M2|Med henvisning", Installasjon.Sql(data, "SELECT MType, Beskrivelse FROM tbl_BehandlingsSerie_Takstregister_M ORDER BY MType;"))
 
             ' The groups come back ticked: saved again unchanged they stay chosen.
@@ -134,7 +139,7 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
             Skjerm.FinnVindu("^Overskrive data\?$")
             Skjerm.Klikk(Skjerm.FinnVindu("^Yes$"), 5, 5)
             Vent()
-            Assert.Contains("A2a 2024-07-01 1 360 M1,M2", Installasjon.Sql(data, Honorarer))
+            Assert.Contains("A2b 2024-07-01 1 460 M1,M2", Installasjon.Sql(data, Honorarer))
         End Using
     End Sub
 

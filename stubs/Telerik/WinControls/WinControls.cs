@@ -219,6 +219,17 @@ namespace Telerik.WinControls.UI
             return slutt;
         }
 
+        /// <summary>A click on a row header makes that row current, as in Telerik's grid (Mono's grid only selects it).</summary>
+        protected override void OnMouseClick(MouseEventArgs e)
+        {
+            HitTestInfo treff = HitTest(e.X, e.Y);
+            if (treff.Type == DataGridViewHitTestType.RowHeader)
+            {
+                foreach (DataGridViewColumn kolonne in Columns) { if (kolonne.Visible) { CurrentCell = Rows[treff.RowIndex].Cells[kolonne.Index]; break; } }
+            }
+            base.OnMouseClick(e);
+        }
+
         protected override void OnLeave(EventArgs e)
         {
             if (!CelleEndret()) { CancelEdit(); }
