@@ -95,6 +95,9 @@ namespace AlveTro
     class Kontroller : ApplicationContext
     {
         private Thread _thread;
+        // Mono: a balloon is a window of the thread that shows it, drawn and clicked only where a message loop runs
+        // (on Windows the shell draws it); Notify shows it on the thread that runs Application.Run.
+        private SynchronizationContext ui = new WindowsFormsSynchronizationContext();
 		private NotifyIcon notifyIcon = new NotifyIcon();
 		private Configuration configWindow = new Configuration();
 		private MessageWindow messageWindow = new MessageWindow();
@@ -137,7 +140,7 @@ namespace AlveTro
 
                             notifyIcon.BalloonTipText = "En ny versjon av AlraVio Terapeut ligger klar til nedlasting. Trykk her for å laste denne ned.";
                             notifyIcon.BalloonTipTitle = "AlraVio Terapeut versjon " + versjon + ".";
-                            notifyIcon.ShowBalloonTip(25000);
+                            ui.Post(delegate { notifyIcon.ShowBalloonTip(25000); }, null);
                         }
                     }
 

@@ -56,13 +56,14 @@ namespace AlraVio.Tests
         }
 
         [Fact]
-        public void TheCheckShowsABalloonWhenTheHostHasANewerVersion()
+        public void TheCheckShowsABalloonWhenTheHostHasANewerVersionAndItsClickOpensTheUpdateWindow()
         {
             using (new Skuff("5.17", "v5.16"))
             {
                 // The first check comes 30 seconds after the start.
                 Thread.Sleep(25000);
-                Skjerm.FinnVindu("^En ny versjon av AlraVio Terapeut ligger klar til nedlasting");
+                Skjerm.Klikk(Skjerm.FinnVindu("^En ny versjon av AlraVio Terapeut ligger klar til nedlasting"), 20, 20);
+                Skjerm.FinnVindu("^Siste versjon: 5.17$");
             }
         }
 
