@@ -51,6 +51,8 @@ Public Class USBHistorikk
 
         FiltrerEtterInstilling(Nothing, Nothing)
         BindingSource1.DataSource = USBInstillinger.DSTable
+        ' Mono drops a BindingSource's Sort when its DataSource is set again.
+        BindingSource1.Sort = "Dato DESC"
         ' An empty Tag means no located copy. Buttons read Tag, not Text, because Text may hold a
         ' placeholder message.
         lblSisteSkopiKatalog.Tag = ""

@@ -24,6 +24,13 @@ Public Class frmMain
         ' from this object.
         _konfiguarsjon.Programbane = Variabler.Maskin.GjeldendeKatalog
 
+        ' The local history is the one USBInstillinger keeps beside the program while no stick's settings are in use.
+        Variabler.USBInstillinger.LastInstillinger()
+        InstillingerDS1 = Variabler.USBInstillinger.DSTable
+        BindingSource1.DataSource = InstillingerDS1
+        ' Mono drops a BindingSource's Sort when its DataSource is set again, so it is set after each assignment.
+        BindingSource1.Sort = "Dato DESC"
+
         ' The USB flag is cleared only for the duration of hentKonfigurasjon and restored straight
         ' after, so the startup configuration is read with USB settings off while later code still
         ' sees the user's choice.
@@ -161,9 +168,11 @@ Public Class frmMain
                 Next
 
                 BindingSource1.DataSource = Variabler.USBInstillinger.PinneHistorikk
+                BindingSource1.Sort = "Dato DESC"
                 _Sikkerhetskopi = Variabler.USBInstillinger.ArbeidsKatalog & "Backup" & "\"
             Else
                 BindingSource1.DataSource = InstillingerDS1
+                BindingSource1.Sort = "Dato DESC"
                 BindingSource1.Filter = ""
 
                 ' On the program's own drive the backup goes under the program folder. Any other
@@ -194,6 +203,7 @@ Public Class frmMain
             txtGjenopprett.Text = My.Settings.SisteGjenopprettingsBane
             txtSikkerhetskopi.Text = My.Settings.SisteSikkerhetskopiBane
             BindingSource1.DataSource = InstillingerDS1
+            BindingSource1.Sort = "Dato DESC"
             BindingSource1.Filter = ""
         Else
             TabControl1.SelectedIndex = 0

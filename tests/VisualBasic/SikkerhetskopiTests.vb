@@ -76,8 +76,15 @@ Public Class SikkerhetskopiTests
             End Using
 
             File.WriteAllText(inst.Sti("Data/log.mde"), "endret")
-            Using p = inst.Start("Sikkerhetskopi.exe", "/gjenopprett")
+            Using p = inst.Start("Sikkerhetskopi.exe")
                 VentPaaVindu()
+                ' "Avansert", the program's own drive: its history, newest first; "velg" on the first row takes that backup.
+                Dim vindu = Skjerm.FinnVindu("^Sikkerhetskopiering og Gjenoppretting av data i AlraVio$")
+                Skjerm.Klikk(vindu, 63, 13)
+                Threading.Thread.Sleep(1000)
+                Skjerm.Klikk(vindu, 27, 123)
+                Threading.Thread.Sleep(1000)
+                Skjerm.Klikk(vindu, 720, 269)
                 Trykk("&Gjenopprett data", "Gjenopprette\?", "Yes")
                 Skjerm.FinnVindu("^Ferdig$")
                 Skjerm.Klikk(Skjerm.FinnVindu("^OK$"), 5, 5)
@@ -85,8 +92,9 @@ Public Class SikkerhetskopiTests
             Assert.Equal("log.mde", File.ReadAllText(inst.Sti("Data/log.mde")))
             Assert.Empty(Directory.GetFiles(inst.Sti("Data"), "*.bak"))
             Dim ns As XNamespace = "http://tempuri.org/InstillingerDS.xsd"
-            Dim historikk = XDocument.Load(inst.Sti("Sikkerhetskopi.xml")).Root.Elements(ns + "PinneHistorikk").Select(Function(r) r.Element(ns + "Handling").Value)
-            Assert.Equal({"Sikkerhetskopiert", "Sikkerhetskopiert", "Gjenopprettet"}, historikk)
+            Dim historikk = XDocument.Load(inst.Sti("Sikkerhetskopi.xml")).Root.Elements(ns + "PinneHistorikk")
+            Assert.Equal({"Sikkerhetskopiert", "Sikkerhetskopiert", "Gjenopprettet"}, historikk.Select(Function(r) r.Element(ns + "Handling").Value))
+            Assert.Equal(Directory.GetDirectories(dag).Single(), historikk.Last().Element(ns + "Lokasjon").Value.Replace("\", "/"))
         End Using
     End Sub
 
