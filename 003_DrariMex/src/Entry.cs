@@ -157,6 +157,12 @@ namespace DrariMex
             {
                 if (OnFeil != null) OnFeil(message, eksternId);
             }
+
+            /// <summary>Each call runs on its own thread: what it throws there reaches OnFeil, as the catch around its start intends.</summary>
+            private ThreadStart MedFeilHandtering(ThreadStart kall, string eksternId)
+            {
+                return delegate { try { kall(); } catch (Exception ex) { FireFeil(ex.Message, eksternId); } };
+            }
             #endregion
 
             #region Metoder i grensesnittet (Interface)
@@ -190,7 +196,7 @@ namespace DrariMex
                     _deleteSlot.InMessage = inMessage;
                     _deleteSlot.OnSlotDeleted += new DeleteSlot.SlotDeleted(FireSlotDeleted);
                     _deleteSlot.OnFeil += new DeleteSlot.Feil(FireFeil);
-                    Thread _thread = new Thread(new ThreadStart(_deleteSlot.ExecuteThread));
+                    Thread _thread = new Thread(MedFeilHandtering(_deleteSlot.ExecuteThread, eksternId));
                     _thread.Start();
                 }
                 catch (Exception ex)
@@ -211,7 +217,7 @@ namespace DrariMex
                     Resources _resources = new Resources(_co);
                     _resources.OnResourcesRecieved += new Resources.ResourcesRecieved(FireResourcesRecieved);
                     _resources.OnFeil += new Resources.Feil(FireFeil);
-                    Thread _thread = new Thread(new ThreadStart(_resources.ExecuteThread));
+                    Thread _thread = new Thread(MedFeilHandtering(_resources.ExecuteThread, ""));
                     _thread.Start();
                 }
                 catch (Exception ex)
@@ -234,7 +240,7 @@ namespace DrariMex
                     _newBookings.useResourceID = false;
                     _newBookings.OnNewBooking += new GetNewBookings.NewBooking(FireNewBooking);
                     _newBookings.OnFeil += new GetNewBookings.Feil(FireFeil);
-                    Thread _thread = new Thread(new ThreadStart(_newBookings.Execute));
+                    Thread _thread = new Thread(MedFeilHandtering(_newBookings.Execute, ""));
                     _thread.Start();
                 }
                 catch (Exception ex)
@@ -259,7 +265,7 @@ namespace DrariMex
                     _newBookings.useResourceID = false;
                     _newBookings.OnNewBooking += new GetNewBookings.NewBooking(FireNewBooking);
                     _newBookings.OnFeil += new GetNewBookings.Feil(FireFeil);
-                    Thread _thread = new Thread(new ThreadStart(_newBookings.Execute));
+                    Thread _thread = new Thread(MedFeilHandtering(_newBookings.Execute, ""));
                     _thread.Start();
                 }
                 catch (Exception ex)
@@ -285,7 +291,7 @@ namespace DrariMex
                     _newBookings.useResourceID = true;
                     _newBookings.OnNewBooking += new GetNewBookings.NewBooking(FireNewBooking);
                     _newBookings.OnFeil += new GetNewBookings.Feil(FireFeil);
-                    Thread _thread = new Thread(new ThreadStart(_newBookings.Execute));
+                    Thread _thread = new Thread(MedFeilHandtering(_newBookings.Execute, ""));
                     _thread.Start();
                 }
                 catch (Exception ex)
@@ -308,7 +314,7 @@ namespace DrariMex
                     _newCancellations.useResourceID = false;
                     _newCancellations.OnNewCancellation += new GetNewCancellations.NewCancellation(FireNewCancellation);
                     _newCancellations.OnFeil += new GetNewCancellations.Feil(FireFeil);
-                    Thread _thread = new Thread(new ThreadStart(_newCancellations.Execute));
+                    Thread _thread = new Thread(MedFeilHandtering(_newCancellations.Execute, ""));
                     _thread.Start();
                 }
                 catch (Exception ex)
@@ -333,7 +339,7 @@ namespace DrariMex
                     _newCancellations.useResourceID = false;
                     _newCancellations.OnNewCancellation += new GetNewCancellations.NewCancellation(FireNewCancellation);
                     _newCancellations.OnFeil += new GetNewCancellations.Feil(FireFeil);
-                    Thread _thread = new Thread(new ThreadStart(_newCancellations.Execute));
+                    Thread _thread = new Thread(MedFeilHandtering(_newCancellations.Execute, ""));
                     _thread.Start();
                 }
                 catch (Exception ex)
@@ -359,7 +365,7 @@ namespace DrariMex
                     _newCancellations.ResourceID = resourceId;
                     _newCancellations.OnNewCancellation += new GetNewCancellations.NewCancellation(FireNewCancellation);
                     _newCancellations.OnFeil += new GetNewCancellations.Feil(FireFeil);
-                    Thread _thread = new Thread(new ThreadStart(_newCancellations.Execute));
+                    Thread _thread = new Thread(MedFeilHandtering(_newCancellations.Execute, ""));
                     _thread.Start();
                 }
                 catch (Exception ex)
@@ -394,7 +400,7 @@ namespace DrariMex
                     _addSlot.EksternId = eksternId;
                     _addSlot.OnAddSlotSendt += new AddSlot.AddSlotSendt(FireAddSlotSendt);
                     _addSlot.OnFeil += new AddSlot.Feil(FireFeil);
-                    Thread _thread = new Thread(new ThreadStart(_addSlot.ExecuteThread));
+                    Thread _thread = new Thread(MedFeilHandtering(_addSlot.ExecuteThread, eksternId));
                     _thread.Start();
                 }
                 catch (Exception ex)

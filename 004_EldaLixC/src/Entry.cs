@@ -378,7 +378,7 @@ namespace EldaLixC
 
             public string GiveAppTheFocus(string processName)
             {
-                return "";
+                return QuaneRen.Utilities.Application.Focus.GiveAppTheFocus(processName);
             }
 
             public string GiveSpecifiedAppTheFocus(int processID)

@@ -99,13 +99,19 @@ namespace AlraVio.Tests
         }
 
         [Fact]
-        public void AResourceIdThatIsNoNumberGivesOnFeil()
+        public void AResourceIdThatIsNoNumberOrAnEmptyAddressGivesOnFeil()
         {
             using (var tjener = NyTjener())
             {
-                string ut = Access(tjener, Kall(tjener, "AddSlot", "\"150120241030\", 30, \"\", \"en\", \"EXT1\""), "Wait b.OnFeil 20");
+                string ut = Access(tjener, Kall(tjener, "AddSlot", "\"150120241030\", 30, \"\", \"en\", \"EXT1\""), "Wait b.OnFeil 20",
+                  "b.AddSlot \"demo\", \"hemmelig\", \"\", \"150120241030\", 30, \"\", \"1\", \"EXT2\"", "Wait b.OnFeil 20",
+                  "b.GetResources \"demo\", \"hemmelig\", \"\"", "Wait b.OnFeil 20", "Print \"videre\"");
                 Assert.Contains("b.OnFeil(\"Input string was not in a correct format.\", \"EXT1\")", ut);
                 Assert.DoesNotContain("Kall: AddSlot", tjener.Utskrift);
+                // Execute throws on the call's own thread; the class hands it to OnFeil and the front end goes on.
+                Assert.Contains("b.OnFeil(\"ServerAdress parameter missing", ut);
+                Assert.Contains("\", \"EXT2\")", ut);
+                Assert.EndsWith("\", \"\")\nvidere\n", ut);
             }
         }
     }

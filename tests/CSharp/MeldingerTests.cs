@@ -88,12 +88,16 @@ namespace AlraVio.Tests
                   "Set k = CreateObject(\"QuaneRen.KodeMelding\")",
                   "k.apiHost = \"http://127.0.0.1:" + port + "\"",
                   "Print k.SendMelding",
+                  "Set d = CreateObject(\"QuaneRen.KodeMelding\")",
+                  "Print d.SendMelding",
                   "Set s = CreateObject(\"QuaneRen.SmsMelding\")",
                   "s.smsHost = \"http://127.0.0.1:" + port + "/send/sms\"",
                   "Print s.SendSMS(\"alravio\", \"hemmelig\", \"4799999999\", \"Hei\", \"\")");
                 Assert.Contains("m.OnMeldingSendt(\"Kan ikke kontakte server. Er maskinen tilkoblet internett?\nSystem.Net.WebException", ut);
                 Assert.Contains("m.OnSMSSendt(\"4799999999\", \"Hei\", \"\", False)\nFeil under sending av SMS:", ut);
                 Assert.Contains("k.OnMeldingSendt(\"Kan ikke kontakte server. Er maskinen tilkoblet internett?", ut);
+                // Without apiHost, KodeMelding sends to its default host, which can't be reached here.
+                Assert.Contains("d.OnMeldingSendt(\"Kan ikke kontakte server. Er maskinen tilkoblet internett?", ut);
                 Assert.Contains("s.OnSMSSendt(\"4799999999\", \"Hei\", \"\", False, \"\", \"Failed\", \"Error: ConnectFailure (Connection refused)\")\nFeil under sending av SMS:", ut);
             }
         }

@@ -105,20 +105,26 @@ INSERT INTO tbl_ExorPrograms (PasientID, ExorID, ProgramName, RegDate) VALUES (2
         End Using
     End Sub
 
-    <Fact>
-    Public Sub TheConfigurationShowsTheFoundExorProgramsAndKeepsTheChoice()
+    <Theory>
+    <InlineData(True)>
+    <InlineData(False)>
+    Public Sub TheConfigurationShowsTheFoundExorProgramsAndKeepsTheChoice(medExorLive As Boolean)
         Using inst = NyInstallasjon()
             Dim appPaths = Path.Combine(inst.Rot, "maskin", "LocalMachine", "software", "microsoft", "windows", "currentversion", "app paths")
             Directory.CreateDirectory(Path.Combine(appPaths, "exor.exe"))
             File.WriteAllText(Path.Combine(appPaths, "exor.exe", "values.xml"), "<values>" & vbLf & "<value name=""""" & vbLf & "type=""string"">" & inst.Sti("Exor/Exor.exe") & "</value>" & vbLf & "</values>")
-            Directory.CreateDirectory(Path.Combine(appPaths, "exorlive.client.webwrapper.exe"))
-            File.WriteAllText(Path.Combine(appPaths, "exorlive.client.webwrapper.exe", "values.xml"), "<values>" & vbLf & "<value name=""Path""" & vbLf & "type=""string"">C:\ExorLive</value>" & vbLf & "</values>")
+            If medExorLive Then
+                Directory.CreateDirectory(Path.Combine(appPaths, "exorlive.client.webwrapper.exe"))
+                File.WriteAllText(Path.Combine(appPaths, "exorlive.client.webwrapper.exe", "values.xml"), "<values>" & vbLf & "<value name=""Path""" & vbLf & "type=""string"">C:\ExorLive</value>" & vbLf & "</values>")
+            End If
             File.WriteAllLines(inst.Sti("EldaLix.mde"), Exor(inst, "Print w.OpenConfig", "Print w.GetBrukLokal", "Print w.GetBrukLive", "Print w.GetExorLokalPath", "Print w.GetExorLivePath"))
             Using p = inst.Start("MSACCESS.exe", inst.Sti("EldaLix.mde"))
                 Skjerm.FinnVindu("^Exor$")
+                ' The text for no Exor found lies over the found programs' boxes: with one or both found it stays hidden.
+                Assert.Equal("", Skjerm.Xdotool("search --onlyvisible --name ""^Exor er ikke funnet""").Trim())
                 Skjerm.Tast("Return")
                 Dim ut = p.StandardOutput.ReadToEnd()
-                Assert.Contains(vbLf & "True" & vbLf & "True" & vbLf & "False" & vbLf & inst.Sti("Exor/Exor.exe") & vbLf & "C:\ExorLive\ExorLive.Client.WebWrapper.exe" & vbLf, ut)
+                Assert.Contains(vbLf & "True" & vbLf & "True" & vbLf & "False" & vbLf & inst.Sti("Exor/Exor.exe") & vbLf & If(medExorLive, "C:\ExorLive\ExorLive.Client.WebWrapper.exe" & vbLf, ""), ut)
             End Using
         End Using
     End Sub

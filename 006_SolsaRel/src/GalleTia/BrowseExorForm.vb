@@ -60,7 +60,7 @@ Friend Class BrowseExorForm
             chkExor3.Checked = True
             exor3Funnet = True
         End If
-        If Not (exorLiveFunnet And exor3Funnet) Then
+        If Not (exorLiveFunnet Or exor3Funnet) Then
             lblExorIkkeFunnet.Visible = True
         End If
         ' Hvis begge er funnet - velg den som gjelder som valg

@@ -366,8 +366,8 @@ Partial Friend Class Customers
             Dim _row As AlraVioDataSet.tbl_ExorProgramsRow
             ' Uses the binding source's current row, not the clicked row index.
             _row = DirectCast(DirectCast(TblPasientertblExorProgramsBindingSource.Current, DataRowView).Row, AlraVioDataSet.tbl_ExorProgramsRow)
+            ' PrepareInterfaceWithProgram starts Exor through StartWatching.
             Me.PrepareInterfaceWithProgram(_row)
-            Me.StartExor()
 
         End If
     End Sub

@@ -365,8 +365,7 @@ Public Class Takstimport
     End Function
 
     ''' <summary>
-    ''' Date nodes are grouped by date alone. The first GyldigFraDato found for a date is reused
-    ''' whatever its Brukertype.
+    ''' Date nodes are grouped by date and Brukertype, as the import matches them.
     ''' </summary>
     Private Function DatabaseTilImport() As Boolean
         _takstregisterImportXML.Clear()
@@ -379,7 +378,7 @@ Public Class Takstimport
                 Dim xmlTakst As Takstregister.GyldigFraDatoRow = Nothing
                 Dim xmlTakstDefine As Takstregister.TaksterRow = Nothing
                 For Each Row As Takstregister.GyldigFraDatoRow In _takstregisterImportXML.GyldigFraDato.Rows
-                    If CType(Row.FraDato, Date) = _Dato Then
+                    If CType(Row.FraDato, Date) = _Dato AndAlso CInt(Row.Brukertype) = _type Then
                         xmlTakst = Row
                         ' Fees are copied before remarks, and every date node created in this loop
                         ' gets a Takster child. Index 0 therefore always exists here.
@@ -408,7 +407,7 @@ Public Class Takstimport
                 Dim xmlTakst As Takstregister.GyldigFraDatoRow = Nothing
                 Dim xmlTakstDefine As Takstregister.MerknaderRow = Nothing
                 For Each Row As Takstregister.GyldigFraDatoRow In _takstregisterImportXML.GyldigFraDato.Rows
-                    If CType(Row.FraDato, Date) = _Dato Then
+                    If CType(Row.FraDato, Date) = _Dato AndAlso CInt(Row.Brukertype) = _type Then
                         xmlTakst = Row
                         ' A date node created by the fee loop may have no Merknader child yet,
                         ' hence the length check.

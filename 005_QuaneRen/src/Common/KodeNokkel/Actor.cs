@@ -12,7 +12,7 @@ namespace QuaneRen.Common.KodeNokkel
 
         public Melding SendMelding(Melding melding, string apiserver = "")
         {
-            if (apiserver.Length == 0)
+            if (string.IsNullOrEmpty(apiserver))
             {
                 apiserver = "https://meldinger.example";
             }
