@@ -3,10 +3,11 @@
 // opened, and runs the statements of the opened file as the front end's VBA would; the file is a plain-text
 // stand-in for the .mde, one statement a line:
 //   Set o = CreateObject("Full.Type.Name")   the type (full name or ProgId) from the assemblies beside this program
+//                                            or in the opened file's folder
 //   o.Property = value                       a property set
 //   o.Method arg, ...                        a method call
 //   Print value                              prints a value: a literal, o.Property or o.Function(arg, ...)
-//   Wait o.EventName [seconds]               waits until the object has raised that event (60 seconds at most)
+//   Wait o.EventName [seconds]               waits until the object has raised that event (for at most the seconds given, 60 without)
 //   Shell "program args"                     starts a program, relative to the opened file's folder
 //   ' comment
 // Values are VBA literals ("text", numbers, True, False, Nothing), o.Property, o.Function(arg, ...), and
@@ -160,7 +161,9 @@ namespace Access
             {
                 assemblies = new List<Assembly>();
                 string denne = Assembly.GetExecutingAssembly().Location;
-                foreach (string fil in Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
+                // Beside this program, and in the opened file's folder, where AlraVio and its parts are when Access lives
+                // elsewhere (on Windows the install registers the COM classes).
+                foreach (string fil in new[] { AppDomain.CurrentDomain.BaseDirectory, mappe }.Select(m => Path.GetFullPath(m).TrimEnd('/')).Distinct().SelectMany(Directory.GetFiles)
                   .Where(f => f.EndsWith(".dll", StringComparison.OrdinalIgnoreCase) || f.EndsWith(".exe", StringComparison.OrdinalIgnoreCase)))
                 {
                     if (string.Equals(Path.GetFullPath(fil), Path.GetFullPath(denne), StringComparison.OrdinalIgnoreCase)) { continue; }

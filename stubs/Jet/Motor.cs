@@ -4,7 +4,7 @@
 // the code names on top of it. Jet behaviour kept: Data Source (quoted or not) names the file and the other keys are
 // ignored; opening a missing file fails; ? parameters bind in order; [bracketed names]; SELECT @@IDENTITY gives the
 // last id inserted on the connection; integer columns read as Int32 (Jet has no 64-bit integer); Yes/No is
-// True = -1, also for true/false written in the SQL; #date# literals; the Jet functions the SQL calls.
+// True = -1, also for true/false written in the SQL; #date# literals.
 using System;
 using System.Collections.Generic;
 using System.Data;

@@ -1,8 +1,8 @@
 // Replacement for the UblSharp library, which no registry here serves: the UBL 2.1 types and members that
 // 005_QuaneRen/src/EHF.cs calls, in UblSharp's namespaces, written from those calls. Every nested object and list
 // exists on first use; Save writes a UBL 2.1 Invoice (cac/cbc namespaces, elements in the schema's order, which is
-// the order the properties are declared in here). Amounts without a currencyID take the invoice's currency; dates
-// are written as yyyy-MM-dd.
+// the order the properties are declared in here). An attribute such as currencyID is written only where it is set;
+// dates are written as yyyy-MM-dd.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -65,12 +65,12 @@ namespace UblSharp
             writer.WriteStartElement("Invoice", InvoiceNs);
             writer.WriteAttributeString("xmlns", "cac", null, Cac);
             writer.WriteAttributeString("xmlns", "cbc", null, Cbc);
-            WriteMembers(writer, document, document.DocumentCurrencyCode.Value);
+            WriteMembers(writer, document);
             writer.WriteEndElement();
             writer.WriteEndDocument();
         }
 
-        private static void WriteMembers(XmlWriter writer, UblAggregate aggregate, string currency)
+        private static void WriteMembers(XmlWriter writer, UblAggregate aggregate)
         {
             foreach (var property in aggregate.GetType().GetProperties())
             {
@@ -82,14 +82,14 @@ namespace UblSharp
                     if (child != null)
                     {
                         writer.WriteStartElement("cac", property.Name, Cac);
-                        WriteMembers(writer, child, currency);
+                        WriteMembers(writer, child);
                         writer.WriteEndElement();
                         continue;
                     }
                     ComponentType basic = (ComponentType)element;
                     if (basic.Text == null) { continue; }
                     writer.WriteStartElement("cbc", property.Name, Cbc);
-                    foreach (var attribute in basic.Attributes(currency))
+                    foreach (var attribute in basic.Attributes())
                     {
                         if (attribute.Value != null) { writer.WriteAttributeString(attribute.Key, attribute.Value); }
                     }
@@ -108,7 +108,7 @@ namespace UblSharp.CoreComponentTypes
     {
         internal abstract string Text { get; }
 
-        internal virtual IEnumerable<KeyValuePair<string, string>> Attributes(string currency)
+        internal virtual IEnumerable<KeyValuePair<string, string>> Attributes()
         {
             yield break;
         }
@@ -122,7 +122,7 @@ namespace UblSharp.UnqualifiedDataTypes
         public string Value { get; set; }
         public string schemeID { get; set; }
         internal override string Text { get { return Value; } }
-        internal override IEnumerable<KeyValuePair<string, string>> Attributes(string currency)
+        internal override IEnumerable<KeyValuePair<string, string>> Attributes()
         {
             yield return new KeyValuePair<string, string>("schemeID", schemeID);
         }
@@ -166,9 +166,9 @@ namespace UblSharp.UnqualifiedDataTypes
         public decimal Value { get { return value; } set { this.value = value; set = true; } }
         public string currencyID { get; set; }
         internal override string Text { get { return set ? value.ToString(CultureInfo.InvariantCulture) : null; } }
-        internal override IEnumerable<KeyValuePair<string, string>> Attributes(string currency)
+        internal override IEnumerable<KeyValuePair<string, string>> Attributes()
         {
-            yield return new KeyValuePair<string, string>("currencyID", currencyID ?? currency);
+            yield return new KeyValuePair<string, string>("currencyID", currencyID);
         }
     }
 

@@ -47,7 +47,13 @@ namespace AlraVio.Tests
 
             public void Dispose()
             {
-                using (Process pkill = Process.Start("pkill", "-f TeamViewerQS_no.exe")) { pkill.WaitForExit(); }
+                // Remote help goes on after the tray program: only the one started from this install folder is ended.
+                string hjelp = Inst.Sti("TVQS/TeamViewerQS_no.exe");
+                foreach (Process prosess in Process.GetProcesses())
+                {
+                    try { if (File.ReadAllText("/proc/" + prosess.Id + "/cmdline").Contains(hjelp)) { prosess.Kill(); prosess.WaitForExit(); } }
+                    catch (IOException) { } catch (InvalidOperationException) { } catch (System.ComponentModel.Win32Exception) { }
+                }
                 Inst.Dispose();
                 Tjener.Dispose();
                 trayer.Kill();

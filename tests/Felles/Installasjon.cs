@@ -58,8 +58,9 @@ namespace AlraVio.Tests
             {
                 var ut = p.StandardOutput.ReadToEndAsync();
                 var feil = p.StandardError.ReadToEndAsync();
-                if (!ut.Wait(60000)) { p.Kill(); }
-                Assert.True(p.WaitForExit(1000), program + " did not end");
+                bool sluttet = ut.Wait(60000) && p.WaitForExit(1000);
+                if (!sluttet) { p.Kill(); }
+                Assert.True(sluttet, program + " did not end by itself");
                 return ut.Result + feil.Result;
             }
         }

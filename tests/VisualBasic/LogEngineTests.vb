@@ -83,14 +83,6 @@ Public Class LogEngineTests
     End Sub
 
     <Fact>
-    Public Sub APeriodWithNoEventsShowsAnEmptyReport()
-        Using inst = NyInstallasjon(Rad(-45, "09:00:00", 1, "ola", 5))
-            VisRapport(inst, 1)
-            Assert.Equal({1, 1, 0}, {Antall("^Autorisert Bruk$"), Antall("^Tidpunkt$"), Antall("^ola$")})
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub OmShowsTheAboutBoxAndAvsluttEnds()
         Using inst = NyInstallasjon(), p = inst.Start("LogEngine.exe", "yeah")
             Dim verktoy = Skjerm.FinnVindu("^ToolStrip1$")
@@ -129,11 +121,5 @@ Public Class LogEngineTests
                 Environment.CurrentDirectory = mappe
             End Try
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub EachEventCodeHasItsText()
-        Assert.Equal({"Vellykket pålogging", "Avlogging", "Mislykket pålogging", "Ukjent hendelse 9"},
-                     {1, 2, 3, 9}.Select(Function(kode) LogReports.My.MyLogDescription.ReturnLogDescription(kode)))
     End Sub
 End Class

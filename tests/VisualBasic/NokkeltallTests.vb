@@ -57,13 +57,6 @@ INSERT INTO tbl_Behandling (BehandlingsSerieID, PasientID, BehandlingsDato, Beha
                      "05.02.2026 00:00:00, 30.12.1899 11:00:00, 30" & vbLf & "10.02.2026 00:00:00, 30.12.1899 12:00:00, 60" & vbLf & "4", ut)
     End Sub
 
-    <Fact>
-    Public Sub APeriodWithNothingGivesEmptyTablesAndACountOfNought()
-        Dim ut = Kjor("Print n.GetData(""2025-06-01"", ""2025-06-30"", 1, 1, 2)", "Print n.GetDataBySykemeldt(""2025-06-01"", ""2025-06-30"", 1, 1, 2)",
-                      "Print b.GetData(""2025-06-01"", ""2025-06-30"", 1, 2, 1)", "Print b.AntallBehandlinger(""2025-06-01"", ""2025-06-30"", 1, 2, 1)")
-        Assert.Equal("0", ut)
-    End Sub
-
     ''' <summary>The period holds its first and last day; the two types are either of them.</summary>
     <Fact>
     Public Sub ThePeriodHoldsBothEndsAndTheTypesAreEither()

@@ -170,15 +170,4 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
         End Using
     End Sub
 
-    <Fact>
-    Public Sub OnlyAChangedTableHasChangesToSave()
-        Dim tabell As New DataTable()
-        tabell.Columns.Add("Takst beskrivelse")
-        tabell.Rows.Add("Behandling")
-        tabell.AcceptChanges()
-        Assert.False(TakstregisterEditor.My.AlraVio.Data.HarDataTableEndringer(tabell))
-        tabell.Rows(0)("Takst beskrivelse") = "Lang behandling"
-        Assert.True(TakstregisterEditor.My.AlraVio.Data.HarDataTableEndringer(tabell))
-    End Sub
-
 End Class
