@@ -44,12 +44,14 @@ namespace AlraVio.Tests
             start.EnvironmentVariables["MONO_REGISTRY_PATH"] = Path.Combine(Rot, "maskin");
             start.EnvironmentVariables["PATH"] = (Programsti == null ? "" : Programsti + ":") + Path.Combine(Path.GetDirectoryName(Bin), "stubs", "Windows") + ":" + Environment.GetEnvironmentVariable("PATH");
             Process prosess = Process.Start(start);
-            startet.Add(prosess.Id);
+            startet[prosess.Id] = prosess;
             return prosess;
         }
 
-        /// <summary>The programs started from the folder; those still running are ended with it.</summary>
-        private readonly System.Collections.Generic.List<int> startet = new System.Collections.Generic.List<int>();
+        /// <summary>The programs started from the folder, by id; those still running are ended with it. Their Process
+        /// objects are kept too: a caller may drop one while its program runs, and under Mono a collected Process can take
+        /// the program it started down with it (a window that sometimes never came up).</summary>
+        private readonly System.Collections.Generic.Dictionary<int, Process> startet = new System.Collections.Generic.Dictionary<int, Process>();
 
         /// <summary>Runs a program to its end and gives what it and the programs it started printed.</summary>
         public string Kjor(string program, params string[] args)
@@ -122,7 +124,7 @@ namespace AlraVio.Tests
 
         public void Dispose()
         {
-            foreach (int id in startet)
+            foreach (int id in startet.Keys)
             {
                 try { Process prosess = Process.GetProcessById(id); prosess.Kill(); prosess.WaitForExit(); } catch (ArgumentException) { } catch (InvalidOperationException) { } catch (System.ComponentModel.Win32Exception) { }
             }
