@@ -1,6 +1,7 @@
 using System;
 using System.Diagnostics;
 using System.IO;
+using System.Linq;
 using System.Threading;
 using Xunit;
 
@@ -100,7 +101,16 @@ namespace AlraVio.Tests
         public string LagSertifikat()
         {
             string nokkel = Path.Combine(Rot, "nokkel");
-            Verktoy("openssl", "req -x509 -newkey rsa:2048 -nodes -days 30 -subj /CN=Terapeut -keyout " + nokkel + ".pem -out " + nokkel + ".crt");
+            // Mono's key import drops a key one of whose numbers is a byte shorter than the others of its kind (about one
+            // key in forty; the certificate then has no private key and signing gives ""), so such a key is made again.
+            int[] tall;
+            do
+            {
+                Verktoy("openssl", "genrsa -traditional -out " + nokkel + ".pem 2048");
+                tall = System.Text.RegularExpressions.Regex.Matches(Verktoy("openssl", "asn1parse -in " + nokkel + ".pem"), @"l=\s*(\d+) prim: INTEGER")
+                  .Cast<System.Text.RegularExpressions.Match>().Select(m => int.Parse(m.Groups[1].Value)).ToArray();
+            } while (tall[1] < 256 || tall[3] < 256 || tall.Skip(4).Any(l => l < 128));
+            Verktoy("openssl", "req -x509 -key " + nokkel + ".pem -days 30 -subj /CN=Terapeut -out " + nokkel + ".crt");
             Verktoy("openssl", "pkcs12 -export -in " + nokkel + ".crt -inkey " + nokkel + ".pem -out " + nokkel + ".pfx -passout pass:p -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1");
             Verktoy("openssl", "x509 -in " + nokkel + ".crt -outform der -out " + nokkel + ".cer");
             Verktoy("certmgr", "-importKey -c -p p My " + nokkel + ".pfx");
