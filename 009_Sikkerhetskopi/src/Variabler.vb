@@ -53,7 +53,7 @@ Namespace Variabler
 
     ''' <summary>
     ''' The backup settings and history. They are kept in InstillingerFil under ArbeidsKatalog on the stick
-    ''' whose settings were found last, or beside the program while no stick's were.
+    ''' whose settings were found last, or beside the program while no stick's were or since BrukProgrammetsKatalog.
     ''' </summary>
     Friend NotInheritable Class USBInstillinger
 
@@ -67,7 +67,17 @@ Namespace Variabler
         ''' <summary>The stick's AlraVio folder, ending in "\".</summary>
         Public Shared ArbeidsKatalog As String = ""
 
-        Public Shared ReadOnly ds As New Data.InstillingerDS
+        Private Shared ReadOnly Pinne As New Data.InstillingerDS
+        ''' <summary>The settings and history beside the program, kept apart from a stick's.</summary>
+        Public Shared ReadOnly Lokal As New Data.InstillingerDS
+
+        ''' <summary>The stick's settings while they are in use, else Lokal.</summary>
+        Public Shared ReadOnly Property ds As Data.InstillingerDS
+            Get
+                If ArbeidsKatalog.Length = 0 Then Return Lokal
+                Return Pinne
+            End Get
+        End Property
 
         Public Shared ReadOnly Property tabell As Data.InstillingerDS
             Get
@@ -98,16 +108,37 @@ Namespace Variabler
             Return True
         End Function
 
+        ''' <summary>From here on the settings beside the program are the ones loaded and saved.</summary>
+        Public Shared Sub BrukProgrammetsKatalog()
+            ArbeidsStasjon = ""
+            ArbeidsKatalog = ""
+        End Sub
+
+        Private Shared ReadOnly Property LokalFil As String
+            Get
+                Return SlaaSammedBaneOgFil(Maskin.GjeldendeKatalog, InstillingerFil)
+            End Get
+        End Property
+
         Private Shared ReadOnly Property Fil As String
             Get
-                If ArbeidsKatalog.Length = 0 Then Return SlaaSammedBaneOgFil(Maskin.GjeldendeKatalog, InstillingerFil)
+                If ArbeidsKatalog.Length = 0 Then Return LokalFil
                 Return ArbeidsKatalog & InstillingerFil
             End Get
         End Property
 
         Public Shared Sub LastInstillinger()
-            ds.Clear()
-            If File.Exists(Fil) Then ds.ReadXml(Fil)
+            Last(ds, Fil)
+        End Sub
+
+        ''' <summary>Loads Lokal, whichever settings are in use.</summary>
+        Public Shared Sub LastLokal()
+            Last(Lokal, LokalFil)
+        End Sub
+
+        Private Shared Sub Last(ByVal _ds As Data.InstillingerDS, ByVal _fil As String)
+            _ds.Clear()
+            If File.Exists(_fil) Then _ds.ReadXml(_fil)
         End Sub
 
         Public Shared Sub LagreInstillinger()

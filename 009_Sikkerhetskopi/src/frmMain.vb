@@ -24,9 +24,10 @@ Public Class frmMain
         ' from this object.
         _konfiguarsjon.Programbane = Variabler.Maskin.GjeldendeKatalog
 
-        ' The local history is the one USBInstillinger keeps beside the program while no stick's settings are in use.
-        Variabler.USBInstillinger.LastInstillinger()
-        InstillingerDS1 = Variabler.USBInstillinger.DSTable
+        ' The local history is the one beside the program. Unless a stick's settings were chosen at start, backups are recorded there.
+        If Not Variabler.USBInstillinger.BrukUSBInstillinger Then Variabler.USBInstillinger.BrukProgrammetsKatalog()
+        Variabler.USBInstillinger.LastLokal()
+        InstillingerDS1 = Variabler.USBInstillinger.Lokal
         BindingSource1.DataSource = InstillingerDS1
         ' Mono drops a BindingSource's Sort when its DataSource is set again, so it is set after each assignment.
         BindingSource1.Sort = "Dato DESC"
@@ -171,7 +172,9 @@ Public Class frmMain
                 BindingSource1.Sort = "Dato DESC"
                 _Sikkerhetskopi = Variabler.USBInstillinger.ArbeidsKatalog & "Backup" & "\"
             Else
-                BindingSource1.DataSource = InstillingerDS1
+                Variabler.USBInstillinger.BrukProgrammetsKatalog()
+                ' Binding a table above clears DataMember, so the history's table is bound itself.
+                BindingSource1.DataSource = InstillingerDS1.PinneHistorikk
                 BindingSource1.Sort = "Dato DESC"
                 BindingSource1.Filter = ""
 
@@ -196,13 +199,16 @@ Public Class frmMain
     ''' </summary>
     Private Sub ListViewEnheter_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewEnheter.DoubleClick, ListViewEnheter.Click
         If ListViewEnheter.SelectedItems.Count = 0 Then Exit Sub
+        ' Mono's grid keeps the current row's index when its list is replaced and throws where the new list is shorter.
+        BindingSource1.Position = 0
 
         ' Goes back to the last used paths and the local, unfiltered history.
         If ListViewEnheter.SelectedItems(0).Name = "Forrige instilling" Then
             TabControl1.SelectedIndex = 0
             txtGjenopprett.Text = My.Settings.SisteGjenopprettingsBane
             txtSikkerhetskopi.Text = My.Settings.SisteSikkerhetskopiBane
-            BindingSource1.DataSource = InstillingerDS1
+            Variabler.USBInstillinger.BrukProgrammetsKatalog()
+            BindingSource1.DataSource = InstillingerDS1.PinneHistorikk
             BindingSource1.Sort = "Dato DESC"
             BindingSource1.Filter = ""
         Else

@@ -169,12 +169,17 @@ Public Class SikkerhetskopiTests
 
     ''' <summary>
     ''' A stick: a folder mounted so that Mono reports it as a drive (this needs root, as CI runs), named in
-    ''' ALRAVIO_MINNEPINNER, with backup settings for this machine.
+    ''' ALRAVIO_MINNEPINNER, with backup settings for this machine and a history row of another set. Beside the program, a
+    ''' history row of a backup in the restore folder.
     ''' </summary>
     <Fact>
-    Public Sub AStickIsOfferedFirstAndABackupFromTheDriveListGoesOntoIt()
+    Public Sub AStickIsOfferedFirstAndABackupFromTheDriveListGoesOntoItAndForrigeInstillingGoesBackToTheLocalHistory()
         Dim data = ""
         Using inst = NyInstallasjon(data)
+            LagArkiv(inst, "log.mde")
+            Dim historikk = "<PinneHistorikk><Dato>2026-01-0{0}T10:00:00</Dato><Beskrivelse>{1}</Beskrivelse><Handling>Sikkerhetskopiert</Handling><Lokasjon>{2}</Lokasjon></PinneHistorikk>"
+            File.WriteAllText(inst.Sti("Sikkerhetskopi.xml"), "<InstillingerDS xmlns=""http://tempuri.org/InstillingerDS.xsd"">" &
+                              String.Format(historikk, 5, "Sor Filial", inst.Sti("Backup")) & "</InstillingerDS>")
             Dim pinne = Path.Combine(inst.Rot, "pinne")
             Directory.CreateDirectory(pinne)
             inst.Verktoy("mount", "-t tmpfs /dev/alravio-pinne " & pinne)
@@ -182,7 +187,7 @@ Public Class SikkerhetskopiTests
             Try
                 Directory.CreateDirectory(Path.Combine(pinne, "AlraVio"))
                 File.WriteAllText(Path.Combine(pinne, "AlraVio", "Sikkerhetskopi.xml"), "<InstillingerDS xmlns=""http://tempuri.org/InstillingerDS.xsd""><PinneInstillinger><Maskinnavn>" &
-                                  Environment.MachineName & "</Maskinnavn><Beskrivelse>Mandag</Beskrivelse><Backuplokasjon>AlraVio Backup</Backuplokasjon><Datobane>true</Datobane></PinneInstillinger></InstillingerDS>")
+                                  Environment.MachineName & "</Maskinnavn><Beskrivelse>Mandag</Beskrivelse><Backuplokasjon>AlraVio Backup</Backuplokasjon><Datobane>true</Datobane></PinneInstillinger>" & String.Format(historikk, 6, "Nord", "/AlraVio/Nord") & "</InstillingerDS>")
                 Using p = inst.Start("Sikkerhetskopi.exe")
                     Skjerm.FinnVindu("^Sikkerhetskopiering og gjenopprettings historikk for denne stasjonen$")
                     ' The stick's backup folder, joined with a backslash.
@@ -197,9 +202,21 @@ Public Class SikkerhetskopiTests
                     Threading.Thread.Sleep(1000)
                     Trykk("&Lag sikkerhetskopi", "Ferdig", "OK")
                     Threading.Thread.Sleep(1000)
+                    ' "Forrige instilling": the history beside the program; "velg" on its first row and restore.
+                    Skjerm.Klikk(vindu, 27, 66)
+                    Threading.Thread.Sleep(1000)
+                    Skjerm.Klikk(vindu, 720, 269)
+                    Trykk("&Gjenopprett data", "Gjenopprette\?", "Yes")
+                    Skjerm.FinnVindu("^Ferdig$")
+                    Skjerm.Klikk(Skjerm.FinnVindu("^OK$"), 5, 5)
+                    Threading.Thread.Sleep(1000)
                 End Using
                 Assert.True(File.Exists(Path.Combine(pinne, "AlraVio", "Backup", DateTime.Now.ToString("ddMMyyyy"), "atback.sik")))
-                Assert.Contains("<Handling>Sikkerhetskopiert</Handling>", File.ReadAllText(Path.Combine(pinne, "AlraVio", "Sikkerhetskopi.xml")))
+                Dim pinneHistorikk = File.ReadAllText(Path.Combine(pinne, "AlraVio", "Sikkerhetskopi.xml"))
+                Assert.Contains("<Handling>Sikkerhetskopiert</Handling>", pinneHistorikk)
+                Assert.DoesNotContain("Gjenopprettet", pinneHistorikk)
+                Assert.Equal("innhold fra arkivet: log.mde", File.ReadAllText(inst.Sti("Data/log.mde")))
+                Assert.Contains("<Handling>Gjenopprettet</Handling>", File.ReadAllText(inst.Sti("Sikkerhetskopi.xml")))
             Finally
                 Environment.SetEnvironmentVariable("ALRAVIO_MINNEPINNER", Nothing)
                 inst.Verktoy("umount", pinne)
