@@ -7,7 +7,8 @@ namespace AlraVio.Tests
 {
     public class OppgjoerImportTests
     {
-        // Kari: national ID, two treatments in one series (G, F1; F21, F22), both with a free card.
+        // Kari: national ID, two treatments in one series (G, F1; F21, F22 and eleven ordinary codes, one more than the
+        // columns for them), both with a free card.
         // Ola: birth date and sex only, one treatment.
         private const string Krav = @"<?xml version=""1.0"" encoding=""utf-8""?>
 <MsgHead xmlns=""http://www.kith.no/xmlstds/msghead/2006-05-24"">
@@ -34,6 +35,8 @@ namespace AlraVio.Tests
         <Takst><Verdi V=""275""/><Kode>A2a</Kode><Antall>1</Antall></Takst>
         <Takst><Verdi V=""60""/><Kode>F21</Kode><Antall>12</Antall></Takst>
         <Takst><Verdi V=""150""/><Kode>F22</Kode><Antall>3</Antall></Takst>
+        <Takst><Verdi V=""0""/><Kode>A3</Kode><Antall>1</Antall></Takst><Takst><Verdi V=""0""/><Kode>A3</Kode><Antall>1</Antall></Takst><Takst><Verdi V=""0""/><Kode>A3</Kode><Antall>1</Antall></Takst><Takst><Verdi V=""0""/><Kode>A3</Kode><Antall>1</Antall></Takst><Takst><Verdi V=""0""/><Kode>A3</Kode><Antall>1</Antall></Takst>
+        <Takst><Verdi V=""0""/><Kode>A3</Kode><Antall>1</Antall></Takst><Takst><Verdi V=""0""/><Kode>A3</Kode><Antall>1</Antall></Takst><Takst><Verdi V=""0""/><Kode>A3</Kode><Antall>1</Antall></Takst><Takst><Verdi V=""0""/><Kode>A3</Kode><Antall>1</Antall></Takst><Takst><Verdi V=""0""/><Kode>A3</Kode><Antall>1</Antall></Takst>
         <SumKrav><EgenandelHonorar V=""0""/><Refusjon V=""485""/></SumKrav></Behandling>
     </Enkeltregning>
     <Enkeltregning>

@@ -106,7 +106,7 @@ namespace AlraVio.Oppgj.Import
                             TakstKoder[5].kode = "F21";
                             TakstKoder[5].refusjon = takst.Verdi.V;
                         }
-                        else
+                        else if (i1 < 14)
                         {
                             TakstKoder[i1].kode = takst.Kode;
                             TakstKoder[i1].refusjon = takst.Verdi.V;
