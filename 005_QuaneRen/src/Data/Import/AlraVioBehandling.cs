@@ -107,7 +107,7 @@ namespace QuaneRen.Data.Import {
                             this.Kilometer = takst.Antall;
                             this.TakstKoder[5].kode = "F21";
                             this.TakstKoder[5].refusjon = takst.Verdi.V;
-                        } else {
+                        } else if (takstNr < 14) {
                             this.TakstKoder[takstNr].kode = takst.Kode;
                             this.TakstKoder[takstNr].refusjon = takst.Verdi.V;
                             if (takstNr == 3) {
