@@ -277,8 +277,10 @@ namespace QuaneRen {
 			if (!string.IsNullOrWhiteSpace(ItemName))
 				invoiceLine.Item.Name = ItemName;
 
-			if (!string.IsNullOrWhiteSpace(PriceAmount))
+			if (!string.IsNullOrWhiteSpace(PriceAmount)) {
 				invoiceLine.Price.PriceAmount.Value = PriceAmount.ToDecimal();
+				invoiceLine.Price.PriceAmount.currencyID = Invoice.DocumentCurrencyCode.Value;
+			}
 
 			if (!string.IsNullOrWhiteSpace(TreatmentDateTime))
 				invoiceLine.Item.AdditionalItemProperty.Add(new ItemPropertyType() {
@@ -342,7 +344,9 @@ namespace QuaneRen {
 			decimal decPayableAmount = PayableAmount.ToDecimal();
 			decimal dLineextensionAmount = LineExtensionAmount.ToDecimal();
 			Invoice.LegalMonetaryTotal.PayableAmount.Value = decPayableAmount;
+			Invoice.LegalMonetaryTotal.PayableAmount.currencyID = Invoice.DocumentCurrencyCode.Value;
 			Invoice.LegalMonetaryTotal.LineExtensionAmount.Value = dLineextensionAmount;
+			Invoice.LegalMonetaryTotal.LineExtensionAmount.currencyID = Invoice.DocumentCurrencyCode.Value;
 
 			Invoice.TaxTotal.Add(new TaxTotalType {
 				TaxAmount = {

@@ -39,8 +39,7 @@ namespace AlraVio.Tests
                 Assert.Equal("Kari Kontakt", (string)faktura.Element(Cac + "AccountingCustomerParty").Descendants(Cac + "Contact").Single());
                 Assert.Equal("1234.56.78901|KID123", string.Join("|", faktura.Elements(Cac + "PaymentMeans").Select(e => e.Value)));
                 Assert.Equal(new[] { "275.50", "300" }, faktura.Descendants(Cbc + "PriceAmount").Select(e => e.Value));
-                // The currency stands where the code sets it: on the tax amounts.
-                Assert.Equal(new[] { "TaxAmount NOK", "TaxableAmount NOK" }, faktura.Descendants().Where(e => e.Attribute("currencyID") != null).Select(e => e.Name.LocalName + " " + e.Attribute("currencyID").Value));
+                Assert.Equal(new[] { "TaxAmount NOK", "TaxableAmount NOK", "LineExtensionAmount NOK", "PayableAmount NOK", "PriceAmount NOK", "PriceAmount NOK" }, faktura.Descendants().Where(e => e.Attribute("currencyID") != null).Select(e => e.Name.LocalName + " " + e.Attribute("currencyID").Value));
                 Assert.Equal("575.50", (string)faktura.Element(Cac + "LegalMonetaryTotal").Element(Cbc + "PayableAmount"));
             }
         }
