@@ -133,7 +133,7 @@ Friend Class frmInterface
                 Exit Sub
             End If
 
-            Me._cdBurnPath = Me._sbburn.SbStageAreaFolderPath
+            Me._cdBurnPath = If(Me._sbburn.SbStageAreaFolderPath, "")
             If Me._cdBurnPath.Trim.Length = 0 Then
                 Me.LabelMelding.Text = "CD-stasjon brenneområde ikke funnet. Avbryter brenning."
                 Me.LabelMelding.Visible = True

@@ -136,7 +136,7 @@ namespace QuaneRen.GUIs.BrennCD
                 ButtonEject.Enabled = false;
                 return;
             }
-            _cdBurnPath = _sbburn.SbStageAreaFolderPath;
+            _cdBurnPath = _sbburn.SbStageAreaFolderPath ?? "";
             if (_cdBurnPath.Trim().Length == 0)
             {
                 LabelMelding.Text = "CD-stasjon brenneområde ikke funnet. Avbryter brenning.";
