@@ -150,6 +150,8 @@ namespace AlraVio.Tests
 
             Assert.False(FNR.Validate("15038012027", "FNR"));
             Assert.False(FNR.Validate("1503801202", "FNR"));
+            // Right control digits on a day that February does not have.
+            Assert.False(FNR.Validate("30028012183", "FNR"));
         }
     }
 }

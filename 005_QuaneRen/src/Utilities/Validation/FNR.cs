@@ -193,10 +193,18 @@ namespace QuaneRen.Utilities.Validation
 
             YY = ag[4] * 10 + ag[5];
             ddK = ag[6] * 100 + ag[7] * 10 + ag[8];
-            if (ddK >= 0 && ddK <= 499) FDato = new DateTime(YY + 1900, MM, DD);
-            if (ddK >= 500 && ddK <= 749 && YY >= 54) FDato = new DateTime(YY + 1800, MM, DD);
-            if (ddK >= 500 && ddK <= 999 && YY <= 39) FDato = new DateTime(YY + 2000, MM, DD);
-            if (ddK >= 900 && ddK <= 999 && YY >= 40) FDato = new DateTime(YY + 1900, MM, DD);
+            try
+            {
+                if (ddK >= 0 && ddK <= 499) FDato = new DateTime(YY + 1900, MM, DD);
+                if (ddK >= 500 && ddK <= 749 && YY >= 54) FDato = new DateTime(YY + 1800, MM, DD);
+                if (ddK >= 500 && ddK <= 999 && YY <= 39) FDato = new DateTime(YY + 2000, MM, DD);
+                if (ddK >= 900 && ddK <= 999 && YY >= 40) FDato = new DateTime(YY + 1900, MM, DD);
+            }
+            catch (ArgumentOutOfRangeException)
+            {
+                Error = "Ident inneholder en ugyldig fødselsdato.";
+                return false;
+            }
            
             return true;
         }
