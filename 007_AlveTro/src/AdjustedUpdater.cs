@@ -17,13 +17,27 @@ namespace AlveTro
        
        internal static bool NyVersjonTilgjengelig()
         {
-            if (ConvVersjon(HentVersjon()) > ConvVersjon(HentLokalVersjon()))
+            if (SammenlignDeler(HentVersjon(), HentLokalVersjon()) > 0)
             {
                 return true;
             }
 
             return false;
         }
+
+       internal static int SammenlignDeler(string a, string b)
+       {
+           string[] x = a.Trim().Split('.');
+           string[] y = b.Trim().Split('.');
+           for (int i = 0; i < Math.Max(x.Length, y.Length); i++)
+           {
+               int p = 0, q = 0;
+               if (i < x.Length) int.TryParse(x[i], out p);
+               if (i < y.Length) int.TryParse(y[i], out q);
+               if (p != q) return p.CompareTo(q);
+           }
+           return 0;
+       }
 
        internal static bool SammenlignVersjon(double versjon)
        {

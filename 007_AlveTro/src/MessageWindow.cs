@@ -30,7 +30,7 @@ namespace AlveTro
             lblInstallert.Text = "Installert versjon: " + lokalVersjon;
             lblSiste.Text = "Siste versjon: " + sisteVersjon;
 
-            bool nyVersjon = Versjon.ConvVersjon(sisteVersjon) > Versjon.ConvVersjon(lokalVersjon);
+            bool nyVersjon = Versjon.SammenlignDeler(sisteVersjon, lokalVersjon) > 0;
             if (!LasterNed)
             {
                 lblStatus.Text = nyVersjon ? "En ny versjon av AlraVio Terapeut ligger klar til nedlasting." : "Du har siste versjon av AlraVio Terapeut.";

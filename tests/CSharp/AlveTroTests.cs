@@ -142,7 +142,7 @@ namespace AlraVio.Tests
         }
 
         /// <summary>Versions are read with a decimal point whatever the culture; a newer one is one above versjon.txt's,
-        /// which is 5.16 when the file is missing, as is the host's when it can't be reached.</summary>
+        /// part by part, which is 5.16 when the file is missing, as is the host's when it can't be reached.</summary>
         [Fact]
         public void VersionsCompareAsNumbersAndFallBackTo516()
         {
@@ -152,7 +152,7 @@ namespace AlraVio.Tests
             string adresse = global::AlveTro.Properties.Settings.Default.VersjonAdresse;
             try
             {
-                foreach (var svar in new[] { Tuple.Create("5.17", true), Tuple.Create("5.16", false) })
+                foreach (var svar in new[] { Tuple.Create("5.17", true), Tuple.Create("5.16", false), Tuple.Create("5.2", false) })
                 {
                     using (var tjener = new Tjener("Meldinger.exe", svar.Item1))
                     {
