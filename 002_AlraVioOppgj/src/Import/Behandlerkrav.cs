@@ -131,65 +131,65 @@ namespace AlraVio.Oppgj.Import {
             string rapport = "";
             foreach (AlraVioPasient pasient in RegningClass.pasienter)
             {
-                string Foo;
-                Foo = "";
-                Foo += "ID: " + pasient.ID + Environment.NewLine;
-                Foo += "PasFornavn: " + pasient.PasFornavn + Environment.NewLine;
-                Foo += "PasEtternavn: " + pasient.PasEtternavn + Environment.NewLine;
-                Foo += "Fødselsdato: " + pasient.Fødselsdato.ToShortDateString() + Environment.NewLine;
-                Foo += "IdentifikatorType: " + pasient.IdentifikatorType + Environment.NewLine;
-                Foo += "Identifikator: " + pasient.Identifikator + Environment.NewLine;
-                Foo += "Personnr: " + pasient.Personnr + Environment.NewLine;
-                Foo += "Kjønn: " + pasient.Kjønn + Environment.NewLine;
-                Foo += "GUIDnr: " + pasient.GUIDnr + Environment.NewLine;
-                Foo += "LandsKode: " + pasient.LandsKode + Environment.NewLine;
-                Foo += "ArbeidsTakerINorge: " + pasient.ArbeidsTakerINorge + Environment.NewLine;
-                string Foo2 = "";
+                string pasientTekst;
+                pasientTekst = "";
+                pasientTekst += "ID: " + pasient.ID + Environment.NewLine;
+                pasientTekst += "PasFornavn: " + pasient.PasFornavn + Environment.NewLine;
+                pasientTekst += "PasEtternavn: " + pasient.PasEtternavn + Environment.NewLine;
+                pasientTekst += "Fødselsdato: " + pasient.Fødselsdato.ToShortDateString() + Environment.NewLine;
+                pasientTekst += "IdentifikatorType: " + pasient.IdentifikatorType + Environment.NewLine;
+                pasientTekst += "Identifikator: " + pasient.Identifikator + Environment.NewLine;
+                pasientTekst += "Personnr: " + pasient.Personnr + Environment.NewLine;
+                pasientTekst += "Kjønn: " + pasient.Kjønn + Environment.NewLine;
+                pasientTekst += "GUIDnr: " + pasient.GUIDnr + Environment.NewLine;
+                pasientTekst += "LandsKode: " + pasient.LandsKode + Environment.NewLine;
+                pasientTekst += "ArbeidsTakerINorge: " + pasient.ArbeidsTakerINorge + Environment.NewLine;
+                string serieTekst = "";
                 foreach (AlraVioSerie Serie in pasient.serier)
                 {
-                    Foo2 += "   --------------------" + Environment.NewLine;
-                    Foo2 += "   ID:" + Serie.ID + Environment.NewLine;
-                    Foo2 += "   PasientRegiserID:" + Serie.PasientRegisterID + Environment.NewLine;
-                    Foo2 += "   tilsagnFraTrygdekontor:" + Serie.tilsagnFraTrygdekontor + Environment.NewLine;
-                    Foo2 += "   HenvisningsId:" + Serie.HenvisningsId + Environment.NewLine;
-                    Foo2 += "   HenvisningsDato:" + Serie.HenvisningsDato.ToShortDateString() + Environment.NewLine;
-                    Foo2 += "   Sykdomslistepunkt:" + Serie.Sykdomslistepunkt + Environment.NewLine;
-                    Foo2 += "   DiagnoseKode1:" + Serie.DiagnoseKode1 + Environment.NewLine;
-                    Foo2 += "   DiagnoseKode2:" + Serie.DiagnoseKode2 + Environment.NewLine;
-                    Foo2 += "   DiagnoseKode3:" + Serie.DiagnoseKode3 + Environment.NewLine;
-                    Foo2 += "   RelatertBehandler:" + Serie.RelatertBehandler + Environment.NewLine;
-                    Foo2 += "   HDiagnoseKode1:" + Serie.HDiagnoseKode1 + Environment.NewLine;
-                    Foo2 += "   HDiagnoseKode2:" + Serie.HDiagnoseKode2 + Environment.NewLine;
-                    Foo2 += "   OperasjonsDato:" + Serie.OperasjonsDato.ToShortDateString() + Environment.NewLine;
-                    string Foo3 = "";
+                    serieTekst += "   --------------------" + Environment.NewLine;
+                    serieTekst += "   ID:" + Serie.ID + Environment.NewLine;
+                    serieTekst += "   PasientRegiserID:" + Serie.PasientRegisterID + Environment.NewLine;
+                    serieTekst += "   tilsagnFraTrygdekontor:" + Serie.tilsagnFraTrygdekontor + Environment.NewLine;
+                    serieTekst += "   HenvisningsId:" + Serie.HenvisningsId + Environment.NewLine;
+                    serieTekst += "   HenvisningsDato:" + Serie.HenvisningsDato.ToShortDateString() + Environment.NewLine;
+                    serieTekst += "   Sykdomslistepunkt:" + Serie.Sykdomslistepunkt + Environment.NewLine;
+                    serieTekst += "   DiagnoseKode1:" + Serie.DiagnoseKode1 + Environment.NewLine;
+                    serieTekst += "   DiagnoseKode2:" + Serie.DiagnoseKode2 + Environment.NewLine;
+                    serieTekst += "   DiagnoseKode3:" + Serie.DiagnoseKode3 + Environment.NewLine;
+                    serieTekst += "   RelatertBehandler:" + Serie.RelatertBehandler + Environment.NewLine;
+                    serieTekst += "   HDiagnoseKode1:" + Serie.HDiagnoseKode1 + Environment.NewLine;
+                    serieTekst += "   HDiagnoseKode2:" + Serie.HDiagnoseKode2 + Environment.NewLine;
+                    serieTekst += "   OperasjonsDato:" + Serie.OperasjonsDato.ToShortDateString() + Environment.NewLine;
+                    string behandlingTekst = "";
                     foreach (AlraVio.Oppgj.Import.AlraVioBehandling behandling in Serie.behandlinger)
                     {
-                        Foo3 += "      --------------------" + Environment.NewLine;
-                        Foo3 += "      ID:" + behandling.ID + Environment.NewLine;
-                        Foo3 += "      SerieID:" + behandling.SerieID + Environment.NewLine;
-                        Foo3 += "      PasientRegiserID:" + behandling.PasientRegisterID + Environment.NewLine;
-                        Foo3 += "      BehandlingsDato:" + behandling.BehandlingsDato.ToShortDateString() + Environment.NewLine;
-                        Foo3 += "      BehandlingsKlokken:" + behandling.BehandlingsDato.ToShortTimeString() + Environment.NewLine;
-                        Foo3 += "      GUID:" + behandling.GUID.ToString() + Environment.NewLine;
-                        Foo3 += "      RegningNr:" + behandling.RegningNr.ToString() + Environment.NewLine;
-                        Foo3 += "      BehandlingNr:" + behandling.BehandlingNr.ToString() + Environment.NewLine;
-                        Foo3 += "      FriKort:" + behandling.FriKort.ToString() + Environment.NewLine;
-                        Foo3 += "      Yrkesskade:" + behandling.Yrkesskade.ToString() + Environment.NewLine;
-                        Foo3 += "      Reisetid:" + behandling.Reisetid.ToString() + Environment.NewLine;
-                        Foo3 += "      Kilometer:" + behandling.Kilometer.ToString() + Environment.NewLine;
-                        Foo3 += "      erG:" + behandling.erG.ToString() + Environment.NewLine;
+                        behandlingTekst += "      --------------------" + Environment.NewLine;
+                        behandlingTekst += "      ID:" + behandling.ID + Environment.NewLine;
+                        behandlingTekst += "      SerieID:" + behandling.SerieID + Environment.NewLine;
+                        behandlingTekst += "      PasientRegiserID:" + behandling.PasientRegisterID + Environment.NewLine;
+                        behandlingTekst += "      BehandlingsDato:" + behandling.BehandlingsDato.ToShortDateString() + Environment.NewLine;
+                        behandlingTekst += "      BehandlingsKlokken:" + behandling.BehandlingsDato.ToShortTimeString() + Environment.NewLine;
+                        behandlingTekst += "      GUID:" + behandling.GUID.ToString() + Environment.NewLine;
+                        behandlingTekst += "      RegningNr:" + behandling.RegningNr.ToString() + Environment.NewLine;
+                        behandlingTekst += "      BehandlingNr:" + behandling.BehandlingNr.ToString() + Environment.NewLine;
+                        behandlingTekst += "      FriKort:" + behandling.FriKort.ToString() + Environment.NewLine;
+                        behandlingTekst += "      Yrkesskade:" + behandling.Yrkesskade.ToString() + Environment.NewLine;
+                        behandlingTekst += "      Reisetid:" + behandling.Reisetid.ToString() + Environment.NewLine;
+                        behandlingTekst += "      Kilometer:" + behandling.Kilometer.ToString() + Environment.NewLine;
+                        behandlingTekst += "      erG:" + behandling.erG.ToString() + Environment.NewLine;
                         for (int i = 0; i < 16; i++)
                         {
-                            if (behandling.TakstKoder[i].kode.IsSet()) Foo3 += "      Takstkode" + i + ":" + behandling.TakstKoder[i].kode + Environment.NewLine;
+                            if (behandling.TakstKoder[i].kode.IsSet()) behandlingTekst += "      Takstkode" + i + ":" + behandling.TakstKoder[i].kode + Environment.NewLine;
                         }
 
                         if (behandling.Merknad != null)
-                            Foo3 += "      Merknad:" + behandling.Merknad.ToString() + Environment.NewLine;
+                            behandlingTekst += "      Merknad:" + behandling.Merknad.ToString() + Environment.NewLine;
                     }
-                    Foo2 += Foo3;
-                    Foo2 += "   --------------------" + Environment.NewLine;
+                    serieTekst += behandlingTekst;
+                    serieTekst += "   --------------------" + Environment.NewLine;
                 }
-                rapport += Environment.NewLine + Foo + Foo2;
+                rapport += Environment.NewLine + pasientTekst + serieTekst;
             }
             return rapport;
         }
