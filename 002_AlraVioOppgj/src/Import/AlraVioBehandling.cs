@@ -70,7 +70,7 @@ namespace AlraVio.Oppgj.Import
             if (enkeltregning.Merknad != null)
                 Merknad = enkeltregning.Merknad;
 
-            int i1 = 0;
+            int takstNr = 0;
             if (enkeltregning.Behandling.Takst != null)
             {
                 foreach (QuaneRen.Common.Xsd.Messages.Behandlerkrav.Takst takst in enkeltregning.Behandling.Takst)
@@ -94,10 +94,10 @@ namespace AlraVio.Oppgj.Import
                                 TakstKoder[15].kode = "F22b";
                             if (Reisetid > 0)
                             {
-                                double rd = takst.Verdi.V / Reisetid;
-                                TakstKoder[14].refusjon = rd;
+                                double fordeltverdi = takst.Verdi.V / Reisetid;
+                                TakstKoder[14].refusjon = fordeltverdi;
                                 if (Reisetid > 1)
-                                    TakstKoder[15].refusjon = rd * (Reisetid - 1);
+                                    TakstKoder[15].refusjon = fordeltverdi * (Reisetid - 1);
                             }
                         }
                         else if (takst.Kode == "F21")
@@ -106,12 +106,12 @@ namespace AlraVio.Oppgj.Import
                             TakstKoder[5].kode = "F21";
                             TakstKoder[5].refusjon = takst.Verdi.V;
                         }
-                        else if (i1 < 14)
+                        else if (takstNr < 14)
                         {
-                            TakstKoder[i1].kode = takst.Kode;
-                            TakstKoder[i1].refusjon = takst.Verdi.V;
-                            if (i1 == 3) { i1 = 7; }
-                            i1++;
+                            TakstKoder[takstNr].kode = takst.Kode;
+                            TakstKoder[takstNr].refusjon = takst.Verdi.V;
+                            if (takstNr == 3) { takstNr = 7; }
+                            takstNr++;
                         }
                     }
                 }
