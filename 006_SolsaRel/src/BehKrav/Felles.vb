@@ -162,6 +162,7 @@ Module Felles
         _tadapterT.ClearBeforeFill = False
         ' Keeping this connection open means the therapist Fills do not reopen it for every ID.
         _tadapterT.Connection.Open()
+        Try
 
         For Each dRad As DataRow In GrupperBy("TID", XMLDataSet).Rows
             _tadapterT.Fill(_ATDataSet.tbl_Terapeuter, dRad("TID"))
@@ -189,7 +190,9 @@ Module Felles
         For Each dRad As DataRow In GrupperBy("BID", XMLDataSet).Rows
             _tadapterB.Fill(_ATDataSet.tbl_Behandling, dRad("BID"))
         Next
-        _tadapterT.Connection.Close()
+        Finally
+            _tadapterT.Connection.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Returns one row per distinct value of the column. For example, TID values 5, 5 and 7 give
