@@ -104,6 +104,12 @@ INSERT INTO tbl_Behandling (ID, BehandlingsSerieID, PasientID, TerapeutID, Behan
             Assert.Equal("690", sum(0))
             Assert.Equal("A2ax1=200 F21x12=10 F22x3=50", takster(1))
             Assert.Equal("470", sum(1))
+            ' With no free-card amount, travel time or kilometres each line goes once, and the claim keeps all its bills.
+            Installasjon.Sql(inst.Sti("Data/EldaLix_Data3.mdb"), "UPDATE tbl_Behandling SET FriKort = NULL, Kilometer = 0, Reisetid = NULL WHERE ID = 2;")
+            doc = Melding(inst.Access(Krav(inst, "x.GetMessage")))
+            ns = Navnerom(doc)
+            Assert.Equal("A2ax1=200 F21x1=120 F22x1=50", takster(1))
+            Assert.Equal("370|4", sum(1) & "|" & doc.SelectNodes("//b:Enkeltregning", ns).Count)
             ' Nationality other than Norway goes with its name from the country codes.
             Assert.Equal("Tyskland", doc.SelectSingleNode("//b:Patient/b:Nationality/@DN", ns).Value)
             Assert.Equal("N", doc.SelectSingleNode("//b:Patient/b:ArbeidstagerNorge/@V", ns).Value)

@@ -157,7 +157,7 @@ Friend Class FillUtData
             'Tillatte verdier: F = Frikort, B = Barn under 16 år, Y = Yrkesskade. 
             Dim s As String = ""
             'F = frikort
-            If _behData.FriKort <> 0 Then s = "F"
+            If Not _behData.IsFriKortNull AndAlso _behData.FriKort <> 0 Then s = "F"
 
             'Y= yrkesskade
             If _behData.Yrkesskade AndAlso s <> "F" Then s = "Y"
@@ -730,7 +730,7 @@ Friend Class FillUtData
             ' Example: _verdi 100 with Reisetid 3 adds 200 here and 100 below, 300 in all, while
             ' Verdi.V shows 100. With the G flag and _fullRef 40, a further (120 - 40) * 3/4 = 60
             ' is added here and 30 below.
-            If _kode = "F22" Then
+            If _kode = "F22" AndAlso Not _behData.IsReisetidNull Then
                 _behandling.Takst(index).Antall = _behData.Reisetid
                 Dim _tempSamlet As Decimal = (_verdi * _behData.Reisetid) - _verdi 'til 2. reisetid..
                 If _gFaktor Then
@@ -745,9 +745,8 @@ Friend Class FillUtData
             ' Here _verdi arrives as the total for the trip and is turned into a per-kilometre
             ' rate, but the sum still ends up equal to the total. Example: 50 over 10 km gives a
             ' rate of 5, with 45 added here and 5 below, 50 in all, while Verdi.V shows 5. A
-            ' Kilometer of zero makes the division throw. The catch in KlargjorBehandlerkrav then
-            ' shows a message box and no further rows are processed.
-            If _kode = felles.T_REISEPRKMTAKSTKODE Then
+            ' Kilometer of zero skips this step, so the line keeps Antall 1 and the whole amount.
+            If _kode = felles.T_REISEPRKMTAKSTKODE AndAlso _behData.Kilometer <> 0 Then
                 _behandling.Takst(index).Antall = _behData.Kilometer
                 _verdi = _verdi / _behData.Kilometer
 
