@@ -271,8 +271,8 @@ Public Class xmlinfo
 
 
             Catch ex As Exception
-                ' Errors are shown and not rethrown. The caller gets "" if the failure came before
-                ' the header was built. A later failure returns the header XML as it stood.
+                ' Errors are shown and not rethrown. The caller gets "" whenever any step fails.
+                strGetMessage = ""
                 MessageBox.Show(ex.Message, "Feil", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
@@ -356,6 +356,7 @@ Public Class xmlinfo
 
 
             Catch ex As Exception
+                strGetMessage = ""
                 MessageBox.Show(ex.Message, "Feil", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
