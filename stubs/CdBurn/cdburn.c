@@ -2,7 +2,7 @@
  * libraries Mono looks for when the code asks Windows for them:
  *   libole32.so    CoCreateInstance: the shell's burner (CLSID_CDBurn) with its ICDBurn interface;
  *   libshell32.so  SHGetFolderPathW(CSIDL_CDBURN_AREA): the burner's staging folder;
- *   libwinmm.so    mciSendStringA: the drive's door.
+ *   libwinmm.so    mciSendStringA: the drive's door, through an alias opened on "E:".
  * There is one recorder drive, E:\. Its staging folder is ~/.local/share/Microsoft/Windows/Burn/Burn, as on Windows;
  * Burn writes the staged files onto the disc, the folder ~/.local/share/Microsoft/Windows/Burn/CD-plate (emptied first,
  * as a new disc), and says so; opening the door says so. */
@@ -11,6 +11,7 @@
 #include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
+#include <strings.h>
 #include <sys/stat.h>
 
 typedef struct { uint32_t d1; uint16_t d2, d3; uint8_t d4[8]; } GUID;
@@ -125,8 +126,21 @@ int SHGetFolderPathW(void *vindu, int mappeId, void *token, int flagg, uint16_t 
     return S_OK;
 }
 
+/* The door answers through an alias opened on the recorder's drive, "E:"; another device name is refused as MCI does. */
+#define MCIERR_INVALID_DEVICE_NAME 263
+static char alias[64];
+
 int mciSendStringA(const char *kommando, char *svar, uint32_t lengde, void *vindu)
 {
+    char enhet[64], navn[64];
+    if (sscanf(kommando, "open %63s alias %63s", enhet, navn) == 2) {
+        if (strcasecmp(enhet, "E:")) return MCIERR_INVALID_DEVICE_NAME;
+        strcpy(alias, navn);
+        return 0;
+    }
+    if ((sscanf(kommando, "Set %63s", navn) != 1 && sscanf(kommando, "close %63s", navn) != 1) || !alias[0] || strcmp(navn, alias))
+        return MCIERR_INVALID_DEVICE_NAME;
     if (strstr(kommando, "Door Open")) { printf("CD-brenner %s: skuffen er løst ut\n", STASJON); fflush(stdout); }
+    if (!strncmp(kommando, "close", 5)) alias[0] = 0;
     return 0;
 }

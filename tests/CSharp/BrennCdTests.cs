@@ -86,5 +86,27 @@ namespace AlraVio.Tests
                 Assert.DoesNotContain("brent", utskrift);
             }
         }
+
+        [Theory]
+        [InlineData("QuaneRen.BurnCD")]
+        [InlineData("SolsaRel.BrennCD.Funksjoner")]
+        public void AStagedFileOfTheSameNameStopsTheBurnWithItsMessageAndIsClearedForTheNext(string klasse)
+        {
+            using (var inst = NyInstallasjon())
+            {
+                Directory.CreateDirectory(Burn(inst, "Burn"));
+                File.WriteAllText(Path.Combine(Burn(inst, "Burn"), "oppgjor.xml"), "gammel");
+                var access = Apne(inst, klasse, "vedlegg.pdf");
+                Skjerm.Klikk(Skjerm.FinnVindu("^Brenn CD$"), 5, 5);
+                Skjerm.FinnVindu("oppgjor.xml");
+                Assert.DoesNotContain("brent", Lukk(access));
+                Assert.Empty(Directory.GetFiles(Burn(inst, "Burn")));
+                access = Apne(inst, klasse, "vedlegg.pdf");
+                Skjerm.Klikk(Skjerm.FinnVindu("^Brenn CD$"), 5, 5);
+                System.Threading.Thread.Sleep(1000);
+                Assert.Contains("CD-brenner E:\\: 2 filer brent til", Lukk(access));
+                Assert.Equal("<oppgjor/>", File.ReadAllText(Path.Combine(Burn(inst, "CD-plate"), "oppgjor.xml")));
+            }
+        }
     }
 }

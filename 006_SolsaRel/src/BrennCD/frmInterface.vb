@@ -43,7 +43,7 @@ Friend Class frmInterface
         Dim Driveletter As String = Me._cdDrive
         ' The drive path is stripped to a bare letter, e.g. "E:\" becomes "E", because OpenCdDoor
         ' adds the colon itself.
-        Driveletter = Driveletter.Replace("\", "")
+        Driveletter = Driveletter.Replace("\", "").Replace(":", "")
         OpenCdDoor(Driveletter)
     End Sub
 
@@ -72,26 +72,31 @@ Friend Class frmInterface
         ' Plain concatenation works only because the staging path already ends with a backslash.
         Dim Cilfil As String = Me._cdBurnPath & Path.GetFileName(OppgFil)
         ' File.Copy does not overwrite. A file of the same name already in the staging folder, or
-        ' two source files sharing a name, throws IOException.
-        File.Copy(OppgFil, Cilfil)
+        ' two source files sharing a name, throws IOException, whose message the label shows.
+        Try
+            File.Copy(OppgFil, Cilfil)
 
-        For Each Fil In ColOppgFil
-            Dim FilCilfil As String = Me._cdBurnPath & Path.GetFileName(Fil)
-            File.Copy(Fil, FilCilfil)
-        Next
+            For Each Fil In ColOppgFil
+                Dim FilCilfil As String = Me._cdBurnPath & Path.GetFileName(Fil)
+                File.Copy(Fil, FilCilfil)
+            Next
 
-        ' The folder is emptied only after Burn returns. Every file in it is deleted, not just the
-        ' ones copied here.
-        If File.Exists(Cilfil) Then
-            Me._sbburn.Burn(Me.Handle)
-
+            If File.Exists(Cilfil) Then
+                Me._sbburn.Burn(Me.Handle)
+            End If
+        Catch ex As Exception
+            LabelMelding.Text = ex.Message
+            LabelMelding.Visible = True
+        Finally
+            ' The folder is emptied after Burn returns or a copy or burn fails. Every file in it is
+            ' deleted, not just the ones copied here.
             Dim dirInfo As New DirectoryInfo(Me._cdBurnPath)
             Dim files() As FileInfo = dirInfo.GetFiles()
             Dim fi As FileInfo
             For Each fi In files
                 File.Delete(fi.FullName)
             Next
-        End If
+        End Try
     End Sub
 
     Private Sub frmInterface_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -48,7 +48,7 @@ namespace QuaneRen.GUIs.BrennCD
         {
             string _DriveLetter = _cdDrive;
             // "E:\" becomes "E"; OpenCdDoor adds the colon back.
-            _DriveLetter = _DriveLetter.Replace(@"\", "");
+            _DriveLetter = _DriveLetter.Replace(@"\", "").Replace(":", "");
             OpenCdDoor(_DriveLetter);
         }
 
@@ -75,20 +75,32 @@ namespace QuaneRen.GUIs.BrennCD
             string _FilnavnNyDestinasjon = _cdBurnPath + Path.GetFileName(OppgFil);
             
             // Copy does not overwrite, so it throws if the staging area already holds a file of
-            // the same name, including two extra files sharing a name.
-            File.Copy(OppgFil, _FilnavnNyDestinasjon);
-
-            foreach (string fil in ColOppgFil)
+            // the same name, including two extra files sharing a name; the message is shown.
+            try
             {
-                string _FilnavnNyDestinasjon2 = _cdBurnPath + Path.GetFileName(fil);
-                File.Copy(fil, _FilnavnNyDestinasjon2);
+                File.Copy(OppgFil, _FilnavnNyDestinasjon);
+
+                foreach (string fil in ColOppgFil)
+                {
+                    string _FilnavnNyDestinasjon2 = _cdBurnPath + Path.GetFileName(fil);
+                    File.Copy(fil, _FilnavnNyDestinasjon2);
+                }
+
+                // Burning runs only if the main file reached staging.
+                if (File.Exists(_FilnavnNyDestinasjon))
+                {
+                    _sbburn.Burn(Handle);
+                }
             }
-
-            // Burning runs only if the main file reached staging; afterwards every file in the
-            // staging folder is deleted, not only the ones copied here.
-            if (File.Exists(_FilnavnNyDestinasjon))
+            catch (Exception ex)
             {
-                _sbburn.Burn(Handle);
+                LabelMelding.Text = ex.Message;
+                LabelMelding.Visible = true;
+            }
+            finally
+            {
+                // After Burn returns or a copy or burn fails, every file in the staging folder is
+                // deleted, not only the ones copied here.
                 var dir = new DirectoryInfo(_cdBurnPath);
                 foreach (FileInfo fi in dir.GetFiles())
                 {
