@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Globalization
 Imports System.Xml
 Imports System.Xml.Serialization
 Imports System.Windows.Forms
@@ -67,18 +68,18 @@ Public Class Epikrise
         _me.GenDate = New EpikriseDataSet.TS
         ' Uppercase T is not a format specifier, so it is copied literally between the date and
         ' the time.
-        _me.GenDate.V = Date.Now.ToString("yyyy-MM-ddTHH:mm:ss")
+        _me.GenDate.V = Date.Now.ToString("yyyy-MM-ddTHH:mm:ss", CultureInfo.InvariantCulture)
         _me.MsgId = _epikrise.MsgId
         _me.ServRprt = New EpikriseDataSet.ServRprt
         _me.ServRprt.ServType = New EpikriseDataSet.CS
         _me.ServRprt.ServType.V = _tilbakemelding_tjenestetype
         _me.ServRprt.IssueDate = New EpikriseDataSet.TS
-        _me.ServRprt.IssueDate.V = Date.Now.ToString("yyyy-MM-ddTHH:mm:ss")
+        _me.ServRprt.IssueDate.V = Date.Now.ToString("yyyy-MM-ddTHH:mm:ss", CultureInfo.InvariantCulture)
         ' IssueDate defaults to now and is replaced by the series' SisteEpikriseDato when one is
         ' stored.
         If _epikrise.tbl_BehandlingsSerieRow IsNot Nothing Then
             If _epikrise.tbl_BehandlingsSerieRow.IsSisteEpikriseDatoNull = False Then
-                _me.ServRprt.IssueDate.V = _epikrise.tbl_BehandlingsSerieRow.SisteEpikriseDato.ToString("yyyy-MM-ddTHH:mm:ss")
+                _me.ServRprt.IssueDate.V = _epikrise.tbl_BehandlingsSerieRow.SisteEpikriseDato.ToString("yyyy-MM-ddTHH:mm:ss", CultureInfo.InvariantCulture)
             End If
         End If
 
@@ -500,8 +501,8 @@ Public Class Epikrise
             '3. Putter innoldet av epikrisemeldingen inn i hodet
             Dim _hodeMelding As String = HentHodeMelding(_epikriseMelding)
             'Sjekk om feltet er tomt.. hvis det er blitt det, avslutt
-            If _hodeMelding.Length = 0 Then
-                Return _hodeMelding
+            If _epikriseMelding.Length = 0 Then
+                Return ""
             End If
             '4. Send med hode-melding for signering.
             Dim serf As New Sertifikat
@@ -518,7 +519,7 @@ Public Class Epikrise
                 _signertHodeMelding = ""
 
                 ' This property getter shows a modal dialog, so reading it can wait on user input.
-                MessageBox.Show("Ingen sertifikat valgt.", "Signering avbrutt", _
+                MessageBox.Show(New windowHandle(New IntPtr(_motherHWND)), "Ingen sertifikat valgt.", "Signering avbrutt", _
                 MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             End If
