@@ -99,6 +99,7 @@ Module Felles
         ' below. It is closed only at the end, whether or not a row was found.
         _QueriesEpikrise.Connection.Open()
 
+        Try
         If _QueriesEpikrise.Fill(_EpikriseDSet.tbl_Epikrise, _epikriseID) > 0 Then
         Dim _dRowsEpikrise As EpikriseDS.tbl_EpikriseRow = _EpikriseDSet.tbl_Epikrise.Rows(0)
 
@@ -184,7 +185,9 @@ Module Felles
         FillEpikriseData = True
         End If
 
+        Finally
         _QueriesEpikrise.Connection.Close()
+        End Try
 
     End Function
 
@@ -203,6 +206,7 @@ Module Felles
 
         _QueriesEpikrise.Connection.Open()
 
+        Try
         ' Unlike FillEpikriseData, this does not load anamnesis or case history.
         If _QueriesEpikrise.Fill(_EpikriseDSet.tbl_Hurtigrapport, _hurtigrapportID) > 0 Then
 
@@ -268,7 +272,9 @@ Module Felles
             FillHurtigrapportData = True
         End If
 
+        Finally
         _QueriesEpikrise.Connection.Close()
+        End Try
 
     End Function
 
