@@ -101,9 +101,13 @@ INSERT INTO tbl_Hurtigrapport (SerieID, PasientID, TerapeutID, Fritekst, Målopp
     <Fact>
     Public Sub AnIdWithNoPatientGivesNothing()
         Using inst = NyInstallasjon()
-            Dim ut = Kjor(inst, "Epikrise", "Print e.HentEpikriseXML(99)")
+            inst.LagSertifikat()
+            Dim ut = Kjor(inst, "Epikrise", "Print e.HentEpikriseXML(99)", "Print e.GetSignedMessage(99, """", False, False, False)")
             ' The printed value is an empty line right after the file line; Mono may add its own X warning after it.
             Assert.Contains(".mde" & vbLf & vbLf, ut)
+            ' With a certificate at hand, no header with empty content is signed either.
+            Assert.DoesNotContain("<MsgHead", ut)
+            Assert.DoesNotContain("<MsgHead", Kjor(inst, "Hurtigrapport", "Print e.GetSignedMessage(99, """", False, False, False)"))
         End Using
     End Sub
 End Class

@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Text
+Imports System.Globalization
 Imports System.Xml
 Imports System.Xml.Serialization
 Imports System.Security.Cryptography.X509Certificates
@@ -119,7 +120,7 @@ Public Class Hurtigrapport
             Dim SignertMelding As String
             ' HentHurtigrapportXML has to run first. It sets MeldingsFunksjon and
             ' MeldingsFunksjonsBeskr, which HentHodeMelding copies into the header type.
-            SignertMelding = HentHodeMelding(XmlInnhold)
+            If XmlInnhold.Length > 0 Then SignertMelding = HentHodeMelding(XmlInnhold) Else SignertMelding = ""
             ' An empty envelope is returned as it is, without opening certificate selection.
             If SignertMelding.Length = 0 Then
                 GetSignedMessage = SignertMelding
@@ -134,7 +135,7 @@ Public Class Hurtigrapport
                 ' caller gets an empty string.
                 If SignertMelding = "I" Then
                     SignertMelding = ""
-                    MessageBox.Show("Ingen sertifikat valgt.", "Signering avbrutt", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(New windowHandle(New IntPtr(_motherHWND)), "Ingen sertifikat valgt.", "Signering avbrutt", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
                 GetSignedMessage = SignertMelding
             End If
@@ -170,7 +171,7 @@ Public Class Hurtigrapport
         xmlMelding.GenDate = New EpikriseDataSet.TS
         ' Local time with no offset. The "T" is not a format specifier, so it is written literally
         ' between the date and the time.
-        xmlMelding.GenDate.V = DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ss")
+        xmlMelding.GenDate.V = DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ss", CultureInfo.InvariantCulture)
 
         xmlMelding.MsgId = rpt.MsgId
         xmlMelding.ServRprt = New EpikriseDataSet.ServRprt
@@ -178,13 +179,13 @@ Public Class Hurtigrapport
         xmlMelding.ServRprt.ServType.V = _tilbakemelding_tjenestetype
 
         xmlMelding.ServRprt.IssueDate = New EpikriseDataSet.TS
-        xmlMelding.ServRprt.IssueDate.V = DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ss")
+        xmlMelding.ServRprt.IssueDate.V = DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ss", CultureInfo.InvariantCulture)
 
         If rpt.tbl_BehandlingsSerieRow IsNot Nothing Then
             If rpt.tbl_BehandlingsSerieRow.IsSisteEpikriseDatoNull = False Then
                 ' If the series has a last epikrise date, it replaces the current time as the
                 ' issue date.
-                xmlMelding.ServRprt.IssueDate.V = rpt.tbl_BehandlingsSerieRow.SisteEpikriseDato.ToString("yyyy-MM-ddTHH:mm:ss")
+                xmlMelding.ServRprt.IssueDate.V = rpt.tbl_BehandlingsSerieRow.SisteEpikriseDato.ToString("yyyy-MM-ddTHH:mm:ss", CultureInfo.InvariantCulture)
             End If
         End If
 
