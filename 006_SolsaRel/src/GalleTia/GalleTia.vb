@@ -167,8 +167,9 @@ Namespace GalleTia
         Private Sub GetAllData()
             Dim connstring As String = GetConnectionString()
 
+            Dim exorprogramsTa As AlraVioDataSetTableAdapters.tbl_ExorProgramsTableAdapter = Nothing
             Try
-                Dim exorprogramsTa As New AlraVioDataSetTableAdapters.tbl_ExorProgramsTableAdapter
+                exorprogramsTa = New AlraVioDataSetTableAdapters.tbl_ExorProgramsTableAdapter
                 Dim patientsTa As New AlraVioDataSetTableAdapters.tbl_PasienterTableAdapter
                 Dim therapistsTa As New AlraVioDataSetTableAdapters.tbl_TerapeuterTableAdapter
                 If _CustomersForm Is Nothing Then
@@ -195,6 +196,7 @@ Namespace GalleTia
                 patientsTa.Connection.Close()
                 exorprogramsTa.Connection.Close()
             Catch ex As System.Exception
+                If exorprogramsTa IsNot Nothing Then exorprogramsTa.Connection.Close()
                 MsgBox("GetAllData error:" & vbCrLf & "(" & ex.Message & ")", MsgBoxStyle.Critical, "Feil")
             End Try
         End Sub
