@@ -123,9 +123,9 @@ Class XMLoutputFile
 		Try
 			' Cleared first, so a failed read no longer leaves the previous file's rows.
 			OutputDataset.Clear()
-			Dim reader As XmlReader = XmlReader.Create(_workingDirectory & "\output.xml")
-			OutputDataset.ReadXml(reader)
-			reader.Close()
+			Using reader As XmlReader = XmlReader.Create(_workingDirectory & "\output.xml")
+				OutputDataset.ReadXml(reader)
+			End Using
 		Catch ex As Exception
 			MsgBox(ex.Message & "(LastInnXML)")
 			_lastError &= ex.Message & vbNewLine
