@@ -53,7 +53,7 @@ Public Class DetectRemovableDevices
             ' pass, so a change applies from the next sleep.
             Thread.Sleep(_millisecBetweenCheck)
 
-            If _stopDetection Then
+            If _stopDetection OrElse Thread.CurrentThread IsNot _driveThread Then
                 Exit Do
             End If
 
@@ -61,7 +61,7 @@ Public Class DetectRemovableDevices
 
 
             'Ny enhet koblet til
-            If driveLetters.Count > _startDriveLetters.Count Then
+            If driveLetters.Count >= _startDriveLetters.Count Then
                 Dim foundDrive As Boolean = False
                 Dim foundDriveLetters As ArrayList = Nothing
 
