@@ -26,7 +26,7 @@ Public Class ZipUtil
             data = New Byte(CInt(cSource.Length) - 1) {}
             Dim counter As Integer = cSource.Read(data, 0, data.Length)
             ' Create the GZipStream to write out the compressed file
-            outFile = New FileStream(destinationFile, FileMode.OpenOrCreate, FileAccess.Write)
+            outFile = New FileStream(destinationFile, FileMode.Create, FileAccess.Write)
             ' Create the compression stream
             outStream = New GZipStream(outFile, CompressionMode.Compress, True)
             ' Now write out each of the bytes
