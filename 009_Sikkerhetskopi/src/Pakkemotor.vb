@@ -11,7 +11,7 @@ Friend Class Pakkemotor
                 zip1.Password = "1234"
                 ' Item returns Nothing for a name not in the archive, which throws here and is
                 ' reported as a failure.
-                zip1.Item(_fil).Extract(_destinasjonsKatalog)
+                zip1.Item(_fil).Extract(_destinasjonsKatalog, ExtractExistingFileAction.OverwriteSilently)
             End Using
         Catch ex As Exception
             _resultat = False
