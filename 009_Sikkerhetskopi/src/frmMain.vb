@@ -377,32 +377,12 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' DatoBane and SikkerhetskopiBane are the values stored by the last successful backup, since
-    ''' this button is only made visible after one.
+    ''' SikkerhetskopiBaneTotal is the folder written by the last successful backup, with its date
+    ''' or new folder, since this button is only made visible after one.
     ''' </summary>
     Private Sub btnOpenFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenFolder.Click
         Try
-            Dim _Baneikkesammet As String = _konfiguarsjon.SikkerhetskopiBane
-
-            ' Sjekker om vi skal lage datobane først?
-            If _konfiguarsjon.DatoBane Then
-                ' The date folder is DDMMYYYY, e.g. 5 March 2024 gives "05032024". It is taken at
-                ' click time, not from the backup.
-                Dim _Dag As String = DateTime.Now.Day
-                If Len(_Dag) = 1 Then
-                    _Dag = "0" & _Dag
-                End If
-
-                Dim _Mnd As String = DateTime.Now.Month
-                If Len(_Mnd) = 1 Then
-                    _Mnd = "0" & _Mnd
-                End If
-
-                Dim DatoString As String = _Dag & _Mnd & DateTime.Now.Year
-                _Baneikkesammet = Felles.SlaaSammedBaneOgFil(_Baneikkesammet, DatoString)
-            End If
-
-            System.Diagnostics.Process.Start("explorer.exe", _Baneikkesammet)
+            System.Diagnostics.Process.Start("explorer.exe", _konfiguarsjon.SikkerhetskopiBaneTotal)
 
         Catch ex As Exception
             MsgBox(ex.Message)

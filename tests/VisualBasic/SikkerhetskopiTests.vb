@@ -73,6 +73,12 @@ Public Class SikkerhetskopiTests
                 ' The second backup of the day goes into a folder named by the time.
                 Trykk("&Lag sikkerhetskopi", "Ferdig", "OK")
                 Assert.Single(Directory.GetDirectories(dag), Function(d) File.Exists(Path.Combine(d, "atback.sik")))
+                ' "Vis sikkerhetskopi" shows the folder of the backup just made.
+                Dim ut = p.StandardOutput.ReadToEndAsync()
+                Skjerm.Klikk(Skjerm.FinnVindu("^Vis sikkerhetskopi$"), 5, 5)
+                Threading.Thread.Sleep(1000)
+                Skjerm.Lukk(Skjerm.FinnVindu("^Sikkerhetskopiering og Gjenoppretting av data i AlraVio$"))
+                Assert.Contains("explorer.exe: " & Directory.GetDirectories(dag).Single() & vbLf, ut.Result)
             End Using
 
             File.WriteAllText(inst.Sti("Data/log.mde"), "endret")
