@@ -74,6 +74,7 @@ Public Class LogViewer
         Dim frm As Form
         frm = New AboutBox1()
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub ToolStripButtonAvslutt_Click(sender As Object, e As EventArgs) Handles ToolStripButtonAvslutt.Click
