@@ -115,9 +115,20 @@ Public Class Merknader
 
     ' Avslutte
     Private Sub cmdLukk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdLukk.Click
-        RaiseEvent LukkSkjema(False, "")
+        Dim booVarEndret As Boolean = _dirty
         Me.Close()
+        If Not (booVarEndret AndAlso Not _dirty) Then
+            RaiseEvent LukkSkjema(False, "")
+        End If
     End Sub
+
+    Private Shared Function ErValgt(ByVal strValgt As String, ByVal strKode As String) As Boolean
+        If strKode.Length = 0 Then Return False
+        For Each strDel As String In strValgt.Split(","c)
+            If strDel.Trim() = strKode Then Return True
+        Next
+        Return False
+    End Function
 
     ' Laster inn alle mulige merknadsgrupper i listen
     ' On the form's Load: Mono never raises ToolStripContentPanel.Load.
@@ -144,7 +155,7 @@ Public Class Merknader
                 clbi.Description = TakstregisterDataSetRow.Beskrivelse
             End If
             ' Oppdater metoden her hvis den valgte merknadskoden endres til CHAR(4) eller byttreferanse
-            clbi.Selected = (InStr(strValgt, clbi.Text) <> 0)
+            clbi.Selected = ErValgt(strValgt, clbi.Text)
             chkMerknad.Items.Add(clbi, clbi.Selected)
             If (clbi.Selected) Then
                 If txtMerknad.TextLength = 0 Then
@@ -175,8 +186,8 @@ Public Class Merknader
                 Case Windows.Forms.DialogResult.Cancel
                     Return False
                 Case Windows.Forms.DialogResult.Yes
-                    ' Reached from cmdLukk as well, so the caller can receive LukkSkjema(False,
-                    ' "") followed by LukkSkjema(True, ...).
+                    ' Reached from cmdLukk as well; cmdLukk then skips LukkSkjema(False, "") after
+                    ' LukkSkjema(True, ...) has been raised here.
                     Return LagreEndringer()
             End Select
         End If

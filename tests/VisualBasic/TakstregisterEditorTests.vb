@@ -4,7 +4,7 @@ Imports Xunit
 
 Public Class TakstregisterEditorTests
 
-    ''' <summary>Codes for two dates of user group 1 (two codes on the later) and two of group 2, and two remark groups of group 1's later date.</summary>
+    ''' <summary>Codes for two dates of user group 1 (two codes on the later) and two of group 2, and three remark groups of group 1's later date.</summary>
     Private Const Register As String = "
 INSERT INTO [tbl_BehandlingsSerie Takstregister] (Takstkode, [Takst beskrivelse], HonorarTakst, ReffusjonsTakst, Tillegg, Minutter, FraDato, IndBehFormGruppe, Brukertype, Ugyldig, Gyldig, Merknad, Repitisjon, SerieRepitisjon, Krever, FullBeskrivelse) VALUES
  ('A2a', 'Behandling', 350.5, 200.25, 0, 30, '2024-01-01 00:00:00', 1, 1, '', '', '', 0, -1, '', ''),
@@ -12,7 +12,7 @@ INSERT INTO [tbl_BehandlingsSerie Takstregister] (Takstkode, [Takst beskrivelse]
  ('A2b', 'Lang behandling', 460, 310, 0, 45, '2024-07-01 00:00:00', 1, 1, '', '', '', 0, -1, '', ''),
  ('B1', 'Gruppe to', 90, 40, 0, 30, '2024-01-01 00:00:00', 1, 2, '', '', '', 0, 0, '', ''),
  ('B1', 'Gruppe to', 100, 50, 0, 30, '2024-04-01 00:00:00', 1, 2, '', '', '', 0, 0, '', '');
-INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 1, 'M1', 'Gjelder barn'), ('2024-07-01 00:00:00', 1, 'M2', 'Krever henvisning');"
+INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 1, 'M1', 'Gjelder barn'), ('2024-07-01 00:00:00', 1, 'M11', 'Gjelder eldre'), ('2024-07-01 00:00:00', 1, 'M2', 'Krever henvisning');"
 
     Private Const Honorarer As String = "SELECT Takstkode || ' ' || substr(FraDato, 1, 10) || ' ' || Brukertype || ' ' || HonorarTakst || ' ' || Merknad FROM [tbl_BehandlingsSerie Takstregister] ORDER BY Brukertype, FraDato, Takstkode;"
 
@@ -110,10 +110,10 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
             ' The row header of the second row, which is not the current one.
             Skjerm.DobbeltKlikk(vindu, 20, 82)
             Skjerm.FinnVindu("^Rediger takstkode$")
-            ' Tick both remark groups and describe them.
+            ' Tick the last two remark groups and describe them.
             Skjerm.Klikk(Skjerm.FinnVindu("^Vis\.\.\.$"), 5, 5)
             Dim merknader = Skjerm.FinnVindu("^Merknader$")
-            For Each gruppe In {New With {.Y = 43, .Tekst = "Bare barn"}, New With {.Y = 57, .Tekst = "Med henvisning"}}
+            For Each gruppe In {New With {.Y = 57, .Tekst = "Bare barn"}, New With {.Y = 71, .Tekst = "Med henvisning"}}
                 Skjerm.Klikk(merknader, 29, gruppe.Y)
                 Skjerm.Klikk(merknader, 29, gruppe.Y)
                 Skjerm.Klikk(merknader, 434, 234)
@@ -127,10 +127,10 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
             Skjerm.FinnVindu("^Overskrive data\?$")
             Skjerm.Klikk(Skjerm.FinnVindu("^Yes$"), 5, 5)
             Vent()
-            Assert.Contains("A2b 2024-07-01 1 460 M1,M2", Installasjon.Sql(data, Honorarer))
-            Assert.Equal("M1|Bare barn" & vbLf & "M2|Med henvisning", Installasjon.Sql(data, "SELECT MType, Beskrivelse FROM tbl_BehandlingsSerie_Takstregister_M ORDER BY MType;"))
+            Assert.Contains("A2b 2024-07-01 1 460 M11,M2", Installasjon.Sql(data, Honorarer))
+            Assert.Equal("M1|Gjelder barn" & vbLf & "M11|Bare barn" & vbLf & "M2|Med henvisning", Installasjon.Sql(data, "SELECT MType, Beskrivelse FROM tbl_BehandlingsSerie_Takstregister_M ORDER BY MType;"))
 
-            ' The groups come back ticked: saved again unchanged they stay chosen.
+            ' The groups come back ticked, and M1 within M11 does not: saved again unchanged they stay chosen.
             Skjerm.Klikk(Skjerm.FinnVindu("^Vis\.\.\.$"), 5, 5)
             Skjerm.Klikk(Skjerm.FinnVindu("^Merknader$"), 662, 25)
             Vent()
@@ -139,7 +139,7 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
             Skjerm.FinnVindu("^Overskrive data\?$")
             Skjerm.Klikk(Skjerm.FinnVindu("^Yes$"), 5, 5)
             Vent()
-            Assert.Contains("A2b 2024-07-01 1 460 M1,M2", Installasjon.Sql(data, Honorarer))
+            Assert.Contains("A2b 2024-07-01 1 460 M11,M2", Installasjon.Sql(data, Honorarer))
         End Using
     End Sub
 
