@@ -20,7 +20,9 @@ Public Class NyTakstkode
     Private Sub SkjulLagretMelding(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles txtTakstkode.TextChanged, txtBeskrivelse.TextChanged, txtEgenandel.TextChanged _
     , txtReffusjon.TextChanged, txtHonorar.TextChanged, txtTid.TextChanged, _
-    txtGyldigFra.TextChanged
+    txtGyldigFra.TextChanged, txtUgyldingeKomb.TextChanged, txtGyldigeKomb.TextChanged, _
+    txtKreverTakstkoder.TextChanged, txtFullBeskrivelse.TextChanged, txtRep.TextChanged, _
+    chkIkkeHelfo.CheckStateChanged, chkKunEnGangPrHenvisning.CheckStateChanged
         lblLagreMelding.Visible = False
         _dirty = True
 

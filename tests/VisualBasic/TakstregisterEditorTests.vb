@@ -140,6 +140,17 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
             Skjerm.Klikk(Skjerm.FinnVindu("^Yes$"), 5, 5)
             Vent()
             Assert.Contains("A2b 2024-07-01 1 460 M11,M2", Installasjon.Sql(data, Honorarer))
+
+            ' A change to the full description alone is asked for on closing, and saved.
+            Skjerm.Klikk(Skjerm.FinnVindu("^Rediger takstkode$"), 200, 420)
+            Skjerm.Skriv("Hele teksten")
+            Skjerm.Klikk(Skjerm.FinnVindu("^L&ukk$"), 5, 5)
+            Skjerm.FinnVindu("^Lagre endringer\?$")
+            Skjerm.Tast("Return")
+            Skjerm.FinnVindu("^Overskrive data\?$")
+            Skjerm.Klikk(Skjerm.FinnVindu("^Yes$"), 5, 5)
+            Vent()
+            Assert.Contains("Hele teksten", Installasjon.Sql(data, "SELECT FullBeskrivelse FROM [tbl_BehandlingsSerie Takstregister] WHERE Takstkode = 'A2b';"))
         End Using
     End Sub
 
