@@ -43,14 +43,14 @@ Public Class Merknader
         If (_dirty) Then
 
             ' Fyll tabellen med data
-            Dim IntBrufgruppedataID As Integer
-            Dim DatedLaberDiagAndreDatoTom As Date
+            Dim intBrukergruppe As Integer
+            Dim datDatogruppe As Date
             Dim objTakstregisterDataSet As New TakstregisterDataSet.tbl_BehandlingsSerie_Takstregister_MDataTable
             ' The table filled on load is not kept, so rows are fetched again with the same date
             ' and user group.
-            DatedLaberDiagAndreDatoTom = Date.Parse(txtDato.Text)
-            IntBrufgruppedataID = Integer.Parse(txtBrukerGruppe.Text)
-            Tbl_BehandlingsSerie_Takstregister_MTableAdapter1.Fill(objTakstregisterDataSet, DatedLaberDiagAndreDatoTom, IntBrufgruppedataID)
+            datDatogruppe = Date.Parse(txtDato.Text)
+            intBrukergruppe = Integer.Parse(txtBrukerGruppe.Text)
+            Tbl_BehandlingsSerie_Takstregister_MTableAdapter1.Fill(objTakstregisterDataSet, datDatogruppe, intBrukergruppe)
 
             ' Først finne rett rad
             For Each itm As Object In chkMerknad.Items
@@ -134,16 +134,16 @@ Public Class Merknader
     ' On the form's Load: Mono never raises ToolStripContentPanel.Load.
     Private Sub ToolStripContainer1_ContentPanel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fyller tabellen med data
-        Dim IntBrufgruppedataID As Integer
-        Dim DatedLaberDiagAndreDatoTom As Date
+        Dim intBrukergruppe As Integer
+        Dim datDatogruppe As Date
         ' The hidden text boxes carry the caller's input and must hold a valid date and integer
         ' before load, or Parse throws.
-        DatedLaberDiagAndreDatoTom = Date.Parse(txtDato.Text)
-        IntBrufgruppedataID = Integer.Parse(txtBrukerGruppe.Text)
+        datDatogruppe = Date.Parse(txtDato.Text)
+        intBrukergruppe = Integer.Parse(txtBrukerGruppe.Text)
         Dim strValgt As String = txtValgt.Text
 
         Dim objTakstregisterDataSet As New TakstregisterDataSet.tbl_BehandlingsSerie_Takstregister_MDataTable
-        Tbl_BehandlingsSerie_Takstregister_MTableAdapter1.Fill(objTakstregisterDataSet, DatedLaberDiagAndreDatoTom, IntBrufgruppedataID)
+        Tbl_BehandlingsSerie_Takstregister_MTableAdapter1.Fill(objTakstregisterDataSet, datDatogruppe, intBrukergruppe)
 
         ' Laster opp listen med merknader
         For Each TakstregisterDataSetRow As TakstregisterDataSet.tbl_BehandlingsSerie_Takstregister_MRow In objTakstregisterDataSet.Rows
