@@ -83,7 +83,7 @@ Public Class Hurtigrapport
 
     Private Function SerializeHurtigrapportMelding(ByRef _message As EpikriseDataSet.Message) As String
 
-        Dim s As New XmlSerializer(CType(_message, EpikriseDataSet.Message).GetType())
+        Dim s As New XmlSerializer(_message.GetType())
 
 
         Dim writer As New StringWriter()

@@ -39,11 +39,11 @@ Friend Class FillUtData
 
                     If felles.BehandlerKrav.Enkeltregning Is Nothing Then
                         felles.BehandlerKrav.Enkeltregning = New BehandlerKrav.Enkeltregning(0) {}
-                        felles.BehandlerKrav.Enkeltregning(0) = CType(_enkeltregning, BehandlerKrav.Enkeltregning)
+                        felles.BehandlerKrav.Enkeltregning(0) = _enkeltregning
                     Else
                         Dim _newSize As Integer = CType(felles.BehandlerKrav.Enkeltregning, Array).GetLength(0)
                         ReDim Preserve felles.BehandlerKrav.Enkeltregning(_newSize)
-                        felles.BehandlerKrav.Enkeltregning(_newSize) = CType(_enkeltregning, BehandlerKrav.Enkeltregning)
+                        felles.BehandlerKrav.Enkeltregning(_newSize) = _enkeltregning
                     End If
 
                     ' Credit notes are not counted in AntallRegninger and add nothing to the
@@ -176,38 +176,38 @@ Friend Class FillUtData
             If Not _behSerieData.IsDiagnoseKode1Null AndAlso _behSerieData.DiagnoseKode1.Length > 0 Then
                 ' Up to three diagnoses are appended in order 1, 2, 3. Null or empty codes are
                 ' skipped without leaving a gap.
-                Dim _diagnose1 As New BehandlerKrav.CV With {.S = "2.16.578.1.12.4.1.1.7170", .V = CType(_behSerieData.DiagnoseKode1, String)}
+                Dim _diagnose1 As New BehandlerKrav.CV With {.S = "2.16.578.1.12.4.1.1.7170", .V = _behSerieData.DiagnoseKode1}
                 If _enkeltregning.Behandling.Diagnose Is Nothing Then
                     _enkeltregning.Behandling.Diagnose = New BehandlerKrav.CV(0) {}
-                    _enkeltregning.Behandling.Diagnose(0) = CType(_diagnose1, BehandlerKrav.CV)
+                    _enkeltregning.Behandling.Diagnose(0) = _diagnose1
                 Else
                     Dim _newSize As Integer = CType(_enkeltregning.Behandling.Diagnose, Array).GetLength(0)
                     ReDim Preserve _enkeltregning.Behandling.Diagnose(_newSize)
-                    _enkeltregning.Behandling.Diagnose(_newSize) = CType(_diagnose1, BehandlerKrav.CV)
+                    _enkeltregning.Behandling.Diagnose(_newSize) = _diagnose1
                 End If
             End If
 
             If Not _behSerieData.IsDiagnoseKode2Null AndAlso _behSerieData.DiagnoseKode2.Length > 0 Then
-                Dim _diagnose2 As New BehandlerKrav.CV With {.S = "2.16.578.1.12.4.1.1.7170", .V = CType(_behSerieData.DiagnoseKode2, String)}
+                Dim _diagnose2 As New BehandlerKrav.CV With {.S = "2.16.578.1.12.4.1.1.7170", .V = _behSerieData.DiagnoseKode2}
                 If _enkeltregning.Behandling.Diagnose Is Nothing Then
                     _enkeltregning.Behandling.Diagnose = New BehandlerKrav.CV(0) {}
-                    _enkeltregning.Behandling.Diagnose(0) = CType(_diagnose2, BehandlerKrav.CV)
+                    _enkeltregning.Behandling.Diagnose(0) = _diagnose2
                 Else
                     Dim _newSize As Integer = CType(_enkeltregning.Behandling.Diagnose, Array).GetLength(0)
                     ReDim Preserve _enkeltregning.Behandling.Diagnose(_newSize)
-                    _enkeltregning.Behandling.Diagnose(_newSize) = CType(_diagnose2, BehandlerKrav.CV)
+                    _enkeltregning.Behandling.Diagnose(_newSize) = _diagnose2
                 End If
             End If
 
             If Not _behSerieData.IsDiagnoseKode3Null AndAlso _behSerieData.DiagnoseKode3.Length > 0 Then
-                Dim _diagnose3 As New BehandlerKrav.CV With {.S = "2.16.578.1.12.4.1.1.7170", .V = CType(_behSerieData.DiagnoseKode3, String)}
+                Dim _diagnose3 As New BehandlerKrav.CV With {.S = "2.16.578.1.12.4.1.1.7170", .V = _behSerieData.DiagnoseKode3}
                 If _enkeltregning.Behandling.Diagnose Is Nothing Then
                     _enkeltregning.Behandling.Diagnose = New BehandlerKrav.CV(0) {}
-                    _enkeltregning.Behandling.Diagnose(0) = CType(_diagnose3, BehandlerKrav.CV)
+                    _enkeltregning.Behandling.Diagnose(0) = _diagnose3
                 Else
                     Dim _newSize As Integer = CType(_enkeltregning.Behandling.Diagnose, Array).GetLength(0)
                     ReDim Preserve _enkeltregning.Behandling.Diagnose(_newSize)
-                    _enkeltregning.Behandling.Diagnose(_newSize) = CType(_diagnose3, BehandlerKrav.CV)
+                    _enkeltregning.Behandling.Diagnose(_newSize) = _diagnose3
                 End If
             End If
             'slutt diagnose
@@ -226,26 +226,26 @@ Friend Class FillUtData
                     'då er der henvisende diagnose 
                     If Not _behSerieData.IsRelatertBehandlerNull Then _enkeltregning.Behandling.RelatertBehandler = _behSerieData.RelatertBehandler
                     If Not _behSerieData.IsHDiagnoseKode1Null AndAlso _behSerieData.HDiagnoseKode1.Length > 0 Then
-                        Dim _henvisDiag1 As New BehandlerKrav.CV With {.S = "2.16.578.1.12.4.1.1.7170", .V = CType(_behSerieData.HDiagnoseKode1, String)}
+                        Dim _henvisDiag1 As New BehandlerKrav.CV With {.S = "2.16.578.1.12.4.1.1.7170", .V = _behSerieData.HDiagnoseKode1}
                         If _enkeltregning.Behandling.HenvisningsDiagnose Is Nothing Then
                             _enkeltregning.Behandling.HenvisningsDiagnose = New BehandlerKrav.CV(0) {}
-                            _enkeltregning.Behandling.HenvisningsDiagnose(0) = CType(_henvisDiag1, BehandlerKrav.CV)
+                            _enkeltregning.Behandling.HenvisningsDiagnose(0) = _henvisDiag1
                         Else
                             Dim _newSize As Integer = CType(_enkeltregning.Behandling.HenvisningsDiagnose, Array).GetLength(0)
                             ReDim Preserve _enkeltregning.Behandling.HenvisningsDiagnose(_newSize)
-                            _enkeltregning.Behandling.HenvisningsDiagnose(_newSize) = CType(_henvisDiag1, BehandlerKrav.CV)
+                            _enkeltregning.Behandling.HenvisningsDiagnose(_newSize) = _henvisDiag1
                         End If
                     End If
 
                     If Not _behSerieData.IsHDiagnoseKode2Null AndAlso _behSerieData.HDiagnoseKode2.Length > 0 Then
-                        Dim _henvisDiag2 As New BehandlerKrav.CV With {.S = "2.16.578.1.12.4.1.1.7170", .V = CType(_behSerieData.HDiagnoseKode2, String)}
+                        Dim _henvisDiag2 As New BehandlerKrav.CV With {.S = "2.16.578.1.12.4.1.1.7170", .V = _behSerieData.HDiagnoseKode2}
                         If _enkeltregning.Behandling.HenvisningsDiagnose Is Nothing Then
                             _enkeltregning.Behandling.HenvisningsDiagnose = New BehandlerKrav.CV(0) {}
-                            _enkeltregning.Behandling.HenvisningsDiagnose(0) = CType(_henvisDiag2, BehandlerKrav.CV)
+                            _enkeltregning.Behandling.HenvisningsDiagnose(0) = _henvisDiag2
                         Else
                             Dim _newSize As Integer = CType(_enkeltregning.Behandling.HenvisningsDiagnose, Array).GetLength(0)
                             ReDim Preserve _enkeltregning.Behandling.HenvisningsDiagnose(_newSize)
-                            _enkeltregning.Behandling.HenvisningsDiagnose(_newSize) = CType(_henvisDiag2, BehandlerKrav.CV)
+                            _enkeltregning.Behandling.HenvisningsDiagnose(_newSize) = _henvisDiag2
                         End If
                     End If
                 End If
