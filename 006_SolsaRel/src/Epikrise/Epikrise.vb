@@ -498,12 +498,12 @@ Public Class Epikrise
             _epikriseMelding = _epikriseMelding.Replace("<?xml version=""1.0"" encoding=""iso-8859-1""?>", "")
             '2.1 Fjerner evt. mellomrom
             _epikriseMelding = _epikriseMelding.TrimStart
-            '3. Putter innoldet av epikrisemeldingen inn i hodet
-            Dim _hodeMelding As String = HentHodeMelding(_epikriseMelding)
             'Sjekk om feltet er tomt.. hvis det er blitt det, avslutt
             If _epikriseMelding.Length = 0 Then
                 Return ""
             End If
+            '3. Putter innoldet av epikrisemeldingen inn i hodet
+            Dim _hodeMelding As String = HentHodeMelding(_epikriseMelding)
             '4. Send med hode-melding for signering.
             Dim serf As New Sertifikat
             serf.FindByIssuerName = FindByIssuerName
