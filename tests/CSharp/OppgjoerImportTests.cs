@@ -101,6 +101,10 @@ namespace AlraVio.Tests
                 Assert.DoesNotContain("Importert", ut);
                 Assert.Equal("2|2|3", Installasjon.Sql(data,
                   "SELECT (SELECT COUNT(*) FROM tbl_Pasienter), (SELECT COUNT(*) FROM tbl_BehandlingsSerie), (SELECT COUNT(*) FROM tbl_Behandling);"));
+
+                // The claim file is let go once it is read, so it can be written again at once.
+                QuaneRen.Common.Convert.BehandlerKrav.GetBehandlerKravObject(inst.Sti("krav.xml"));
+                File.WriteAllText(inst.Sti("krav.xml"), Krav);
             }
         }
 

@@ -12,16 +12,17 @@ namespace QuaneRen.Common.Convert
                 CheckCharacters = false
             };
 
-            XmlReader r = XmlReader.Create(fil, s);
-
             string innhold = "";
 
-            while (r.Read())
+            using (XmlReader r = XmlReader.Create(fil, s))
             {
-                if (r.NodeType == XmlNodeType.Element && r.LocalName == "Document")
+                while (r.Read())
                 {
-                    innhold = r.ReadInnerXml();
-                    break;
+                    if (r.NodeType == XmlNodeType.Element && r.LocalName == "Document")
+                    {
+                        innhold = r.ReadInnerXml();
+                        break;
+                    }
                 }
             }
 

@@ -14,16 +14,17 @@ namespace QuaneRen.Common.Convert
                 CheckCharacters = false
             };
 
-            System.Xml.XmlReader r = System.Xml.XmlReader.Create(fil, s);
-
             string innhold = "";
 
-            while (r.Read())
+            using (System.Xml.XmlReader r = System.Xml.XmlReader.Create(fil, s))
             {
-                if (r.NodeType == System.Xml.XmlNodeType.Element && r.LocalName == "PatientReport")
+                while (r.Read())
                 {
-                    innhold = r.ReadInnerXml();
-                    break;
+                    if (r.NodeType == System.Xml.XmlNodeType.Element && r.LocalName == "PatientReport")
+                    {
+                        innhold = r.ReadInnerXml();
+                        break;
+                    }
                 }
             }
 
