@@ -16,10 +16,8 @@ namespace Exor
         [STAThread]
         static void Main(string[] args)
         {
-            // The caller gives the path unquoted, so a path with spaces comes as several arguments; and it joins folder
-            // and file with a backslash, which Mono's argument splitting takes as an escape.
-            string input = args.Length > 0 ? string.Join(" ", args).Replace('\\', '/') : "input.xml";
-            if (!File.Exists(input) && input.EndsWith("input.xml")) { input = input.Substring(0, input.Length - 9) + "/input.xml"; }
+            // The caller joins folder and file with a backslash.
+            string input = args.Length > 0 ? args[0].Replace('\\', '/') : "input.xml";
             XElement pasient = XDocument.Load(input).Root;
             Func<string, string> verdi = navn => (string)pasient.Element(navn) ?? "";
             Console.WriteLine("Exor: treningsprogrammer for " + verdi("firstname") + " (" + verdi("source_customerno") + ") fra " + verdi("source_user"));

@@ -18,7 +18,7 @@ INSERT INTO tbl_ExorPrograms (PasientID, ExorID, ProgramName, RegDate) VALUES (2
         Installasjon.Sql(inst.NyDatabase("Postkontor.mde", "Postkontor.sql"), "INSERT INTO tbl_Poststeder VALUES ('0155', 'Oslo');")
         File.WriteAllText(inst.Sti("grp.bak"), "")
         Directory.CreateDirectory(inst.Sti("Exor"))
-        Directory.CreateDirectory(inst.Sti("work"))
+        Directory.CreateDirectory(inst.Sti("work dir"))
         File.Copy(Path.Combine(Installasjon.Bin, "Exor.exe"), inst.Sti("Exor/Exor.exe"))
         inst.Verktoy("chmod", "+x """ & inst.Sti("Exor/Exor.exe") & """")
         inst.Programsti = inst.Sti("Exor")
@@ -31,7 +31,7 @@ INSERT INTO tbl_ExorPrograms (PasientID, ExorID, ProgramName, RegDate) VALUES (2
                 "w.SetSystemFile = """ & inst.Sti("grp.bak") & """",
                 "w.SetPostPlaceFile = """ & inst.Sti("Postkontor.mde") & """",
                 "w.SetExorFile = """ & inst.Sti("Exor/Exor.exe") & """",
-                "w.SetWorkingDirectory = """ & inst.Sti("work") & """",
+                "w.SetWorkingDirectory = """ & inst.Sti("work dir") & """",
                 "w.SetAlraVioDirectory = """ & inst.Mappe & """",
                 "w.SetUserID = 1",
                 "w.SetCustomerNumber = 1",
@@ -92,7 +92,7 @@ INSERT INTO tbl_ExorPrograms (PasientID, ExorID, ProgramName, RegDate) VALUES (2
                 Skjerm.Klikk(Skjerm.FinnVindu("^Exor - "), 370, 237)
                 Assert.True(p.WaitForExit(30000))
             End Using
-            Dim input = File.ReadAllBytes(inst.Sti("work/input.xml"))
+            Dim input = File.ReadAllBytes(inst.Sti("work dir/input.xml"))
             Dim tekst = Encoding.GetEncoding("Windows-1252").GetString(input)
             Assert.StartsWith("<?xml version=""1.0"" encoding=""Windows-1252""?>", tekst)
             Assert.Contains(CByte(&HD8), input)
@@ -141,7 +141,7 @@ INSERT INTO tbl_ExorPrograms (PasientID, ExorID, ProgramName, RegDate) VALUES (2
                 Skjerm.Tast("Return")
                 Skjerm.Klikk(kunder, 611, 16, 652)
                 Assert.True(p.WaitForExit(30000))
-                Assert.False(File.Exists(inst.Sti("work/output.xml")))
+                Assert.False(File.Exists(inst.Sti("work dir/output.xml")))
             End Using
         End Using
     End Sub

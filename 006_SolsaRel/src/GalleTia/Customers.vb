@@ -74,7 +74,8 @@ Partial Friend Class Customers
             _pinfo.WorkingDirectory = _fileDirectory
             _pinfo.UseShellExecute = True
 
-            _pinfo.Arguments = _fileArguments
+            ' Quoted, so a working folder with spaces stays one argument.
+            _pinfo.Arguments = Chr(34) & _fileArguments & Chr(34)
 
             step_ = 4
             Diagnostics.Process.Start(_pinfo)
