@@ -76,8 +76,9 @@ Public Class Takstregister
     End Sub
 
     Private Sub HentInnTakstkoder()
-        ' An empty date list leaves the grid as it is.
+        ' An empty date list empties the grid, so a group without codes shows none of another group's.
         If ToolStripComboBox1.SelectedIndex = -1 Then
+            TakstregisterDataSett.tbl_BehandlingsSerie_Takstregister.Clear()
             Exit Sub
         End If
 
@@ -178,8 +179,11 @@ Public Class Takstregister
 
         frmNyTakstkode = New NyTakstkode
 
-        frmNyTakstkode.txtGyldigFra.Text = Me.ToolStripComboBox1.SelectedItem
-        frmNyTakstkode.txtGyldigFra.Value = Date.Parse(Me.ToolStripComboBox1.SelectedItem)
+        ' A group without codes has no date yet, so the form keeps its own.
+        If Me.ToolStripComboBox1.SelectedItem IsNot Nothing Then
+            frmNyTakstkode.txtGyldigFra.Text = Me.ToolStripComboBox1.SelectedItem
+            frmNyTakstkode.txtGyldigFra.Value = Date.Parse(Me.ToolStripComboBox1.SelectedItem)
+        End If
         Dim _brukerGruppe = Me.ToolStripComboBoxBrukergruppe.ComboBox.SelectedValue
         frmNyTakstkode.Show()
     End Sub
@@ -225,6 +229,11 @@ Public Class Takstregister
     ''' the date list is rebuilt and the current date kept.
     ''' </summary>
     Private Sub frmNyTakstkode_DataLagret(_dato As Date) Handles frmNyTakstkode.DataLagret
+        ' With no date shown (the group had no codes), the list is built and its first date shown.
+        If ToolStripComboBox1.SelectedItem Is Nothing Then
+            HentInnDatoer()
+            Exit Sub
+        End If
         Dim _datoTekst As String = ToolStripComboBox1.SelectedItem.ToString
         Dim _dato1 As Date = CDate(_datoTekst)
         If _dato1 = _dato Then

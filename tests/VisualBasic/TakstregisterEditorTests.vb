@@ -16,12 +16,13 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
 
     Private Const Honorarer As String = "SELECT Takstkode || ' ' || substr(FraDato, 1, 10) || ' ' || Brukertype || ' ' || HonorarTakst || ' ' || Merknad FROM [tbl_BehandlingsSerie Takstregister] ORDER BY Brukertype, FraDato, Takstkode;"
 
-    ''' <summary>The editor with its files, and the main data file where its setting looks: Data/ under the folder it runs in.</summary>
+    ''' <summary>The editor with its files, a third user group without codes, and the main data file where its setting looks: Data/ under the folder it runs in.</summary>
     Private Shared Function NyInstallasjon(ByRef data As String) As Installasjon
         Dim inst As New Installasjon()
         For Each fil In {"TakstregisterEditor.exe.config", "Brukergrupper.txt"}
             File.Copy(Path.Combine(Installasjon.Bin, fil), inst.Sti(fil))
         Next
+        File.AppendAllText(inst.Sti("Brukergrupper.txt"), "3;Kiropraktor" & vbCrLf)
         data = Path.Combine(inst.Rot, "Data", "EldaLix_Data3.mdb")
         Directory.CreateDirectory(Path.GetDirectoryName(data))
         Installasjon.Sql(data, File.ReadAllText(Path.Combine(Installasjon.Db, "EldaLix_Data3.sql")) & Register)
@@ -80,7 +81,7 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
     Public Sub ANewCodeIsCheckedAndSavedForTheShownDate()
         Dim data = ""
         Using inst = NyInstallasjon(data), p = inst.Start("TakstregisterEditor.exe", "brukertype=2")
-            Skjerm.FinnVindu("^Takstregister$")
+            Dim vindu = Skjerm.FinnVindu("^Takstregister$")
             Skjerm.Tast("alt+n")
             Skjerm.FinnVindu("^Registrer ny takstkode$")
             Dim lagre = Skjerm.FinnVindu("^&Lagre$")
@@ -99,6 +100,24 @@ INSERT INTO tbl_BehandlingsSerie_Takstregister_M VALUES ('2024-07-01 00:00:00', 
             Skjerm.Klikk(lagre, 5, 5)
             Vent()
             Assert.Equal("A3|Ny behandling|2024-04-01 00:00:00|2|0", Installasjon.Sql(data, "SELECT Takstkode, [Takst beskrivelse], FraDato, Brukertype, HonorarTakst FROM [tbl_BehandlingsSerie Takstregister] WHERE Takstkode = 'A3';"))
+
+            ' A group without codes shows none of the last group's; its first code keeps the form's date and then shows.
+            Skjerm.Lukk(Skjerm.FinnVindu("^Registrer ny takstkode$"))
+            Skjerm.Xdotool("windowsize " & vindu & " 1000 403")
+            Velg(vindu, 816, 2)
+            Skjerm.DobbeltKlikk(vindu, 20, 60)
+            Vent()
+            Skjerm.Klikk(vindu, 78, 12)
+            Skjerm.FinnVindu("^Registrer ny takstkode$")
+            Skjerm.Klikk(Skjerm.FinnVindu("^<takstkode>$"), 5, 5)
+            Skjerm.Skriv("K1")
+            Skjerm.Klikk(Skjerm.FinnVindu("^<skriv inn takstbeskrivelse her>$"), 5, 5)
+            Skjerm.Skriv("Kiropraktikk")
+            Skjerm.Klikk(Skjerm.FinnVindu("^&Lagre$"), 5, 5)
+            Vent()
+            Assert.Equal("K1|2011-06-09 00:00:00|3", Installasjon.Sql(data, "SELECT Takstkode, FraDato, Brukertype FROM [tbl_BehandlingsSerie Takstregister] WHERE Takstkode = 'K1';"))
+            Skjerm.DobbeltKlikk(vindu, 20, 60)
+            Skjerm.FinnVindu("^Rediger takstkode$")
         End Using
     End Sub
 
